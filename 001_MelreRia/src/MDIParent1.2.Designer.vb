@@ -1,0 +1,51 @@
+Partial Class MDIParent1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ToolTip As System.Windows.Forms.ToolTip
+    Friend WithEvents ToolStripStatusLabel As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents StatusStrip As System.Windows.Forms.StatusStrip
+    Friend WithEvents MenuStrip As System.Windows.Forms.MenuStrip
+    Friend WithEvents SubsidyReportsMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UndoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Pari9ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Pari22ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ParishishtaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents RegistersMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents QuotRegToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SubsidyRegToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PrastavReport1ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PrastavReport2ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PrastavReport3ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PrastavReport4ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ParishishtaAToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ParishishtaBToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ParishishtaCToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ParishishtaDToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ParishishtaEToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents PurchaseChallanRegisterToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator9 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents RetailSaleRegisterToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExtraRcptRegToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents StockReportsMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Columns48StockReportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Columns39StockReportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Columns42StockReportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Columns28StockReportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Columns41StockReportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Parishishta17StockRegisterToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmbDealer As System.Windows.Forms.ComboBox
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents btn_New As System.Windows.Forms.Button
+    Friend WithEvents btn_Delete As System.Windows.Forms.Button
+    Friend WithEvents btn_Closefile As System.Windows.Forms.Button
+    Friend WithEvents btn_Save As System.Windows.Forms.Button
+    Friend WithEvents btn_Open As System.Windows.Forms.Button
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents cmb_SetType As System.Windows.Forms.ComboBox
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents txt_Mob As System.Windows.Forms.TextBox
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+End Class

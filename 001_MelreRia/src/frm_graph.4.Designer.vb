@@ -1,0 +1,51 @@
+Partial Class frm_graph
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TabPage3 As TabPage
+    Friend WithEvents Btn_fixPlot As Button
+    Friend WithEvents Label6 As Label
+    Friend WithEvents Label5 As Label
+    Friend WithEvents Label4 As Label
+    Friend WithEvents Label3 As Label
+    Friend WithEvents Btn_Show4Sides1 As Button
+    Friend WithEvents TBWestLen1 As TextBox
+    Friend WithEvents TBSouthLen1 As TextBox
+    Friend WithEvents TBEastLen1 As TextBox
+    Friend WithEvents TBNorthLen1 As TextBox
+    Friend WithEvents TabPage4 As TabPage
+    Friend WithEvents TabPage5 As TabPage
+    Friend WithEvents TabPage6 As TabPage
+    Friend WithEvents PictureBox3 As PictureBox
+    Friend WithEvents lblWidth As Label
+    Friend WithEvents Label10 As Label
+    Friend WithEvents lblHeight As Label
+    Friend WithEvents Label8 As Label
+    Friend WithEvents Btn_Dam As Button
+    Friend WithEvents Btn_Borewell As Button
+    Friend WithEvents Btn_Well As Button
+    Friend WithEvents GroupBox2 As GroupBox
+    Friend WithEvents Btn_MainH As Button
+    Friend WithEvents Btn_MainV As Button
+    Friend WithEvents GroupBox1 As GroupBox
+    Friend WithEvents Btn_SubmainV As Button
+    Friend WithEvents Btn_SubmainH As Button
+    Friend WithEvents GroupBox3 As GroupBox
+    Friend WithEvents Btn_LatDown As Button
+    Friend WithEvents Btn_LatRight As Button
+    Friend WithEvents Btn_LatUp As Button
+    Friend WithEvents Btn_LatLeft As Button
+    Friend WithEvents btnPrint1 As Button
+    Friend WithEvents Label11 As Label
+    Friend WithEvents Label9 As Label
+    Friend WithEvents TxtScale As TextBox
+    Friend WithEvents Label7 As Label
+    Friend WithEvents Num_Dripper1 As NumericUpDown
+    Friend WithEvents cmb_Online1 As ComboBox
+    Friend WithEvents Label13 As Label
+    Friend WithEvents cmb_Pik1 As ComboBox
+    Friend WithEvents Label12 As Label
+    Friend WithEvents GroupBox5 As GroupBox
+    Friend WithEvents txtTotCrops1 As TextBox
+    Friend WithEvents txtTotLines1 As TextBox
+    Friend WithEvents Label19 As Label
+End Class

@@ -1,0 +1,50 @@
+Partial Class frm_graph
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label20 As Label
+    Friend WithEvents txtCropinLine1 As TextBox
+    Friend WithEvents Label21 As Label
+    Friend WithEvents GroupBox4 As GroupBox
+    Friend WithEvents Label16 As Label
+    Friend WithEvents txtDist2Crops1 As TextBox
+    Friend WithEvents Label17 As Label
+    Friend WithEvents Label15 As Label
+    Friend WithEvents txtDist2lines1 As TextBox
+    Friend WithEvents Label14 As Label
+    Friend WithEvents GroupBox6 As GroupBox
+    Friend WithEvents txt_GatNo1 As TextBox
+    Friend WithEvents Label24 As Label
+    Friend WithEvents Label23 As Label
+    Friend WithEvents txtAcre1 As TextBox
+    Friend WithEvents Label22 As Label
+    Friend WithEvents txtHector1 As TextBox
+    Friend WithEvents Label18 As Label
+    Friend WithEvents btnPrint2 As Button
+    Friend WithEvents btn_ClearPlot As Button
+    Friend WithEvents btn_ReadyGraph As Button
+    Friend WithEvents GroupBox7 As GroupBox
+    Friend WithEvents Rad_LatDirectionHori1 As RadioButton
+    Friend WithEvents Rad_LatDirectionVert1 As RadioButton
+    Friend WithEvents btnCopy As Button
+    Friend WithEvents GroupBox8 As GroupBox
+    Friend WithEvents GroupBox9 As GroupBox
+    Friend WithEvents txtType As TextBox
+    Friend WithEvents Panel6 As Panel
+    Friend WithEvents Panel5 As Panel
+    Friend WithEvents Panel4 As Panel
+    Friend WithEvents GroupBox10 As GroupBox
+    Friend WithEvents Rad_LatDirectionHori2 As RadioButton
+    Friend WithEvents Rad_LatDirectionVert2 As RadioButton
+    Friend WithEvents GroupBox11 As GroupBox
+    Friend WithEvents txt_GatNo2 As TextBox
+    Friend WithEvents Label25 As Label
+    Friend WithEvents Label26 As Label
+    Friend WithEvents txtAcre2 As TextBox
+    Friend WithEvents Label27 As Label
+    Friend WithEvents txtHector2 As TextBox
+    Friend WithEvents Label28 As Label
+    Friend WithEvents GroupBox12 As GroupBox
+    Friend WithEvents txtTotCrops2 As TextBox
+    Friend WithEvents txtTotLines2 As TextBox
+    Friend WithEvents txtCropinLine2 As TextBox
+End Class

@@ -1,0 +1,52 @@
+Partial Class frm_graph
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents SplitSouth2 As System.Windows.Forms.CheckBox
+    Friend WithEvents SplitEast2 As System.Windows.Forms.CheckBox
+    Friend WithEvents SplitWest2 As System.Windows.Forms.CheckBox
+    Friend WithEvents SplitNorth2 As System.Windows.Forms.CheckBox
+    Friend WithEvents SplitSouth3 As System.Windows.Forms.CheckBox
+    Friend WithEvents SplitEast3 As System.Windows.Forms.CheckBox
+    Friend WithEvents SplitWest3 As System.Windows.Forms.CheckBox
+    Friend WithEvents SplitNorth3 As System.Windows.Forms.CheckBox
+    Friend WithEvents SplitSouth4 As System.Windows.Forms.CheckBox
+    Friend WithEvents SplitEast4 As System.Windows.Forms.CheckBox
+    Friend WithEvents SplitWest4 As System.Windows.Forms.CheckBox
+    Friend WithEvents SplitNorth4 As System.Windows.Forms.CheckBox
+    Friend WithEvents TabPage7 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage8 As System.Windows.Forms.TabPage
+    Friend WithEvents SplitSouth5 As System.Windows.Forms.CheckBox
+    Friend WithEvents SplitEast5 As System.Windows.Forms.CheckBox
+    Friend WithEvents SplitWest5 As System.Windows.Forms.CheckBox
+    Friend WithEvents SplitNorth5 As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox28 As System.Windows.Forms.GroupBox
+    Friend WithEvents Panel26 As System.Windows.Forms.Panel
+    Friend WithEvents txt_GatNo5 As System.Windows.Forms.TextBox
+    Friend WithEvents Label106 As System.Windows.Forms.Label
+    Friend WithEvents Label107 As System.Windows.Forms.Label
+    Friend WithEvents txtAcre5 As System.Windows.Forms.TextBox
+    Friend WithEvents Label108 As System.Windows.Forms.Label
+    Friend WithEvents txtHector5 As System.Windows.Forms.TextBox
+    Friend WithEvents Label109 As System.Windows.Forms.Label
+    Friend WithEvents Label110 As System.Windows.Forms.Label
+    Friend WithEvents Label111 As System.Windows.Forms.Label
+    Friend WithEvents Label112 As System.Windows.Forms.Label
+    Friend WithEvents Label113 As System.Windows.Forms.Label
+    Friend WithEvents Btn_Show4Sides5 As System.Windows.Forms.Button
+    Friend WithEvents TBWestLen5 As System.Windows.Forms.TextBox
+    Friend WithEvents TBSouthLen5 As System.Windows.Forms.TextBox
+    Friend WithEvents TBEastLen5 As System.Windows.Forms.TextBox
+    Friend WithEvents TBNorthLen5 As System.Windows.Forms.TextBox
+    Friend WithEvents PictureBox10 As System.Windows.Forms.PictureBox
+    Friend WithEvents GroupBox22 As System.Windows.Forms.GroupBox
+    Friend WithEvents Rad_LatDirectionHori5 As System.Windows.Forms.RadioButton
+    Friend WithEvents Rad_LatDirectionVert5 As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox23 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label88 As System.Windows.Forms.Label
+    Friend WithEvents txtDist2Crops5 As System.Windows.Forms.TextBox
+    Friend WithEvents Label89 As System.Windows.Forms.Label
+    Friend WithEvents Label90 As System.Windows.Forms.Label
+    Friend WithEvents txtDist2lines5 As System.Windows.Forms.TextBox
+    Friend WithEvents Label91 As System.Windows.Forms.Label
+    Friend WithEvents Num_Dripper5 As System.Windows.Forms.NumericUpDown
+End Class

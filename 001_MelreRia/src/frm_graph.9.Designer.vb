@@ -1,0 +1,51 @@
+Partial Class frm_graph
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents cmb_Online5 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label92 As System.Windows.Forms.Label
+    Friend WithEvents cmb_Pik5 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label93 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox24 As System.Windows.Forms.GroupBox
+    Friend WithEvents Panel22 As System.Windows.Forms.Panel
+    Friend WithEvents Label94 As System.Windows.Forms.Label
+    Friend WithEvents Label95 As System.Windows.Forms.Label
+    Friend WithEvents txtTotCrops5 As System.Windows.Forms.TextBox
+    Friend WithEvents txtTotLines5 As System.Windows.Forms.TextBox
+    Friend WithEvents txtCropinLine5 As System.Windows.Forms.TextBox
+    Friend WithEvents Panel23 As System.Windows.Forms.Panel
+    Friend WithEvents Label96 As System.Windows.Forms.Label
+    Friend WithEvents SplitSouth6 As System.Windows.Forms.CheckBox
+    Friend WithEvents SplitEast6 As System.Windows.Forms.CheckBox
+    Friend WithEvents SplitWest6 As System.Windows.Forms.CheckBox
+    Friend WithEvents SplitNorth6 As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox29 As System.Windows.Forms.GroupBox
+    Friend WithEvents Panel27 As System.Windows.Forms.Panel
+    Friend WithEvents txt_GatNo6 As System.Windows.Forms.TextBox
+    Friend WithEvents Label114 As System.Windows.Forms.Label
+    Friend WithEvents Label115 As System.Windows.Forms.Label
+    Friend WithEvents txtAcre6 As System.Windows.Forms.TextBox
+    Friend WithEvents Label116 As System.Windows.Forms.Label
+    Friend WithEvents txtHector6 As System.Windows.Forms.TextBox
+    Friend WithEvents Label117 As System.Windows.Forms.Label
+    Friend WithEvents Label118 As System.Windows.Forms.Label
+    Friend WithEvents Label119 As System.Windows.Forms.Label
+    Friend WithEvents Label120 As System.Windows.Forms.Label
+    Friend WithEvents Label121 As System.Windows.Forms.Label
+    Friend WithEvents Btn_Show4Sides6 As System.Windows.Forms.Button
+    Friend WithEvents TBWestLen6 As System.Windows.Forms.TextBox
+    Friend WithEvents TBSouthLen6 As System.Windows.Forms.TextBox
+    Friend WithEvents TBEastLen6 As System.Windows.Forms.TextBox
+    Friend WithEvents TBNorthLen6 As System.Windows.Forms.TextBox
+    Friend WithEvents PictureBox11 As System.Windows.Forms.PictureBox
+    Friend WithEvents GroupBox25 As System.Windows.Forms.GroupBox
+    Friend WithEvents Rad_LatDirectionHori6 As System.Windows.Forms.RadioButton
+    Friend WithEvents Rad_LatDirectionVert6 As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox26 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label97 As System.Windows.Forms.Label
+    Friend WithEvents txtDist2Crops6 As System.Windows.Forms.TextBox
+    Friend WithEvents Label98 As System.Windows.Forms.Label
+    Friend WithEvents Label99 As System.Windows.Forms.Label
+    Friend WithEvents txtDist2lines6 As System.Windows.Forms.TextBox
+    Friend WithEvents Label100 As System.Windows.Forms.Label
+    Friend WithEvents Num_Dripper6 As System.Windows.Forms.NumericUpDown
+End Class

@@ -1,0 +1,28 @@
+Partial Class frm_rate
+    Inherits System.Windows.Forms.Form
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    Private Adptr_Irrigation As New OleDb.OleDbDataAdapter
+    Private defaultCompanyMasterTable As New DataTable
+    Private defaultCompanyTransTable As New DataTable
+    Private defaultRatesTransTable As New DataTable
+    Private defaultItemTransTable As New DataTable
+End Class

@@ -1,0 +1,26 @@
+Imports System.Data.OleDb
+Imports System.IO
+
+Module Module1
+
+    Public con As OleDbConnection
+    Public conreports As OleDbConnection
+    Public currentfileindex As Integer = 0
+    Public appPath As String
+
+    Sub Main()
+        Dim assemblyLocation = System.Reflection.Assembly.GetExecutingAssembly().Location
+        ' Files resolve beside the executable, not the working directory; GetDirectoryName drops
+        ' the trailing separator, hence the leading backslash below.
+        appPath = Path.GetDirectoryName(assemblyLocation)
+
+        ' Connections are configured but not opened here.
+        con = New OleDbConnection
+        con.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & appPath & "\Irrigati.accdb;Jet OLEDB:Database Password=YOUR_DB_PASSWORD;"
+
+        conreports = New OleDbConnection
+        conreports.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & appPath & "\Reports.accdb;Jet OLEDB:Database Password=YOUR_DB_PASSWORD;"
+        Application.Run(New frm_Registration)
+    End Sub
+
+End Module
