@@ -4,103 +4,103 @@ Partial Public Class IrrigatiDataSet1
     Partial Public Class BillRow
         Inherits Global.System.Data.DataRow
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Sub SetGST_RateNull()
             Me(Me.tableBill.GST_RateColumn) = Global.System.Convert.DBNull
         End Sub
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Function IsBatch_NoNull() As Boolean
             Return Me.IsNull(Me.tableBill.Batch_NoColumn)
         End Function
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Sub SetBatch_NoNull()
             Me(Me.tableBill.Batch_NoColumn) = Global.System.Convert.DBNull
         End Sub
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Function IsComp_NameNull() As Boolean
             Return Me.IsNull(Me.tableBill.Comp_NameColumn)
         End Function
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Sub SetComp_NameNull()
             Me(Me.tableBill.Comp_NameColumn) = Global.System.Convert.DBNull
         End Sub
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Function IsComp_RateNull() As Boolean
             Return Me.IsNull(Me.tableBill.Comp_RateColumn)
         End Function
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Sub SetComp_RateNull()
             Me(Me.tableBill.Comp_RateColumn) = Global.System.Convert.DBNull
         End Sub
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Function Iscomp_srNull() As Boolean
             Return Me.IsNull(Me.tableBill.comp_srColumn)
         End Function
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Sub Setcomp_srNull()
             Me(Me.tableBill.comp_srColumn) = Global.System.Convert.DBNull
         End Sub
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Function Isitem_rate_srNull() As Boolean
             Return Me.IsNull(Me.tableBill.item_rate_srColumn)
         End Function
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Sub Setitem_rate_srNull()
             Me(Me.tableBill.item_rate_srColumn) = Global.System.Convert.DBNull
         End Sub
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Function IsAmtNull() As Boolean
             Return Me.IsNull(Me.tableBill.AmtColumn)
         End Function
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Sub SetAmtNull()
             Me(Me.tableBill.AmtColumn) = Global.System.Convert.DBNull
         End Sub
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Function IsdiscpNull() As Boolean
             Return Me.IsNull(Me.tableBill.discpColumn)
         End Function
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Sub SetdiscpNull()
             Me(Me.tableBill.discpColumn) = Global.System.Convert.DBNull
         End Sub
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Function IsBISNull() As Boolean
             Return Me.IsNull(Me.tableBill.BISColumn)
         End Function
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Sub SetBISNull()
             Me(Me.tableBill.BISColumn) = Global.System.Convert.DBNull
@@ -115,14 +115,14 @@ Partial Public Class IrrigatiDataSet1
         
         Private tableCashPmnt As CashPmntDataTable
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
             Me.tableCashPmnt = CType(Me.Table,CashPmntDataTable)
         End Sub
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Property Sr_No() As Integer
             Get
@@ -133,7 +133,7 @@ Partial Public Class IrrigatiDataSet1
             End Set
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Property Ref_No() As Integer
             Get
@@ -148,7 +148,7 @@ Partial Public Class IrrigatiDataSet1
             End Set
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Property VDate() As Date
             Get
@@ -163,7 +163,7 @@ Partial Public Class IrrigatiDataSet1
             End Set
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Property Exp_Name() As String
             Get
@@ -178,7 +178,7 @@ Partial Public Class IrrigatiDataSet1
             End Set
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Property Paid_Amount() As Single
             Get
@@ -193,7 +193,7 @@ Partial Public Class IrrigatiDataSet1
             End Set
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Property Narration() As String
             Get
@@ -208,7 +208,7 @@ Partial Public Class IrrigatiDataSet1
             End Set
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Property Dukan_name() As String
             Get
@@ -223,7 +223,7 @@ Partial Public Class IrrigatiDataSet1
             End Set
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Property IYear() As String
             Get
@@ -238,85 +238,85 @@ Partial Public Class IrrigatiDataSet1
             End Set
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Function IsRef_NoNull() As Boolean
             Return Me.IsNull(Me.tableCashPmnt.Ref_NoColumn)
         End Function
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Sub SetRef_NoNull()
             Me(Me.tableCashPmnt.Ref_NoColumn) = Global.System.Convert.DBNull
         End Sub
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Function IsVDateNull() As Boolean
             Return Me.IsNull(Me.tableCashPmnt.VDateColumn)
         End Function
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Sub SetVDateNull()
             Me(Me.tableCashPmnt.VDateColumn) = Global.System.Convert.DBNull
         End Sub
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Function IsExp_NameNull() As Boolean
             Return Me.IsNull(Me.tableCashPmnt.Exp_NameColumn)
         End Function
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Sub SetExp_NameNull()
             Me(Me.tableCashPmnt.Exp_NameColumn) = Global.System.Convert.DBNull
         End Sub
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Function IsPaid_AmountNull() As Boolean
             Return Me.IsNull(Me.tableCashPmnt.Paid_AmountColumn)
         End Function
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Sub SetPaid_AmountNull()
             Me(Me.tableCashPmnt.Paid_AmountColumn) = Global.System.Convert.DBNull
         End Sub
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Function IsNarrationNull() As Boolean
             Return Me.IsNull(Me.tableCashPmnt.NarrationColumn)
         End Function
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Sub SetNarrationNull()
             Me(Me.tableCashPmnt.NarrationColumn) = Global.System.Convert.DBNull
         End Sub
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Function IsDukan_nameNull() As Boolean
             Return Me.IsNull(Me.tableCashPmnt.Dukan_nameColumn)
         End Function
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Sub SetDukan_nameNull()
             Me(Me.tableCashPmnt.Dukan_nameColumn) = Global.System.Convert.DBNull
         End Sub
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Function IsIYearNull() As Boolean
             Return Me.IsNull(Me.tableCashPmnt.IYearColumn)
         End Function
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Sub SetIYearNull()
             Me(Me.tableCashPmnt.IYearColumn) = Global.System.Convert.DBNull
@@ -331,14 +331,14 @@ Partial Public Class IrrigatiDataSet1
         
         Private tableDealer_Mast As Dealer_MastDataTable
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
             Me.tableDealer_Mast = CType(Me.Table,Dealer_MastDataTable)
         End Sub
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Property Dealer_Name() As String
             Get
@@ -349,7 +349,7 @@ Partial Public Class IrrigatiDataSet1
             End Set
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Property D_Add() As String
             Get
@@ -364,7 +364,7 @@ Partial Public Class IrrigatiDataSet1
             End Set
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Property Company_Name() As String
             Get
@@ -379,7 +379,7 @@ Partial Public Class IrrigatiDataSet1
             End Set
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Property mlp() As String
             Get
@@ -394,7 +394,7 @@ Partial Public Class IrrigatiDataSet1
             End Set
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Property smlp() As String
             Get
@@ -409,7 +409,7 @@ Partial Public Class IrrigatiDataSet1
             End Set
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Property lateral() As String
             Get
@@ -424,7 +424,7 @@ Partial Public Class IrrigatiDataSet1
             End Set
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Property screen_filt() As String
             Get
@@ -439,7 +439,7 @@ Partial Public Class IrrigatiDataSet1
             End Set
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Property drrepers() As String
             Get
@@ -454,7 +454,7 @@ Partial Public Class IrrigatiDataSet1
             End Set
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Property GST_no() As String
             Get
@@ -469,7 +469,7 @@ Partial Public Class IrrigatiDataSet1
             End Set
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Property cst_no() As String
             Get
@@ -484,7 +484,7 @@ Partial Public Class IrrigatiDataSet1
             End Set
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Property G_F_Ebuf() As Date
             Get
@@ -499,7 +499,7 @@ Partial Public Class IrrigatiDataSet1
             End Set
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Property Ebzt() As Short
             Get
@@ -514,7 +514,7 @@ Partial Public Class IrrigatiDataSet1
             End Set
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Property Zfbs() As Short
             Get
@@ -529,7 +529,7 @@ Partial Public Class IrrigatiDataSet1
             End Set
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Property Ebz() As Short
             Get
@@ -544,7 +544,7 @@ Partial Public Class IrrigatiDataSet1
             End Set
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Property Npoui() As Short
             Get
@@ -559,7 +559,7 @@ Partial Public Class IrrigatiDataSet1
             End Set
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Property Composition() As Boolean
             Get
@@ -574,7 +574,7 @@ Partial Public Class IrrigatiDataSet1
             End Set
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserAttribute(),  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Property HSNCode() As Boolean
             Get

@@ -1,4 +1,5 @@
 Imports System.Data.OleDb
+Imports ListItem = MelreRia.frm_Bill.ListItem
 
 Partial Public Class frm_rate
     Inherits System.Windows.Forms.Form

@@ -1,4 +1,5 @@
 Imports System.ComponentModel
+Imports ListItem = MelreRia.frm_Bill.ListItem
 Imports System.Data.OleDb
 Imports System.Text
 Partial Public Class frm_rate

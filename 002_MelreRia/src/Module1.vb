@@ -7,6 +7,8 @@ Module Module1
     Public conreports As OleDbConnection
     Public currentfileindex As Integer = 0
     Public appPath As String
+    Public edpiX As Single
+    Public edpiY As Single
 
     Sub Main()
         Dim assemblyLocation = System.Reflection.Assembly.GetExecutingAssembly().Location

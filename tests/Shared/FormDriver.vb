@@ -1,0 +1,46 @@
+Imports System.Reflection
+
+' The tests drive the programs' forms on one X display, one at a time.
+<Assembly: Xunit.CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Test helper: answers the message boxes that the program shows, as a person would, and keeps
+''' their texts; finds a form's controls by name; pumps the message loop until a condition holds.
+''' </summary>
+Public Class FormDriver
+    Implements IDisposable
+
+    Public ReadOnly Messages As New List(Of String)
+    ''' <summary>The button pressed on the next message boxes.</summary>
+    Public Property Answer As DialogResult = DialogResult.OK
+    Private WithEvents watch As New Timer With {.Interval = 50}
+
+    Public Sub New()
+        watch.Start()
+    End Sub
+
+    Private Sub watch_Tick(sender As Object, e As EventArgs) Handles watch.Tick
+        For Each box As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
+            Messages.Add(CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)))
+            box.DialogResult = Answer
+        Next
+    End Sub
+
+    ''' <summary>Pumps the message loop until the condition holds; fails after the timeout.</summary>
+    Public Sub WaitUntil(condition As Func(Of Boolean), Optional seconds As Integer = 20)
+        Dim until As Date = Date.Now.AddSeconds(seconds)
+        While Not condition()
+            If Date.Now > until Then Throw New TimeoutException("Messages so far: " & String.Join(" | ", Messages))
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        End While
+    End Sub
+
+    Public Shared Function Find(Of T As Control)(parent As Control, name As String) As T
+        Return CType(parent.Controls.Find(name, True).Single(), T)
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        watch.Dispose()
+    End Sub
+End Class
