@@ -135,7 +135,7 @@ Public Class Frm_Backup
         Btn_StartBackup2.Enabled = False
 
         Dim sourceFile As String = Lbl_CurntLoc.Text
-        Dim ftpServerFolder As String = "ftp://203.0.113.15/public_html/irrigation/customerDataBackup/" & TextBox2.Text
+        Dim ftpServerFolder As String = "ftp://" & My.Settings.ServerIP & "/public_html/irrigation/customerDataBackup/" & TextBox2.Text
         Dim username As String = "uploader@files.example"
         Dim password As String = "<FTP_PASSWORD>"
 
@@ -165,7 +165,7 @@ Public Class Frm_Backup
     Public Function checkInternetConnection() As Boolean
         On Error Resume Next
         Dim ping As New Ping()
-        Dim host As String = "203.0.113.15" ' Replace with your server's IP address
+        Dim host As String = My.Settings.ServerIP
         Dim reply As PingReply = ping.Send(host)
 
         If reply.Status = IPStatus.Success Then
@@ -180,7 +180,7 @@ Public Class Frm_Backup
         Dim sourceFileExtension As String = System.IO.Path.GetExtension(sourceFile)
         Dim newSourceFileName As String = $"{sourceFileNameWithoutExtension}_{DateTime.Now.ToString("ddMMyyyy_HHmmss")}{sourceFileExtension}"
 
-        Dim ftpDestination As String = "ftp://203.0.113.15/public_html/irrigation/customerDataBackup/" & TextBox2.Text & "/" & newSourceFileName
+        Dim ftpDestination As String = "ftp://" & My.Settings.ServerIP & "/public_html/irrigation/customerDataBackup/" & TextBox2.Text & "/" & newSourceFileName
 
         Dim ftpUsername As String = "uploader@files.example"
         Dim ftpPassword As String = "<FTP_PASSWORD>"
