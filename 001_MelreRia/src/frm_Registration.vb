@@ -199,7 +199,7 @@ Public Class frm_Registration
 
     Private Sub frm_Registration_Closed(sender As Object, e As EventArgs) Handles Me.Closed
         If con.State <> ConnectionState.Closed Then con.Close()
-        If Trim(lblHelpNo.Text) = "" Then End
+        If Trim(lblHelpNo.Text) = "" Or lblHelpNo.Text = "Invalid Code" Then End
     End Sub
 
     Private Sub btn_AddNewDealer_Click(sender As Object, e As EventArgs) Handles btn_AddNewDealer.Click
@@ -739,7 +739,7 @@ Public Class frm_Registration
     Public Function checkInternetConnection() As Boolean
         On Error Resume Next
         Dim ping As New Ping
-        Dim server As String = "203.0.113.15"
+        Dim server As String = My.Settings.ServerIP
         Dim pr As PingReply = ping.Send(server)
         If pr.Status = IPStatus.Success Then
             Return True
@@ -756,7 +756,7 @@ Public Class frm_Registration
         Try
             Using client As New Net.WebClient()
                 Dim myDealer As String = Uri.EscapeDataString(tbDealercode.Text)
-                Dim htmlCode As String = client.DownloadString("https://dealer-service.example/getdealermob2.php?dcode=" & myDealer)
+                Dim htmlCode As String = client.DownloadString(My.Settings.DealerServiceUrl & "/getdealermob2.php?dcode=" & myDealer)
                 lblHelpNo.Text = htmlCode
                 If Not htmlCode = "Invalid Code" Then
                     tbDealercode.Enabled = False

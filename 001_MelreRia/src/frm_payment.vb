@@ -74,7 +74,7 @@ Public Class frm_payment
         Catch myerror As Exception
             macaddr = "Nomac"
         End Try
-        Dim URI As String = "https://orders.example/createorder2.php?Dealer_Name=" & System.Uri.EscapeDataString(registrationForm.txtDealer.Text) & "&D_Add=" & System.Uri.EscapeDataString(registrationForm.txtDAdd.Text) & "&mobile=" & System.Uri.EscapeDataString(registrationForm.txtMobile.Text) & "&Jurisd=" & System.Uri.EscapeDataString(registrationForm.txtJuris.Text) & "&Dist=" & System.Uri.EscapeDataString(registrationForm.txtDist.Text) & "&username=" & System.Uri.EscapeDataString(registrationForm.tbUsername.Text) & "&usermobile=" & System.Uri.EscapeDataString(registrationForm.tbUsermob.Text) & "&useradd=" & System.Uri.EscapeDataString(registrationForm.tbUseradd.Text) & "&dealercode=" & System.Uri.EscapeDataString(registrationForm.tbDealercode.Text) & "&RegOption=" & regMode & "&NoofFilesoption=" & noFilesMode & "&software=Peldenia Irrigation 2.0&macaddr=" & macaddr & "&folderloc=" & appPath & "&softoption=" & softOption & "&prop=" & System.Uri.EscapeDataString(registrationForm.txtProp.Text) & "&gst=" & System.Uri.EscapeDataString(registrationForm.txtGst.Text) & "&regNo=" & amount & "&EDName=" & System.Uri.EscapeDataString(txtDealerName.Text) & "&EDAddress=" & System.Uri.EscapeDataString(txtDealerAddress.Text)
+        Dim URI As String = My.Settings.OrdersUrl & "/createorder2.php?Dealer_Name=" & System.Uri.EscapeDataString(registrationForm.txtDealer.Text) & "&D_Add=" & System.Uri.EscapeDataString(registrationForm.txtDAdd.Text) & "&mobile=" & System.Uri.EscapeDataString(registrationForm.txtMobile.Text) & "&Jurisd=" & System.Uri.EscapeDataString(registrationForm.txtJuris.Text) & "&Dist=" & System.Uri.EscapeDataString(registrationForm.txtDist.Text) & "&username=" & System.Uri.EscapeDataString(registrationForm.tbUsername.Text) & "&usermobile=" & System.Uri.EscapeDataString(registrationForm.tbUsermob.Text) & "&useradd=" & System.Uri.EscapeDataString(registrationForm.tbUseradd.Text) & "&dealercode=" & System.Uri.EscapeDataString(registrationForm.tbDealercode.Text) & "&RegOption=" & regMode & "&NoofFilesoption=" & noFilesMode & "&software=Peldenia Irrigation 2.0&macaddr=" & macaddr & "&folderloc=" & appPath & "&softoption=" & softOption & "&prop=" & System.Uri.EscapeDataString(registrationForm.txtProp.Text) & "&gst=" & System.Uri.EscapeDataString(registrationForm.txtGst.Text) & "&regNo=" & amount & "&EDName=" & System.Uri.EscapeDataString(txtDealerName.Text) & "&EDAddress=" & System.Uri.EscapeDataString(txtDealerAddress.Text)
         ' This is set on the process-wide ServicePointManager before each request, so it also
         ' affects other HTTP calls made in this process.
         System.Net.ServicePointManager.SecurityProtocol = System.Net.SecurityProtocolType.Tls12
@@ -96,7 +96,7 @@ Public Class frm_payment
             Dim orderId As String
             orderId = response
 
-            Dim url As String = "https://orders.example/paytmgateway2.php?orderid=" & response
+            Dim url As String = My.Settings.OrdersUrl & "/paytmgateway2.php?orderid=" & response
             Dim p As System.Diagnostics.Process = System.Diagnostics.Process.Start(url)
             MessageBox.Show("1) First Complete payment process in your browser. " & vbCrLf & " 2) To Operate this software, you have to close browser after payment completion.", "Peldenia Irrigation", MessageBoxButtons.OK, MessageBoxIcon.Information)
             ' Process.Start returns Nothing when an already running browser takes the URL. In that
@@ -106,7 +106,7 @@ Public Class frm_payment
                 System.Threading.Thread.Sleep(100)
             Loop
             System.Net.ServicePointManager.SecurityProtocol = System.Net.SecurityProtocolType.Tls12
-            Dim requestStatus As HttpWebRequest = CType(WebRequest.Create("https://orders.example/checkorderstatus2.php?OrderNo=" & response), HttpWebRequest)
+            Dim requestStatus As HttpWebRequest = CType(WebRequest.Create(My.Settings.OrdersUrl & "/checkorderstatus2.php?OrderNo=" & response), HttpWebRequest)
             requestStatus.Method = "GET"
             Dim webResponseStatus As HttpWebResponse = CType(requestStatus.GetResponse(), HttpWebResponse)
             Dim webStreamStatus As Stream = webResponseStatus.GetResponseStream()
@@ -227,7 +227,7 @@ Public Class frm_payment
     Function checkInternetConnection() As Boolean
         On Error Resume Next
         Dim myping As New System.Net.NetworkInformation.Ping
-        Dim pingip As String = "203.0.113.15"
+        Dim pingip As String = My.Settings.ServerIP
         ' The connection test depends only on a ping to this one address succeeding.
         Dim pstatus As PingReply = myping.Send(pingip)
         If pstatus.Status = IPStatus.Success Then

@@ -55,7 +55,7 @@ Public Class frm_payment2
         Else
             gstapplicable = 18
         End If
-        Dim url As String = "https://licensing.example/PaymentRegister.php?Dealer_Name=" & Uri.EscapeDataString(registrationForm.txtDealer.Text) & "&D_Add=" & Uri.EscapeDataString(registrationForm.txtDAdd.Text) & "&mobile=" & Uri.EscapeDataString(registrationForm.txtMobile.Text) & "&Jurisd=" & Uri.EscapeDataString(registrationForm.txtJuris.Text) & "&Dist=" & Uri.EscapeDataString(registrationForm.txtDist.Text) & "&username=" & Uri.EscapeDataString(registrationForm.tbUsername.Text) & "&usermobile=" & Uri.EscapeDataString(registrationForm.tbUsermob.Text) & "&useradd=" & Uri.EscapeDataString(registrationForm.tbUseradd.Text) & "&dealercode=" & Uri.EscapeDataString(registrationForm.tbDealercode.Text) & "&RegOption=" & RegOption & "&NoofFilesoption=" & NoofFilesoption & "&software=Peldenia Irrigation 2.0" & "&macaddr=" & UsedMAC & "&folderloc=" & appPath & "&softoption=" & Softoptions & "&prop=" & Uri.EscapeDataString(registrationForm.txtProp.Text) & "&gst=" & Uri.EscapeDataString(registrationForm.txtGst.Text) & "&regNo=" & AMCType & "&EDName=" & Uri.EscapeDataString(txtDealerName.Text) & "&EDAddress=" & Uri.EscapeDataString(txtDealerAddress.Text) & "&mrn_no=" & Uri.EscapeDataString(Txt_Mrn.Text) & "&gstp=" & gstapplicable
+        Dim url As String = My.Settings.LicensingUrl & "/PaymentRegister.php?Dealer_Name=" & Uri.EscapeDataString(registrationForm.txtDealer.Text) & "&D_Add=" & Uri.EscapeDataString(registrationForm.txtDAdd.Text) & "&mobile=" & Uri.EscapeDataString(registrationForm.txtMobile.Text) & "&Jurisd=" & Uri.EscapeDataString(registrationForm.txtJuris.Text) & "&Dist=" & Uri.EscapeDataString(registrationForm.txtDist.Text) & "&username=" & Uri.EscapeDataString(registrationForm.tbUsername.Text) & "&usermobile=" & Uri.EscapeDataString(registrationForm.tbUsermob.Text) & "&useradd=" & Uri.EscapeDataString(registrationForm.tbUseradd.Text) & "&dealercode=" & Uri.EscapeDataString(registrationForm.tbDealercode.Text) & "&RegOption=" & RegOption & "&NoofFilesoption=" & NoofFilesoption & "&software=Peldenia Irrigation 2.0" & "&macaddr=" & UsedMAC & "&folderloc=" & appPath & "&softoption=" & Softoptions & "&prop=" & Uri.EscapeDataString(registrationForm.txtProp.Text) & "&gst=" & Uri.EscapeDataString(registrationForm.txtGst.Text) & "&regNo=" & AMCType & "&EDName=" & Uri.EscapeDataString(txtDealerName.Text) & "&EDAddress=" & Uri.EscapeDataString(txtDealerAddress.Text) & "&mrn_no=" & Uri.EscapeDataString(Txt_Mrn.Text) & "&gstp=" & gstapplicable
 
         ServicePointManager.SecurityProtocol = SecurityProtocolType.Tls12
         Dim httpRequest = DirectCast(HttpWebRequest.Create(url), HttpWebRequest)
@@ -184,7 +184,7 @@ Public Class frm_payment2
             UsedMAC = "Nomac"
         End Try
 
-        Dim url As String = "https://licensing.example/createorder2.php?Dealer_Name=" & Uri.EscapeDataString(registrationForm.txtDealer.Text) & "&D_Add=" & Uri.EscapeDataString(registrationForm.txtDAdd.Text) & "&mobile=" & Uri.EscapeDataString(registrationForm.txtMobile.Text) & "&Jurisd=" & Uri.EscapeDataString(registrationForm.txtJuris.Text) & "&Dist=" & Uri.EscapeDataString(registrationForm.txtDist.Text) & "&username=" & Uri.EscapeDataString(registrationForm.tbUsername.Text) & "&usermobile=" & Uri.EscapeDataString(registrationForm.tbUsermob.Text) & "&useradd=" & Uri.EscapeDataString(registrationForm.tbUseradd.Text) & "&dealercode=" & Uri.EscapeDataString(registrationForm.tbDealercode.Text) & "&RegOption=" & RegOption & "&NoofFilesoption=" & NoofFilesoption & "&software=Peldenia Irrigation 2.0" & "&macaddr=" & UsedMAC & "&folderloc=" & appPath & "&softoption=" & Softoptions & "&prop=" & Uri.EscapeDataString(registrationForm.txtProp.Text) & "&gst=" & Uri.EscapeDataString(registrationForm.txtGst.Text) & "&regNo=" & AMCType & "&EDName=" & Uri.EscapeDataString(txtDealerName.Text) & "&EDAddress=" & Uri.EscapeDataString(txtDealerAddress.Text)
+        Dim url As String = My.Settings.LicensingUrl & "/createorder2.php?Dealer_Name=" & Uri.EscapeDataString(registrationForm.txtDealer.Text) & "&D_Add=" & Uri.EscapeDataString(registrationForm.txtDAdd.Text) & "&mobile=" & Uri.EscapeDataString(registrationForm.txtMobile.Text) & "&Jurisd=" & Uri.EscapeDataString(registrationForm.txtJuris.Text) & "&Dist=" & Uri.EscapeDataString(registrationForm.txtDist.Text) & "&username=" & Uri.EscapeDataString(registrationForm.tbUsername.Text) & "&usermobile=" & Uri.EscapeDataString(registrationForm.tbUsermob.Text) & "&useradd=" & Uri.EscapeDataString(registrationForm.tbUseradd.Text) & "&dealercode=" & Uri.EscapeDataString(registrationForm.tbDealercode.Text) & "&RegOption=" & RegOption & "&NoofFilesoption=" & NoofFilesoption & "&software=Peldenia Irrigation 2.0" & "&macaddr=" & UsedMAC & "&folderloc=" & appPath & "&softoption=" & Softoptions & "&prop=" & Uri.EscapeDataString(registrationForm.txtProp.Text) & "&gst=" & Uri.EscapeDataString(registrationForm.txtGst.Text) & "&regNo=" & AMCType & "&EDName=" & Uri.EscapeDataString(txtDealerName.Text) & "&EDAddress=" & Uri.EscapeDataString(txtDealerAddress.Text)
         ServicePointManager.SecurityProtocol = SecurityProtocolType.Tls12
         Dim httpRequest = DirectCast(HttpWebRequest.Create(url), HttpWebRequest)
         httpRequest.Method = "GET"
@@ -210,7 +210,7 @@ Public Class frm_payment2
         End If
 
         Dim Orderno As String = responseBody
-        Dim paymentLink As String = "https://licensing.example/paytmgateway2.php?orderid=" & responseBody
+        Dim paymentLink As String = My.Settings.LicensingUrl & "/paytmgateway2.php?orderid=" & responseBody
         ' Open the payment link in a web browser
         Dim myProcess As Process = Process.Start(paymentLink)
         MessageBox.Show("1) First Complete payment process in your browser. " & Chr(13) & Chr(10) & " 2) To Operate this software, you have to close browser after payment completion.", "Peldenia Irrigation", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -220,7 +220,7 @@ Public Class frm_payment2
         End While
         ' Check the order status
         ServicePointManager.SecurityProtocol = SecurityProtocolType.Tls12
-        Dim request = DirectCast(HttpWebRequest.Create("https://licensing.example/checkorderstatus2.php?OrderNo=" & responseBody), HttpWebRequest)
+        Dim request = DirectCast(HttpWebRequest.Create(My.Settings.LicensingUrl & "/checkorderstatus2.php?OrderNo=" & responseBody), HttpWebRequest)
         request.Method = "GET"
 
         ' Get the response
@@ -335,7 +335,7 @@ Public Class frm_payment2
         On Error Resume Next
 
         Dim p As Ping = New Ping
-        Dim address As String = "203.0.113.10"
+        Dim address As String = My.Settings.PaymentServerIP
         Dim reply As System.Net.NetworkInformation.PingReply = p.Send(address)
         If reply.Status = IPStatus.Success Then
             checkInternetConnection = True
@@ -556,7 +556,7 @@ Public Class frm_payment2
             Dim MRN As String = Txt_Mrn.Text
 
 
-            Dim request As HttpWebRequest = DirectCast(WebRequest.Create($"https://licensing.example/checkmrn.php?mrn={MRN}"), HttpWebRequest)
+            Dim request As HttpWebRequest = DirectCast(WebRequest.Create($"{My.Settings.LicensingUrl}/checkmrn.php?mrn={MRN}"), HttpWebRequest)
             request.Method = "GET"
             Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
             Dim ResponseStrm As Stream = response.GetResponseStream()

@@ -87,6 +87,55 @@ Namespace My
                 Return CType(Me("IrrigatiConnectionString1"),String)
             End Get
         End Property
+        'The vendor's server that the program pings before it contacts the vendor's web services.
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("203.0.113.15")>  _
+        Public ReadOnly Property ServerIP() As String
+            Get
+                Return CType(Me("ServerIP"),String)
+            End Get
+        End Property
+        
+        'The payment server that frm_payment2 pings.
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("203.0.113.10")>  _
+        Public ReadOnly Property PaymentServerIP() As String
+            Get
+                Return CType(Me("PaymentServerIP"),String)
+            End Get
+        End Property
+        
+        'Base address of the helper-code look-up.
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://dealer-service.example")>  _
+        Public ReadOnly Property DealerServiceUrl() As String
+            Get
+                Return CType(Me("DealerServiceUrl"),String)
+            End Get
+        End Property
+        
+        'Base address of the registration and payment services of frm_payment2.
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://licensing.example")>  _
+        Public ReadOnly Property LicensingUrl() As String
+            Get
+                Return CType(Me("LicensingUrl"),String)
+            End Get
+        End Property
+        
+        'Base address of the order services of frm_payment.
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://orders.example")>  _
+        Public ReadOnly Property OrdersUrl() As String
+            Get
+                Return CType(Me("OrdersUrl"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
