@@ -573,7 +573,7 @@ Partial Class frm_rate
         Me.tab_kuttiyantra.Padding = New System.Windows.Forms.Padding(3)
         Me.tab_kuttiyantra.Size = New System.Drawing.Size(404, 271)
         Me.tab_kuttiyantra.TabIndex = 13
-        Me.tab_kuttiyantra.Tag = "Putti-Yantra"
+        Me.tab_kuttiyantra.Tag = "Kutti-Yantra"
         Me.tab_kuttiyantra.Text = "कुट्टी यंत्र"
         Me.tab_kuttiyantra.UseVisualStyleBackColor = True
         '

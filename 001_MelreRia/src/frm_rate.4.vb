@@ -301,10 +301,15 @@ Partial Public Class frm_rate
             mylistbox_items = ListBox_Chafcutter.Items
 
         End If
+        If mytab = "Other" Then
+            targetListBox = ListBox_other
+            mylistbox_items = ListBox_other.Items
+
+        End If
 
         Dim selectedIndex As Integer = targetListBox.SelectedIndex
 
-        If selectedIndex >= 0 AndAlso selectedIndex < ListBox1.Items.Count Then
+        If selectedIndex >= 0 AndAlso selectedIndex < targetListBox.Items.Count Then
             ' ShiftBy gives the direction and distance. For example, index 2 with ShiftBy -1
             ' becomes index 1. A move past either end of the list is ignored.
             Dim newIndex As Integer = selectedIndex + ShiftBy
@@ -402,6 +407,7 @@ Partial Public Class frm_rate
             Dim reader As OleDb.OleDbDataReader
             reader = selectComm.ExecuteReader
 
+            ComboBox1.Items.Clear()
             While reader.Read
 
                 ComboBox1.Items.Add(New ListItem(reader("item_name").ToString, reader("Sr_No").ToString))

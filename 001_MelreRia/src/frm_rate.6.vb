@@ -447,6 +447,10 @@ Partial Public Class frm_rate
         ShowMyRates()
     End Sub
 
+    Private Sub ListBox_HDPE_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListBox_HDPE.SelectedIndexChanged, ListBox_PVC.SelectedIndexChanged, ListBox_motor.SelectedIndexChanged, ListBox_powertiller.SelectedIndexChanged, ListBox_powerweeder.SelectedIndexChanged, ListBox_SprayPump.SelectedIndexChanged, ListBox_tokenyantra.SelectedIndexChanged, ListBox_kuttiyantra.SelectedIndexChanged, ListBox_Chafcutter.SelectedIndexChanged, ListBox_other.SelectedIndexChanged
+        ShowMyRates()
+    End Sub
+
     Private Sub Button8_Click(sender As Object, e As EventArgs) Handles Button8.Click
         ShiftItems(-1)
     End Sub
@@ -566,7 +570,7 @@ Partial Public Class frm_rate
     ''' Loads the chosen file only for display in PictureBox4; nothing is written to the signature
     ''' folder here.
     ''' </summary>
-    Private Sub Cmd_Browse_Click(sender As Object, e As EventArgs)
+    Private Sub Cmd_Browse_Click(sender As Object, e As EventArgs) Handles Cmd_Browse.Click
         ' Create OpenFileDialog to let the user choose the image file
         Dim openFileDialog As New OpenFileDialog()
         openFileDialog.Filter = "Image Files of Signature of Sales Engineer (*.jpg; *.png; *.bmp)|*.jpg; *.png; *.bmp"
@@ -719,6 +723,176 @@ Partial Public Class frm_rate
         LoadAllCompanyRates()
         ShowMyRates()
 
+    End Sub
+
+    ''' <summary>
+    ''' Saves the name in TextBox3 as the company's SalesEng and the picture in PictureBox4 as
+    ''' appPath\<name>\Sign.jpg, where Cmd_SalesEng_Click reads them back.
+    ''' </summary>
+    Private Sub Cmd_AddSalesEng_Click(sender As Object, e As EventArgs) Handles Cmd_AddSalesEng.Click
+        Try
+            con.Open()
+            Using cmd As New OleDbCommand("UPDATE default_company_trans SET SalesEng = ? WHERE Sr_No = ?", con)
+                cmd.Parameters.AddWithValue("@SalesEng", TextBox3.Text)
+                cmd.Parameters.AddWithValue("@Sr_No", ListBox2.SelectedItem.value)
+                cmd.ExecuteNonQuery()
+            End Using
+
+            If PictureBox4.Image IsNot Nothing AndAlso TextBox3.Text.Trim <> "" Then
+                ' A copy is shown and saved, because an image read by Image.FromFile keeps its
+                ' file (possibly this very Sign.jpg) open.
+                Dim shown As Image = PictureBox4.Image
+                PictureBox4.Image = New Bitmap(shown)
+                shown.Dispose()
+                Dim folderPath As String = IO.Path.Combine(appPath, TextBox3.Text)
+                IO.Directory.CreateDirectory(folderPath)
+                PictureBox4.Image.Save(IO.Path.Combine(folderPath, "Sign.jpg"), Imaging.ImageFormat.Jpeg)
+            End If
+
+            PictureBox2_Click(sender, e)
+        Catch ex As Exception
+            MessageBox.Show("Error: " & ex.Message, "Cmd_AddSalesEng_Click")
+        Finally
+            con.Close()
+        End Try
+    End Sub
+
+    Private Sub PictureBox2_Click(sender As Object, e As EventArgs) Handles PictureBox2.Click
+        Panel1.Visible = False
+        Panel1.SendToBack()
+        Panel2.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' Shows the selected company's Short_Name, which a bill covering several companies prints
+    ''' instead of the full name.
+    ''' </summary>
+    Private Sub btnShort_Click(sender As Object, e As EventArgs) Handles btnShort.Click
+        If ListBox2.SelectedItem Is Nothing Then
+            MsgBox("Please Select Company !!!")
+            Exit Sub
+        End If
+        Try
+            con.Open()
+            Using cmd As New OleDbCommand("SELECT Short_Name FROM default_company_trans WHERE Sr_No = ?", con)
+                cmd.Parameters.AddWithValue("@Sr_No", ListBox2.SelectedItem.value)
+                ' A missing row and an empty Short_Name both show as blank.
+                TBShort.Text = "" & cmd.ExecuteScalar()
+            End Using
+        Catch ex As Exception
+            MessageBox.Show("Error: " & ex.Message, "btnShort_Click")
+        Finally
+            con.Close()
+        End Try
+
+        Panel2.Enabled = False
+        PanelShort.Visible = True
+        PanelShort.BringToFront()
+        TBShort.Focus()
+    End Sub
+
+    Private Sub btnSaveShortName_Click(sender As Object, e As EventArgs) Handles btnSaveShortName.Click
+        Try
+            con.Open()
+            Using cmd As New OleDbCommand("UPDATE default_company_trans SET Short_Name = ? WHERE Sr_No = ?", con)
+                cmd.Parameters.AddWithValue("@Short_Name", TBShort.Text.Trim)
+                cmd.Parameters.AddWithValue("@Sr_No", ListBox2.SelectedItem.value)
+                cmd.ExecuteNonQuery()
+            End Using
+            PictureBox7_Click(sender, e)
+        Catch ex As Exception
+            MessageBox.Show("Error: " & ex.Message, "btnSaveShortName_Click")
+        Finally
+            con.Close()
+        End Try
+    End Sub
+
+    Private Sub PictureBox7_Click(sender As Object, e As EventArgs) Handles PictureBox7.Click
+        PanelShort.Visible = False
+        PanelShort.SendToBack()
+        Panel2.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' Sets the GST of every rate of every company to 5%.
+    ''' </summary>
+    Private Sub BtnGST5_Click(sender As Object, e As EventArgs) Handles BtnGST5.Click
+        Try
+            con.Open()
+            Dim cmd As New OleDbCommand("update default_rates_trans set gst=?", con)
+            cmd.Parameters.AddWithValue("@gst", 5)
+            cmd.ExecuteNonQuery()
+        Catch ex As Exception
+            MessageBox.Show("Error: " & ex.Message, Me.Text)
+        Finally
+            con.Close()
+        End Try
+        LoadAllCompanyRates()
+        ShowMyRates()
+    End Sub
+
+    ''' <summary>
+    ''' Adds to the selected company the master's items of the current tab's set type (m_set_type
+    ''' is the tab's text) with their master rates, as btnAddNewComp_Click's import does for all
+    ''' items. Items the company already has are left out.
+    ''' </summary>
+    Private Sub Btn_AddReadyItems_Click(sender As Object, e As EventArgs) Handles Btn_AddReadyItems.Click
+        If ListBox2.SelectedItem Is Nothing Then
+            MsgBox("Please Select Company to Add Item")
+            Exit Sub
+        End If
+        Dim comp_sr As Integer = ListBox2.SelectedItem.value
+        Dim comp_name As String = ListBox2.SelectedItem.text
+
+        Try
+            con.Open()
+
+            Dim maxItem As Object = New OleDbCommand("SELECT MAX(Sr_No) FROM default_item_trans", con).ExecuteScalar
+            Dim firstNew As Integer = If(IsDBNull(maxItem), 1, Convert.ToInt32(maxItem) + 1)
+
+            Dim sql_item As String = "SELECT itmMst.Sr_No as itemMast_sr, drm.item_name as item_name, itmMst.set_type as set_type, itmMst.m_set_type as m_set_type, itmMst.Bill_seq as Bill_seq FROM (SELECT DISTINCT item_name FROM default_rates_master WHERE comp_sr = 1) drm INNER JOIN default_item_master itmMst ON drm.item_name = itmMst.item_name WHERE itmMst.m_set_type = ? AND drm.item_name NOT IN (SELECT item_name FROM default_item_trans WHERE comp_sr = ?)"
+            Dim readyItems As New DataTable()
+            Using da As New OleDbDataAdapter(sql_item, con)
+                da.SelectCommand.Parameters.AddWithValue("@m_set_type", TabControl1.SelectedTab.Text)
+                da.SelectCommand.Parameters.AddWithValue("@comp_sr", comp_sr)
+                da.Fill(readyItems)
+            End Using
+
+            Dim n00 As Integer = firstNew
+            For Each dr_item As DataRow In readyItems.Rows
+                Dim item_cmd As New OleDbCommand("INSERT INTO default_item_trans (Sr_No, itemMast_sr, comp_sr, company_name, item_name, set_type, m_set_type, Bill_seq) VALUES (?, ?, ?, ?, ?, ?, ?, ?)", con)
+                item_cmd.Parameters.AddWithValue("@Sr_No", n00)
+                item_cmd.Parameters.AddWithValue("@itemMast_sr", dr_item("itemMast_sr"))
+                item_cmd.Parameters.AddWithValue("@comp_sr", comp_sr)
+                item_cmd.Parameters.AddWithValue("@company_name", comp_name)
+                item_cmd.Parameters.AddWithValue("@item_name", dr_item("item_name"))
+                item_cmd.Parameters.AddWithValue("@set_type", dr_item("set_type"))
+                item_cmd.Parameters.AddWithValue("@m_set_type", dr_item("m_set_type"))
+                item_cmd.Parameters.AddWithValue("@Bill_seq", dr_item("Bill_seq"))
+                item_cmd.ExecuteNonQuery()
+                n00 += 1
+            Next
+
+            ' Rates only for the items just added, whose Sr_No runs from firstNew.
+            Dim sqlRates As String = "INSERT INTO default_rates_trans (comp_sr, item_sr, item_name, item_size, rate, sale_rate, gst, company_name) SELECT itmMst.comp_sr, itmMst.Sr_No as item_sr, drm.item_name, drm.item_size, drm.rate, drm.rate as sale_rate, drm.gst, itmMst.company_name FROM default_rates_master drm INNER JOIN default_item_trans itmMst ON drm.item_name = itmMst.item_name WHERE itmMst.comp_sr = ? and itmMst.Sr_No >= ? and drm.comp_sr = 1"
+            Dim cmdRates As New OleDbCommand(sqlRates, con)
+            cmdRates.Parameters.AddWithValue("@comp_sr", comp_sr)
+            cmdRates.Parameters.AddWithValue("@Sr_No", firstNew)
+            cmdRates.ExecuteNonQuery()
+
+            ' As after a company's import: updateBISNo and convertitemtodisplayname open con
+            ' themselves.
+            con.Close()
+            updateBISNo()
+            convertitemtodisplayname()
+        Catch ex As Exception
+            MessageBox.Show("Error: " & ex.Message, Me.Text)
+        Finally
+            con.Close()
+        End Try
+
+        LoadAllCompanyRates()
+        ShowCompanyItems()
     End Sub
 
     Private Sub frm_rate_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
