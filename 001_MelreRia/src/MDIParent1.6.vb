@@ -1,6 +1,28 @@
 Partial Public Class MDIParent1
     Inherits System.Windows.Forms.Form
 
+    ''' <summary>
+    ''' Fills cmb_SetType with the set types of the current bill screen and scheme. Retail sales
+    ''' and purchase challans take every item, so "सर्व" leads their list. The machinery types are
+    ''' left out for a dealer registered for पोकरा, because frm_Print serves their forms from
+    ''' ReportsM, the महा DBT folder, only. Other screens keep the designer's list; so does the
+    ''' call that cmb_Yojna's designer text makes before lblTitle is set.
+    ''' </summary>
+    Public Sub changesettype()
+        Dim title As String = Trim(lblTitle.Text)
+        If title <> "सबसिडी प्रकरणे" And title <> "कोटेशन" And title <> "किरकोळ विक्री" And title <> "खरेदी डिलीव्हरी चलन" Then Exit Sub
+
+        cmb_SetType.Items.Clear()
+        If title = "किरकोळ विक्री" Or title = "खरेदी डिलीव्हरी चलन" Then
+            cmb_SetType.Items.Add("सर्व")
+        End If
+        cmb_SetType.Items.AddRange(New Object() {"ठिबक", "तुषार", "मायक्रो-स्प्रिंकलर", "मिनी-स्प्रिंकलर", "रेन गन", "एचडीपीई पाईप", "पिव्हीसी पाईप", "मोटर पंप"})
+        If dealerregtype <> "पोकरा" Then
+            cmb_SetType.Items.AddRange(New Object() {"पॉवर टिलर", "पॉवर विडर", "स्प्रे-पंप", "टोकन यंत्र", "कुट्टी यंत्र", "चाफ कटर"})
+        End If
+        cmb_SetType.Items.Add("इतर")
+    End Sub
+
     Private Sub setwisesetting()
         ' Height goes back to 38 on every call because the subsidy, quotation and retail branches
         ' raise it to 70. Without this, a 70 px panel would remain after switching to another

@@ -548,4 +548,12 @@ Partial Public Class MDIParent1
         loaderForm.CloseForm = True
     End Sub
 
+    ''' <summary>
+    ''' Shows plot 1's stored length, width, plants per row and row count, which openfile leaves in
+    ''' the Tag of frm_graph's side boxes, as their text.
+    ''' </summary>
+    Public Sub showlenwi()
+        frm_graph.showlenwid()
+    End Sub
+
 End Class

@@ -584,7 +584,7 @@ Partial Public Class frm_graph
     ''' Copies plot 1's stored Tag values into the four length boxes once per request, then clears
     ''' clicktoshowgraph. Because errors are skipped, the flag is cleared even if a copy fails.
     ''' </summary>
-    Private Sub showlenwid()
+    Friend Sub showlenwid()
         On Error Resume Next
 
         If clicktoshowgraph Then

@@ -221,6 +221,73 @@ jump1:
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Gives every item without a display name the Marathi name that frm_Bill's quantity fill
+    ''' also recognises, or else its own item name. frm_Bill shows display_name when ChkEbzt
+    ''' ("Items मराठी") is set. Names typed in the item panel are kept.
+    ''' </summary>
+    Private Sub convertitemtodisplayname()
+        Try
+            con.Open()
+
+            Using da As New OleDbDataAdapter("SELECT * FROM default_item_trans", con)
+
+                Dim dt As New DataTable()
+                da.Fill(dt)
+
+                For Each dr As DataRow In dt.Rows
+                    If dr.Item("display_name").ToString.Trim <> "" Then Continue For
+
+                    Dim itemName As String = dr.Item("item_name").ToString
+                    Dim displayName As String = itemName
+
+                    ' The English names are the ones frm_Bill matches.
+                    If itemName.Contains("By Pass Assembly") Then
+                        displayName = "बायपास असेंब्ली"
+                    ElseIf itemName.Contains("Ventury") Then
+                        displayName = "संपूर्ण व्हेन्चुरी असेंब्ली"
+                    ElseIf itemName.Contains("Fertilizer Tank") Then
+                        displayName = "फर्टिलायझर टँक"
+                    ElseIf itemName.Contains("Ball Valve") Or itemName.Contains("Control Valve") Then
+                        displayName = "कंट्रोल व्हाल्व"
+                    ElseIf itemName.Contains("Flush Valve") Then
+                        displayName = "फ्लश व्हाल्व"
+                    ElseIf itemName.Contains("Screen Filter") Or itemName.Contains("Screen filter") Then
+                        displayName = "स्क्रीन फिल्टर"
+                    ElseIf itemName.Contains("Sand Filter") Or itemName.Contains("Sand filter") Then
+                        displayName = "सॅण्ड फिल्टर"
+                    ElseIf itemName.Contains("Disc filter") Or itemName.Contains("Disc Filter") Then
+                        displayName = "डिस्क फिल्टर"
+                    ElseIf itemName.Contains("Portable Sprinkler") Then
+                        displayName = "तुषार सिंचन सेट"
+                    ElseIf itemName.Contains("HDPE Pipe") Then
+                        displayName = "HDPE पाईप"
+                    ElseIf itemName.Contains("PVC Pipe") Then
+                        displayName = "पीव्हीसी पाईप"
+                    ElseIf itemName.Contains("Emitter") Or itemName.Contains("Dripper") Then
+                        displayName = "ड्रीपर"
+                    ElseIf itemName.Contains("Emitting Pipe") Then
+                        displayName = "इनलाईन लॅटरल"
+                    ElseIf itemName.Contains("Plain Lateral") Then
+                        displayName = "प्लेन लॅटरल"
+                    End If
+                    dr("display_name") = displayName
+                Next
+
+                Dim commandBuilder As New OleDbCommandBuilder(da)
+                da.UpdateCommand = commandBuilder.GetUpdateCommand()
+                da.Update(dt)
+            End Using
+
+            con.Close()
+
+        Catch ex As Exception
+            MessageBox.Show("Error: " & ex.Message, "convertitemtodisplayname")
+        Finally
+            con.Close()
+        End Try
+    End Sub
+
     'Close with ESC key
     Private Sub frm_rate_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.Escape Then

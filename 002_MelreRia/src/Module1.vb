@@ -23,6 +23,9 @@ Module Module1
         conreports = New OleDbConnection
         conreports.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & appPath & "\Reports.accdb;Jet OLEDB:Database Password=YOUR_DB_PASSWORD;"
         Application.Run(New frm_Registration)
+        ' Closed with a helper number, frm_Registration has shown the menu; the program goes on
+        ' with it until it closes.
+        Application.Run(frm_menu)
     End Sub
 
 End Module

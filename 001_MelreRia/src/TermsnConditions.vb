@@ -1,0 +1,3 @@
+Public Class TermsnConditions
+
+End Class
