@@ -113,16 +113,18 @@ Partial Public Class frm_rate
                 ' Column 0 holds Sr_No. Nothing means a grid row not yet saved, so it is inserted;
                 ' any other value updates that record.
                 str1 = DataGridView1.Item(0, e.RowIndex).Value
-                Dim size As Object = Trim(DataGridView1.Item(2, e.RowIndex).Value)
+                ' The values as edited: on Mono, a new row's Value still reads blank while its first
+                ' edit is being saved.
+                Dim size As Object = Trim(DataGridView1.Item(2, e.RowIndex).EditedFormattedValue)
                 ' Val reads up to the first character that is not part of a number, so "12.5 kg"
                 ' gives 12.5 and "abc" gives 0 instead of an error.
-                Dim rate As Double = CDbl(Val(DataGridView1.Item(3, e.RowIndex).Value))
+                Dim rate As Double = CDbl(Val(DataGridView1.Item(3, e.RowIndex).EditedFormattedValue))
                 ' The grid layout is fixed by position: 2 size, 3 purchase rate, 4 sale rate, 5
                 ' GST, 6 CMLNo. Reordering the columns breaks both statements.
-                Dim cml As Object = DataGridView1.Item(6, e.RowIndex).Value
-                Dim cal_rate = DataGridView1.Item(4, e.RowIndex).Value
+                Dim cml As Object = DataGridView1.Item(6, e.RowIndex).EditedFormattedValue
+                Dim cal_rate = DataGridView1.Item(4, e.RowIndex).EditedFormattedValue
                 Dim sale_rate As Double = CDbl(Val(cal_rate))
-                Dim cal_gst = DataGridView1.Item(5, e.RowIndex).Value
+                Dim cal_gst = DataGridView1.Item(5, e.RowIndex).EditedFormattedValue
                 Dim gst As Double = CDbl(Val(cal_gst))
 
                 ' con is shared by the form and must be closed on entry, because opening an open
@@ -167,9 +169,12 @@ Partial Public Class frm_rate
                 con.Close()
             End Try
             ' The reload runs after the Try, so the grid shows the database state even when the
-            ' write failed.
-            LoadAllCompanyRates()
-            ShowMyRates()
+            ' write failed. It waits until the grid has finished the edit and the move (Enter, Tab,
+            ' a click) that ended it: clearing the grid in the middle of them breaks the grid.
+            BeginInvoke(New MethodInvoker(Sub()
+                                              LoadAllCompanyRates()
+                                              ShowMyRates()
+                                          End Sub))
         End If
 
     End Sub
