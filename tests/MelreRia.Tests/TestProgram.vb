@@ -34,6 +34,14 @@ Public Class TestProgram
         End Using
     End Function
 
+    ''' <summary>
+    ''' Pumps the message loop until the loader form, which MDIParent1 shows modally from another
+    ''' thread while it loads, has closed itself; until then the program's other windows don't close.
+    ''' </summary>
+    Public Sub WaitForLoader()
+        Driver.WaitUntil(Function() Not Application.OpenForms.OfType(Of LoaderForm)().Any())
+    End Sub
+
     ''' <summary>Gives the owner a helper number, as the vendor's helper-code look-up would.</summary>
     Public Sub GiveHelperNumber()
         Sql("UPDATE User_M SET UserName = 'Test Owner', Dealer_Code = 'T1', Helpno = '9000000001'")
