@@ -6,7 +6,7 @@ Public Class MenuTests
     <Fact>
     Public Sub TheMenuOpensMDIParent1InEachModeAndTheRateBook()
         Using program As New TestProgram()
-            program.Sql("INSERT INTO Dealer_Mast (Dealer_Name, D_Add, cnt) VALUES ('Test Dealer', 'Pune', 1)")
+            program.AddDealer()
             Dim menu As frm_menu = Global.MelreRia.My.MyProject.Forms.frm_menu
             menu.Show()
             For Each mode As String In {"btn_Subsidy", "btn_Quotation", "btn_Retail", "btn_PurChallan", "btn_ExtraRcpt", "btn_Voucher", "btn_Reports"}

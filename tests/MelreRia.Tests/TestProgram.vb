@@ -47,6 +47,28 @@ Public Class TestProgram
         Sql("UPDATE User_M SET UserName = 'Test Owner', Dealer_Code = 'T1', Helpno = '9000000001'")
     End Sub
 
+    ''' <summary>A dealer of the owner, as frm_Registration adds one; MDIParent1 needs one to load.</summary>
+    Public Sub AddDealer(Optional name As String = "Test Dealer")
+        Sql("INSERT INTO Dealer_Mast (Dealer_Name, D_Add, Jurisdiction, Dist, cnt) VALUES ('" & name & "', 'Pune', 'Haveli', 'Pune', 1)")
+    End Sub
+
+    ''' <summary>
+    ''' Records a payment for the dealer, as only a test may: a one-time registration for both
+    ''' schemes, valid from today, which MDIParent1's payment check (showpaymentstatus) accepts.
+    ''' </summary>
+    Public Sub GiveRegistration(Optional dealer As String = "Test Dealer")
+        Sql("INSERT INTO Payment_Mast (Dealer_Name, pDate, amount, mahadbt, pokra, pfor) VALUES ('" & dealer & "', '" & Date.Now.ToString("yyyy-MM-dd HH:mm:ss") & "', 0, -1, -1, 'One Time Registration')")
+    End Sub
+
+    ''' <summary>Opens MDIParent1 in a mode from the menu, as the owner does, and waits until it has loaded.</summary>
+    Public Function OpenMode(menuButton As String) As MDIParent1
+        Dim menu As frm_menu = Global.MelreRia.My.MyProject.Forms.frm_menu
+        menu.Show()
+        FormDriver.Find(Of Button)(menu, menuButton).PerformClick()
+        WaitForLoader()
+        Return Application.OpenForms.OfType(Of MDIParent1)().Single()
+    End Function
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Driver.Dispose()
         For Each form As Form In Application.OpenForms.Cast(Of Form).ToList()
