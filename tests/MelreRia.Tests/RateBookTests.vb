@@ -46,12 +46,17 @@ Public Class RateBookTests
 
     ' Answers the next open-file dialog with the given file, as a person picking it would.
     Private Shared Sub ChooseFileInNextDialog(file As String)
-        Dim watch As New Timer With {.Interval = 50}
+        Dim watch As New Timer With {.Interval = 200}
+        Dim seen As Boolean
         AddHandler watch.Tick,
             Sub()
+                ' Until the dialog has taken the file and closed: an early click may not take.
                 Dim dialog = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.GetType().Name = "DialogForm")
-                If dialog Is Nothing Then Return
-                watch.Dispose()
+                If dialog Is Nothing Then
+                    If seen Then watch.Dispose()
+                    Return
+                End If
+                seen = True
                 Dim label = dialog.Controls.OfType(Of Label).Single(Function(l) l.Text = "File name:")
                 dialog.Controls.OfType(Of ComboBox).OrderBy(Function(c) Math.Abs(c.Top - label.Top)).First().Text = file
                 dialog.Controls.OfType(Of Button).Single(Function(b) b.Text = "Open").PerformClick()
