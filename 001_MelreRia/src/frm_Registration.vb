@@ -965,6 +965,9 @@ Public Class frm_Registration
             RadioButton1.Checked = True
             frm_payment2.CheckBox1.Checked = CheckBox1.Checked
             frm_payment2.CheckBox2.Checked = CheckBox2.Checked
+            ' Handed over before the dialog: while it shows, Mono reports this form's controls as disabled.
+            frm_payment2.CheckBox1.Enabled = CheckBox1.Enabled
+            frm_payment2.CheckBox2.Enabled = CheckBox2.Enabled
             frm_payment2.Tag = "One time Registration"
             frm_payment2.ShowDialog()
         End If

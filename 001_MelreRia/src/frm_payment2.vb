@@ -432,13 +432,13 @@ Public Class frm_payment2
         Panel3.Visible = False
         If Me.Tag = "One time Registration" Then
             Panel1.Visible = True
-            If registrationForm.CheckBox1.Enabled = False Then
+            If CheckBox1.Enabled = False Then
                 CheckBox1.Visible = False
                 CheckBox1.Checked = False
                 CheckBox2.Checked = True
             End If
 
-            If registrationForm.CheckBox2.Enabled = False Then
+            If CheckBox2.Enabled = False Then
                 CheckBox2.Visible = False
                 CheckBox2.Checked = False
 
