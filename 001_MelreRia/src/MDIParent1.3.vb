@@ -14,6 +14,9 @@ Partial Public Class MDIParent1
     ''' </summary>
     Private Sub ShowLoaderForm()
         loaderForm = New LoaderForm()
+        ' Under Mono a second UI thread beside the main one hangs the main thread (the loader's loop
+        ' takes the X events that the main thread waits for), so there the loader is not shown.
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then Exit Sub
         Try
             loaderForm.ShowDialog() ' Show loader form modally
         Catch ex As Exception

@@ -22,10 +22,14 @@ Module Module1
 
         conreports = New OleDbConnection
         conreports.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & appPath & "\Reports.accdb;Jet OLEDB:Database Password=YOUR_DB_PASSWORD;"
-        Application.Run(New frm_Registration)
-        ' Closed with a helper number, frm_Registration has shown the menu; the program goes on
-        ' with it until it closes.
-        Application.Run(frm_menu)
+        Dim registration As New frm_Registration
+        Dim closed As Boolean = False
+        AddHandler registration.Closed, Sub() closed = True
+        Application.Run(registration)
+        ' Closed with a helper number, frm_Registration has shown the menu (without one, its Closed
+        ' ends the program); the program goes on with the menu until it closes. When the window
+        ' went without Closed (Mono closes all windows after an unhandled error), the program ends.
+        If closed Then Application.Run(frm_menu)
     End Sub
 
 End Module
