@@ -45,7 +45,7 @@ Public Class frm_PreReport
             Me.GroupBox3.Visible = False
             Me.GroupBox4.Visible = False
         End If
-        If Me.Tag = "परिशिष्ट - 9" Or Me.Tag = "परिशिष्ट - २२" Then Me.GroupBox2.Visible = False
+        If Me.Tag = "परिशिष्ट - ९" Or Me.Tag = "परिशिष्ट - २२" Then Me.GroupBox2.Visible = False
         ' These appendix reports open in month mode, and all others open in financial-year mode.
         ' Changing the index refreshes the date range.
         If Me.Tag = "परिशिष्ट - अ" Or Me.Tag = "परिशिष्ट - ब" Or Me.Tag = "परिशिष्ट - क" Or Me.Tag = "परिशिष्ट - ड" Or Me.Tag = "परिशिष्ट - इ" Then

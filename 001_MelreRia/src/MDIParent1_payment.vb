@@ -803,4 +803,148 @@ Partial Public Class MDIParent1
         frm.Tag = "परिशिष्ट - इ"
         frm.Show()
     End Sub
+
+    Private Sub ParishishtaCToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ParishishtaCToolStripMenuItem.Click
+        closefrm_PreReport()
+        Dim frm As New frm_PreReport
+        frm.WindowState = FormWindowState.Maximized
+        frm.MdiParent = Me
+        frm.Tag = "परिशिष्ट - क"
+        frm.Show()
+    End Sub
+
+    Private Sub ParishishtaDToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ParishishtaDToolStripMenuItem.Click
+        closefrm_PreReport()
+        Dim frm As New frm_PreReport
+        frm.WindowState = FormWindowState.Maximized
+        frm.MdiParent = Me
+        frm.Tag = "परिशिष्ट - ड"
+        frm.Show()
+    End Sub
+
+    Private Sub Parsishisht16AToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Parsishisht16AToolStripMenuItem.Click
+        closefrm_PreReport()
+        Dim frm As New frm_PreReport
+        frm.WindowState = FormWindowState.Maximized
+        frm.MdiParent = Me
+        frm.Tag = "परिशिष्ट १६ - अ"
+        frm.Show()
+    End Sub
+
+    Private Sub Parsishisht16BToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Parsishisht16BToolStripMenuItem.Click
+        closefrm_PreReport()
+        Dim frm As New frm_PreReport
+        frm.WindowState = FormWindowState.Maximized
+        frm.MdiParent = Me
+        frm.Tag = "परिशिष्ट १६ - ब"
+        frm.Show()
+    End Sub
+
+    Private Sub Parsishisht16CToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Parsishisht16CToolStripMenuItem.Click
+        closefrm_PreReport()
+        Dim frm As New frm_PreReport
+        frm.WindowState = FormWindowState.Maximized
+        frm.MdiParent = Me
+        frm.Tag = "परिशिष्ट १६ - क"
+        frm.Show()
+    End Sub
+
+    Private Sub GhoshwaraToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles GhoshwaraToolStripMenuItem.Click
+        closefrm_PreReport()
+        Dim frm As New frm_PreReport
+        frm.WindowState = FormWindowState.Maximized
+        frm.MdiParent = Me
+        frm.Tag = "घोषवारा"
+        frm.Show()
+    End Sub
+
+    Private Sub Columns48StockReportToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Columns48StockReportToolStripMenuItem.Click
+        closefrm_PreReport()
+        Dim frm As New frm_PreReport
+        frm.WindowState = FormWindowState.Maximized
+        frm.MdiParent = Me
+        frm.Tag = "48 - Columns Stock Report"
+        frm.Show()
+    End Sub
+
+    Private Sub Columns39StockReportToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Columns39StockReportToolStripMenuItem.Click
+        closefrm_PreReport()
+        Dim frm As New frm_PreReport
+        frm.WindowState = FormWindowState.Maximized
+        frm.MdiParent = Me
+        frm.Tag = "39 - Columns Stock Report"
+        frm.Show()
+    End Sub
+
+    Private Sub Columns42StockReportToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Columns42StockReportToolStripMenuItem.Click
+        closefrm_PreReport()
+        Dim frm As New frm_PreReport
+        frm.WindowState = FormWindowState.Maximized
+        frm.MdiParent = Me
+        frm.Tag = "42 - Columns Stock Report (Sprinkler)"
+        frm.Show()
+    End Sub
+
+    Private Sub Columns28StockReportToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Columns28StockReportToolStripMenuItem.Click
+        closefrm_PreReport()
+        Dim frm As New frm_PreReport
+        frm.WindowState = FormWindowState.Maximized
+        frm.MdiParent = Me
+        frm.Tag = "28 - Columns Stock Report"
+        frm.Show()
+    End Sub
+
+    Private Sub Columns41StockReportToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Columns41StockReportToolStripMenuItem.Click
+        closefrm_PreReport()
+        Dim frm As New frm_PreReport
+        frm.WindowState = FormWindowState.Maximized
+        frm.MdiParent = Me
+        frm.Tag = "41 - Columns Stock Report"
+        frm.Show()
+    End Sub
+
+    Private Sub Parishishta17StockRegisterToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Parishishta17StockRegisterToolStripMenuItem.Click
+        closefrm_PreReport()
+        Dim frm As New frm_PreReport
+        frm.WindowState = FormWindowState.Maximized
+        frm.MdiParent = Me
+        frm.Tag = "Parishishta - 17 Stock Register"
+        frm.Show()
+    End Sub
+
+    Private Sub SathaNondToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SathaNondToolStripMenuItem.Click
+        closefrm_PreReport()
+        Dim frm As New frm_PreReport
+        frm.WindowState = FormWindowState.Maximized
+        frm.MdiParent = Me
+        frm.Tag = "साठा नोंदवही तपासणी प्रमाणपत्र"
+        frm.Show()
+    End Sub
+
+    Private Sub ItemwiseStockReportToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ItemwiseStockReportToolStripMenuItem.Click
+        closefrm_PreReport()
+        Dim frm As New frm_PreReport
+        frm.WindowState = FormWindowState.Maximized
+        frm.MdiParent = Me
+        frm.Tag = "Item-wise Stock Report"
+        frm.Show()
+    End Sub
+
+    Private Sub SupervisorwiseToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SupervisorwiseToolStripMenuItem.Click
+        closefrm_PreReport()
+        Dim frm As New frm_PreReport
+        frm.WindowState = FormWindowState.Maximized
+        frm.MdiParent = Me
+        frm.Tag = "Supervisor-wise File Status"
+        frm.Show()
+    End Sub
+
+    Private Sub TablewiseToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles TablewiseToolStripMenuItem.Click
+        closefrm_PreReport()
+        Dim frm As New frm_PreReport
+        frm.WindowState = FormWindowState.Maximized
+        frm.MdiParent = Me
+        frm.Tag = "Table-wise File Status"
+        frm.Show()
+    End Sub
 End Class

@@ -275,23 +275,23 @@ Partial Public Class frm_ReportsRegister
         Dim rdrBw As OleDbDataReader = cmdBw.ExecuteReader()
 
         ' VB's And does not short-circuit, so both readers always advance one row. An aggregate
-        ' without GROUP BY returns one row even when nothing matches, with Null sums.
+        ' without GROUP BY returns one row even when nothing matches, with Null sums, read as 0.
         If rdrprev.Read() And rdrBw.Read() Then
-            Dim previousSmp As Double = Val(rdrprev.Item(0))
-            Dim previousPop As Double = Val(rdrprev.Item(1))
-            Dim previousIline As Double = Val(rdrprev.Item(2))
-            Dim previousEmi As Double = Val(rdrprev.Item(3))
-            Dim previousFilter As Double = Val(rdrprev.Item(4))
-            Dim previousHdpe As Double = Val(rdrprev.Item(5))
-            Dim previousNoz As Double = Val(rdrprev.Item(6))
+            Dim previousSmp As Double = Val(rdrprev.Item(0).ToString())
+            Dim previousPop As Double = Val(rdrprev.Item(1).ToString())
+            Dim previousIline As Double = Val(rdrprev.Item(2).ToString())
+            Dim previousEmi As Double = Val(rdrprev.Item(3).ToString())
+            Dim previousFilter As Double = Val(rdrprev.Item(4).ToString())
+            Dim previousHdpe As Double = Val(rdrprev.Item(5).ToString())
+            Dim previousNoz As Double = Val(rdrprev.Item(6).ToString())
 
-            Dim newlySmp As Double = Val(rdrBw.Item(0))
-            Dim newlyPop As Double = Val(rdrBw.Item(1))
-            Dim newlyIline As Double = Val(rdrBw.Item(2))
-            Dim newlyEmi As Double = Val(rdrBw.Item(3))
-            Dim newlyFilter As Double = Val(rdrBw.Item(4))
-            Dim newlyHdpe As Double = Val(rdrBw.Item(5))
-            Dim newlyNoz As Double = Val(rdrBw.Item(6))
+            Dim newlySmp As Double = Val(rdrBw.Item(0).ToString())
+            Dim newlyPop As Double = Val(rdrBw.Item(1).ToString())
+            Dim newlyIline As Double = Val(rdrBw.Item(2).ToString())
+            Dim newlyEmi As Double = Val(rdrBw.Item(3).ToString())
+            Dim newlyFilter As Double = Val(rdrBw.Item(4).ToString())
+            Dim newlyHdpe As Double = Val(rdrBw.Item(5).ToString())
+            Dim newlyNoz As Double = Val(rdrBw.Item(6).ToString())
 
 
             ' Stock balance is everything purchased up to the end date minus what was sold inside

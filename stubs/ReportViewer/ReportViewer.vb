@@ -55,7 +55,8 @@ Namespace Global.Microsoft.Reporting.WinForms
             LocalReport.Process(parameterTable, rowTable)
             ShowTable(ParameterGrid, parameterTable)
             ShowTable(RowGrid, rowTable)
-            ParameterGrid.Height = ParameterGrid.ColumnHeadersHeight + ParameterGrid.RowTemplate.Height * parameterTable.Rows.Count + 3
+            ' At most half the control, so that the rows stay in view beside many parameters.
+            ParameterGrid.Height = Math.Min(ParameterGrid.ColumnHeadersHeight + ParameterGrid.RowTemplate.Height * parameterTable.Rows.Count + 3, Height \ 2)
         End Sub
 
         ' One column per field, images as images.
