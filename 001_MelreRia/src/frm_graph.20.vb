@@ -216,7 +216,7 @@ Partial Public Class frm_graph
     ''' Builds the crop list from the crop boxes. A crop is added only when its matching parcel box
     ''' is non-blank. The first crop is always taken as-is.
     ''' </summary>
-    Private Sub cmb_Pik_TextChanged(sender As Object, e As EventArgs) Handles cmb_Pik1.TextChanged, cmb_Pik2.TextChanged, cmb_Pik3.TextChanged, cmb_Pik4.TextChanged
+    Private Sub cmb_Pik_TextChanged(sender As Object, e As EventArgs) Handles cmb_Pik1.TextChanged, cmb_Pik2.TextChanged, cmb_Pik3.TextChanged, cmb_Pik4.TextChanged, cmb_Pik5.TextChanged, cmb_Pik6.TextChanged
         On Error Resume Next
 
         Dim newtext As String = cmb_Pik1.Text
@@ -341,13 +341,13 @@ Partial Public Class frm_graph
             Label53.Visible = False
             Num_Dripper3.Visible = False
             Label52.Text = "दोन लॅटरल मधील अंतर :"
-            Label57.Text = "दोन ड्रीपर मधील अंतर :"
+            Label50.Text = "दोन ड्रीपर मधील अंतर :"
             Label47.Text = "एकूण ड्रीपर :"
         ElseIf cmb_Online3.Text = "स्प्रिंकलर" Or cmb_Online3.Text = "मायक्रो-स्प्रिंकलर" Or cmb_Online3.Text = "मिनी-स्प्रिंकलर" Or cmb_Online3.Text = "रेनपोर्ट" Then
             Label53.Visible = False
             Num_Dripper3.Visible = False
             Label52.Text = "दोन ओळींतील अंतर:"
-            Label57.Text = "दोन स्प्रिंकलर मधील अंतर:"
+            Label50.Text = "दोन स्प्रिंकलर मधील अंतर:"
             Label47.Text = "एकूण स्प्रिंकलर:"
         End If
     End Sub

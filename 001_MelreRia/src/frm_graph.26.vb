@@ -172,7 +172,7 @@ Partial Public Class frm_graph
 
     ''' <summary>
     ''' The north split shows " - " while checked. When unchecked it shows "□ □", runs
-    ''' removeAnchorSplitNorth2, and only then clears NoAnchor2.
+    ''' removeAnchorSplitNorth2, and only then clears NoAnchor5 to NoAnchor8.
     ''' </summary>
     Private Sub SplitNorth2_CheckedChanged(sender As Object, e As EventArgs) Handles SplitNorth2.CheckedChanged
         If SplitNorth2.Checked = True Then
@@ -181,15 +181,15 @@ Partial Public Class frm_graph
         Else
             SplitNorth2.Text = "□ □"
             removeAnchorSplitNorth2()
-            NoAnchor2 = Nothing
-            NoAnchor2 = Nothing
-            NoAnchor2 = Nothing
-            NoAnchor2 = Nothing
+            NoAnchor5 = Nothing
+            NoAnchor6 = Nothing
+            NoAnchor7 = Nothing
+            NoAnchor8 = Nothing
         End If
     End Sub
 
     ''' <summary>
-    ''' This north split toggle clears NoAnchor3 after its remove call.
+    ''' This north split toggle clears NoAnchor9 to NoAnchor12 after its remove call.
     ''' </summary>
     Private Sub SplitNorth3_CheckedChanged(sender As Object, e As EventArgs) Handles SplitNorth3.CheckedChanged
         If SplitNorth3.Checked = True Then
@@ -198,15 +198,15 @@ Partial Public Class frm_graph
         Else
             SplitNorth3.Text = "□ □"
             removeAnchorSplitNorth3()
-            NoAnchor3 = Nothing
-            NoAnchor3 = Nothing
-            NoAnchor3 = Nothing
-            NoAnchor3 = Nothing
+            NoAnchor9 = Nothing
+            NoAnchor10 = Nothing
+            NoAnchor11 = Nothing
+            NoAnchor12 = Nothing
         End If
     End Sub
 
     ''' <summary>
-    ''' This north split toggle clears NoAnchor4 after its remove call.
+    ''' This north split toggle clears NoAnchor13 to NoAnchor16 after its remove call.
     ''' </summary>
     Private Sub SplitNorth4_CheckedChanged(sender As Object, e As EventArgs) Handles SplitNorth4.CheckedChanged
         If SplitNorth4.Checked = True Then
@@ -215,15 +215,15 @@ Partial Public Class frm_graph
         Else
             SplitNorth4.Text = "□ □"
             removeAnchorSplitNorth4()
-            NoAnchor4 = Nothing
-            NoAnchor4 = Nothing
-            NoAnchor4 = Nothing
-            NoAnchor4 = Nothing
+            NoAnchor13 = Nothing
+            NoAnchor14 = Nothing
+            NoAnchor15 = Nothing
+            NoAnchor16 = Nothing
         End If
     End Sub
 
     ''' <summary>
-    ''' This north split toggle clears NoAnchor5 after its remove call.
+    ''' This north split toggle clears NoAnchor17 to NoAnchor20 after its remove call.
     ''' </summary>
     Private Sub SplitNorth5_CheckedChanged(sender As Object, e As EventArgs) Handles SplitNorth5.CheckedChanged
         If SplitNorth5.Checked = True Then
@@ -232,15 +232,15 @@ Partial Public Class frm_graph
         Else
             SplitNorth5.Text = "□ □"
             removeAnchorSplitNorth5()
-            NoAnchor5 = Nothing
-            NoAnchor5 = Nothing
-            NoAnchor5 = Nothing
-            NoAnchor5 = Nothing
+            NoAnchor17 = Nothing
+            NoAnchor18 = Nothing
+            NoAnchor19 = Nothing
+            NoAnchor20 = Nothing
         End If
     End Sub
 
     ''' <summary>
-    ''' This north split toggle clears NoAnchor6 after its remove call.
+    ''' This north split toggle clears NoAnchor21 to NoAnchor24 after its remove call.
     ''' </summary>
     Private Sub SplitNorth6_CheckedChanged(sender As Object, e As EventArgs) Handles SplitNorth6.CheckedChanged
         If SplitNorth6.Checked = True Then
@@ -249,16 +249,16 @@ Partial Public Class frm_graph
         Else
             SplitNorth6.Text = "□ □"
             removeAnchorSplitNorth6()
-            NoAnchor6 = Nothing
-            NoAnchor6 = Nothing
-            NoAnchor6 = Nothing
-            NoAnchor6 = Nothing
+            NoAnchor21 = Nothing
+            NoAnchor22 = Nothing
+            NoAnchor23 = Nothing
+            NoAnchor24 = Nothing
         End If
     End Sub
 
     ''' <summary>
-    ''' The east split uses the same caption swap as the others. When unchecked, EaAnchor2 is
-    ''' cleared after removeAnchorSplitEast2 runs.
+    ''' The east split uses the same caption swap as the others. When unchecked, EaAnchor5
+    ''' to EaAnchor8 are cleared after removeAnchorSplitEast2 runs.
     ''' </summary>
     Private Sub SplitEast2_CheckedChanged(sender As Object, e As EventArgs) Handles SplitEast2.CheckedChanged
         If SplitEast2.Checked = True Then
@@ -267,15 +267,15 @@ Partial Public Class frm_graph
         Else
             SplitEast2.Text = "□ □"
             removeAnchorSplitEast2()
-            EaAnchor2 = Nothing
-            EaAnchor2 = Nothing
-            EaAnchor2 = Nothing
-            EaAnchor2 = Nothing
+            EaAnchor5 = Nothing
+            EaAnchor6 = Nothing
+            EaAnchor7 = Nothing
+            EaAnchor8 = Nothing
         End If
     End Sub
 
     ''' <summary>
-    ''' This east split toggle clears EaAnchor3 after its remove call.
+    ''' This east split toggle clears EaAnchor9 to EaAnchor12 after its remove call.
     ''' </summary>
     Private Sub SplitEast3_CheckedChanged(sender As Object, e As EventArgs) Handles SplitEast3.CheckedChanged
         If SplitEast3.Checked = True Then
@@ -284,15 +284,15 @@ Partial Public Class frm_graph
         Else
             SplitEast3.Text = "□ □"
             removeAnchorSplitEast3()
-            EaAnchor3 = Nothing
-            EaAnchor3 = Nothing
-            EaAnchor3 = Nothing
-            EaAnchor3 = Nothing
+            EaAnchor9 = Nothing
+            EaAnchor10 = Nothing
+            EaAnchor11 = Nothing
+            EaAnchor12 = Nothing
         End If
     End Sub
 
     ''' <summary>
-    ''' This east split toggle clears EaAnchor4 after its remove call.
+    ''' This east split toggle clears EaAnchor13 to EaAnchor16 after its remove call.
     ''' </summary>
     Private Sub SplitEast4_CheckedChanged(sender As Object, e As EventArgs) Handles SplitEast4.CheckedChanged
         If SplitEast4.Checked = True Then
@@ -301,15 +301,15 @@ Partial Public Class frm_graph
         Else
             SplitEast4.Text = "□ □"
             removeAnchorSplitEast4()
-            EaAnchor4 = Nothing
-            EaAnchor4 = Nothing
-            EaAnchor4 = Nothing
-            EaAnchor4 = Nothing
+            EaAnchor13 = Nothing
+            EaAnchor14 = Nothing
+            EaAnchor15 = Nothing
+            EaAnchor16 = Nothing
         End If
     End Sub
 
     ''' <summary>
-    ''' This east split toggle clears EaAnchor5 after its remove call.
+    ''' This east split toggle clears EaAnchor17 to EaAnchor20 after its remove call.
     ''' </summary>
     Private Sub SplitEast5_CheckedChanged(sender As Object, e As EventArgs) Handles SplitEast5.CheckedChanged
         If SplitEast5.Checked = True Then
@@ -318,15 +318,15 @@ Partial Public Class frm_graph
         Else
             SplitEast5.Text = "□ □"
             removeAnchorSplitEast5()
-            EaAnchor5 = Nothing
-            EaAnchor5 = Nothing
-            EaAnchor5 = Nothing
-            EaAnchor5 = Nothing
+            EaAnchor17 = Nothing
+            EaAnchor18 = Nothing
+            EaAnchor19 = Nothing
+            EaAnchor20 = Nothing
         End If
     End Sub
 
     ''' <summary>
-    ''' This east split toggle clears EaAnchor6 after its remove call.
+    ''' This east split toggle clears EaAnchor21 to EaAnchor24 after its remove call.
     ''' </summary>
     Private Sub SplitEast6_CheckedChanged(sender As Object, e As EventArgs) Handles SplitEast6.CheckedChanged
         If SplitEast6.Checked = True Then
@@ -335,16 +335,16 @@ Partial Public Class frm_graph
         Else
             SplitEast6.Text = "□ □"
             removeAnchorSplitEast6()
-            EaAnchor6 = Nothing
-            EaAnchor6 = Nothing
-            EaAnchor6 = Nothing
-            EaAnchor6 = Nothing
+            EaAnchor21 = Nothing
+            EaAnchor22 = Nothing
+            EaAnchor23 = Nothing
+            EaAnchor24 = Nothing
         End If
     End Sub
 
     ''' <summary>
-    ''' The south split uses the same caption swap as the others. When unchecked, SoAnchor2 is
-    ''' cleared after removeAnchorSplitSouth2 runs.
+    ''' The south split uses the same caption swap as the others. When unchecked, SoAnchor5
+    ''' to SoAnchor8 are cleared after removeAnchorSplitSouth2 runs.
     ''' </summary>
     Private Sub SplitSouth2_CheckedChanged(sender As Object, e As EventArgs) Handles SplitSouth2.CheckedChanged
         If SplitSouth2.Checked = True Then
@@ -353,15 +353,15 @@ Partial Public Class frm_graph
         Else
             SplitSouth2.Text = "□ □"
             removeAnchorSplitSouth2()
-            SoAnchor2 = Nothing
-            SoAnchor2 = Nothing
-            SoAnchor2 = Nothing
-            SoAnchor2 = Nothing
+            SoAnchor5 = Nothing
+            SoAnchor6 = Nothing
+            SoAnchor7 = Nothing
+            SoAnchor8 = Nothing
         End If
     End Sub
 
     ''' <summary>
-    ''' This south split toggle clears SoAnchor3 after its remove call.
+    ''' This south split toggle clears SoAnchor9 to SoAnchor12 after its remove call.
     ''' </summary>
     Private Sub SplitSouth3_CheckedChanged(sender As Object, e As EventArgs) Handles SplitSouth3.CheckedChanged
         If SplitSouth3.Checked = True Then
@@ -370,15 +370,15 @@ Partial Public Class frm_graph
         Else
             SplitSouth3.Text = "□ □"
             removeAnchorSplitSouth3()
-            SoAnchor3 = Nothing
-            SoAnchor3 = Nothing
-            SoAnchor3 = Nothing
-            SoAnchor3 = Nothing
+            SoAnchor9 = Nothing
+            SoAnchor10 = Nothing
+            SoAnchor11 = Nothing
+            SoAnchor12 = Nothing
         End If
     End Sub
 
     ''' <summary>
-    ''' This south split toggle clears SoAnchor4 after its remove call.
+    ''' This south split toggle clears SoAnchor13 to SoAnchor16 after its remove call.
     ''' </summary>
     Private Sub SplitSouth4_CheckedChanged(sender As Object, e As EventArgs) Handles SplitSouth4.CheckedChanged
         If SplitSouth4.Checked = True Then
@@ -387,15 +387,15 @@ Partial Public Class frm_graph
         Else
             SplitSouth4.Text = "□ □"
             removeAnchorSplitSouth4()
-            SoAnchor4 = Nothing
-            SoAnchor4 = Nothing
-            SoAnchor4 = Nothing
-            SoAnchor4 = Nothing
+            SoAnchor13 = Nothing
+            SoAnchor14 = Nothing
+            SoAnchor15 = Nothing
+            SoAnchor16 = Nothing
         End If
     End Sub
 
     ''' <summary>
-    ''' This south split toggle clears SoAnchor5 after its remove call.
+    ''' This south split toggle clears SoAnchor17 to SoAnchor20 after its remove call.
     ''' </summary>
     Private Sub SplitSouth5_CheckedChanged(sender As Object, e As EventArgs) Handles SplitSouth5.CheckedChanged
         If SplitSouth5.Checked = True Then
@@ -404,15 +404,15 @@ Partial Public Class frm_graph
         Else
             SplitSouth5.Text = "□ □"
             removeAnchorSplitSouth5()
-            SoAnchor5 = Nothing
-            SoAnchor5 = Nothing
-            SoAnchor5 = Nothing
-            SoAnchor5 = Nothing
+            SoAnchor17 = Nothing
+            SoAnchor18 = Nothing
+            SoAnchor19 = Nothing
+            SoAnchor20 = Nothing
         End If
     End Sub
 
     ''' <summary>
-    ''' This south split toggle clears SoAnchor6 after its remove call.
+    ''' This south split toggle clears SoAnchor21 to SoAnchor24 after its remove call.
     ''' </summary>
     Private Sub SplitSouth6_CheckedChanged(sender As Object, e As EventArgs) Handles SplitSouth6.CheckedChanged
         If SplitSouth6.Checked = True Then
@@ -421,10 +421,10 @@ Partial Public Class frm_graph
         Else
             SplitSouth6.Text = "□ □"
             removeAnchorSplitSouth6()
-            SoAnchor6 = Nothing
-            SoAnchor6 = Nothing
-            SoAnchor6 = Nothing
-            SoAnchor6 = Nothing
+            SoAnchor21 = Nothing
+            SoAnchor22 = Nothing
+            SoAnchor23 = Nothing
+            SoAnchor24 = Nothing
         End If
     End Sub
 
