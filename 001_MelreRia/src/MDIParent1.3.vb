@@ -15,8 +15,16 @@ Partial Public Class MDIParent1
     Private Sub ShowLoaderForm()
         loaderForm = New LoaderForm()
         ' Under Mono a second UI thread beside the main one hangs the main thread (the loader's loop
-        ' takes the X events that the main thread waits for), so there the loader is not shown.
-        If Type.GetType("Mono.Runtime") IsNot Nothing Then Exit Sub
+        ' takes the X events that the main thread waits for), so there the loader shows on the main
+        ' thread once the work is done and it is free, and closes itself at once.
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then
+            Dim loader As LoaderForm = loaderForm
+            BeginInvoke(New MethodInvoker(Sub()
+                                              loader.CloseForm = True
+                                              loader.Show()
+                                          End Sub))
+            Exit Sub
+        End If
         Try
             loaderForm.ShowDialog() ' Show loader form modally
         Catch ex As Exception

@@ -1,7 +1,8 @@
 ' Stand-in for the report viewer control of Microsoft.Reporting.WinForms, which is not served for
 ' Mono. Only the members that the program calls. RefreshReport shows, without layout or
 ' expressions, what LocalReport makes of its .rdlc: the parameters set (name = value) in one grid
-' and the rows of the data set given, with the fields that the file names for it, in another.
+' and the rows of the data set given, with the fields that the file names for it, in another (or
+' the processing error, where the file does not match what it is given).
 ' PrintDialog prints that same content.
 Imports System.Drawing.Printing
 
@@ -46,13 +47,21 @@ Namespace Global.Microsoft.Reporting.WinForms
         End Sub
 
         ''' <summary>
-        ''' Processes the report (LocalProcessingException where the file, a parameter or a data set
-        ''' given does not match it) and shows its parameters and rows.
+        ''' Processes the report and shows its parameters and rows. Where the file, a parameter or a
+        ''' data set given does not match it, the viewer shows the LocalProcessingException's message
+        ''' in place of the rows, as the report viewer shows a processing error in its report area.
         ''' </summary>
         Public Sub RefreshReport()
-            Dim parameterTable As DataTable = Nothing
-            Dim rowTable As DataTable = Nothing
-            LocalReport.Process(parameterTable, rowTable)
+            Dim parameterTable As New DataTable
+            Dim rowTable As New DataTable
+            Try
+                LocalReport.Process(parameterTable, rowTable)
+            Catch ex As LocalProcessingException
+                parameterTable = New DataTable
+                rowTable = New DataTable
+                rowTable.Columns.Add("Error")
+                rowTable.Rows.Add(ex.Message)
+            End Try
             ShowTable(ParameterGrid, parameterTable)
             ShowTable(RowGrid, rowTable)
             ' At most half the control, so that the rows stay in view beside many parameters.

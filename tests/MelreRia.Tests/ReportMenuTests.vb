@@ -55,14 +55,11 @@ Public Class ReportMenuTests
 
     ''' <summary>
     ''' Clicks Btn_ShowReport; the report window opens modally, so its viewer's grids are read while it is
-    ''' shown, then it is closed. Returns the parameters (name -> value) and the rows; fails with the error
-    ''' that the report window met instead of showing.
+    ''' shown, then it is closed. Returns the parameters (name -> value) and the rows.
     ''' </summary>
     Private Shared Function ShowReport(pre As frm_PreReport) As (Parameters As Dictionary(Of String, String), Rows As DataTable)
         Dim parameters As Dictionary(Of String, String) = Nothing
         Dim rows As DataTable = Nothing
-        Dim errors As New List(Of String)
-        Dim failed As Threading.ThreadExceptionEventHandler = Sub(sender, e) errors.Add(e.Exception.Message)
         Dim watch As New Timer With {.Interval = 50}
         AddHandler watch.Tick,
             Sub()
@@ -70,19 +67,17 @@ Public Class ReportMenuTests
                 If shown Is Nothing Then Return
                 watch.Stop()
                 Dim viewer As Control = shown.ReportViewer1
-                parameters = CType(FormDriver.Find(Of DataGridView)(viewer, "Parameters").DataSource, DataTable).Rows.Cast(Of DataRow).ToDictionary(Function(r) CStr(r(0)), Function(r) CStr(r(1)))
                 rows = CType(FormDriver.Find(Of DataGridView)(viewer, "Rows").DataSource, DataTable)
+                If Not rows.Columns.Contains("Error") Then parameters = CType(FormDriver.Find(Of DataGridView)(viewer, "Parameters").DataSource, DataTable).Rows.Cast(Of DataRow).ToDictionary(Function(r) CStr(r(0)), Function(r) CStr(r(1)))
                 shown.Close()
             End Sub
-        AddHandler Application.ThreadException, failed
         Try
             watch.Start()
             pre.Btn_ShowReport.PerformClick()
         Finally
             watch.Dispose()
-            RemoveHandler Application.ThreadException, failed
         End Try
-        Assert.True(rows IsNot Nothing, pre.Tag & ": " & String.Join(" | ", errors))
+        Assert.True(rows IsNot Nothing, pre.Tag)
         Return (parameters, rows)
     End Function
 
@@ -315,28 +310,10 @@ Public Class ReportMenuTests
             SaveDripPurchaseAndSale(program)
             Dim mdi As MDIParent1 = OpenReports(program)
             Dim pre As frm_PreReport = Choose(mdi, mdi.SubsidyRegToolStripMenuItem)
-            ' A program folder without its Reports folder.
+            ' A program folder without its Reports folder: the report window shows the error.
             appPath = program.DataFolder
-            Dim errors As New List(Of Exception)
-            Dim failed As Threading.ThreadExceptionEventHandler = Sub(sender, e) errors.Add(e.Exception)
-            ' The report window opens without a report; it is closed once the error is in.
-            Dim watch As New Timer With {.Interval = 50}
-            AddHandler watch.Tick,
-                Sub()
-                    Dim shown As frm_ReportsRegister = Application.OpenForms.OfType(Of frm_ReportsRegister)().FirstOrDefault(Function(f) f.Visible)
-                    If shown IsNot Nothing AndAlso errors.Count > 0 Then shown.Close()
-                End Sub
-            AddHandler Application.ThreadException, failed
-            Try
-                watch.Start()
-                pre.Btn_ShowReport.PerformClick()
-            Finally
-                watch.Dispose()
-                RemoveHandler Application.ThreadException, failed
-            End Try
-            Dim missing As Exception = Assert.Single(errors)
-            Assert.IsType(Of Microsoft.Reporting.WinForms.LocalProcessingException)(missing)
-            Assert.Contains("Reg_SubsidyPrastav.rdlc", missing.Message)
+            Dim shown As DataTable = ShowReport(pre).Rows
+            Assert.Contains("Reg_SubsidyPrastav.rdlc", CStr(shown.Rows.Cast(Of DataRow).Single()("Error")))
         End Using
     End Sub
 End Class
