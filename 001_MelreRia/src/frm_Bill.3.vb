@@ -269,8 +269,9 @@ Partial Public Class frm_Bill
             If TypeOf e.Control Is DataGridViewComboBoxEditingControl Then
                 Dim comboBox As DataGridViewComboBoxEditingControl = TryCast(e.Control, DataGridViewComboBoxEditingControl)
                 ' Only column index 8 triggers the rate lookup. Moving or inserting columns would
-                ' change which combo does this.
-                If comboBox.EditingControlDataGridView.CurrentCellAddress.X = 8 Then
+                ' change which combo does this. Mono joins the control to its grid only after this
+                ' event, so the grid's own current cell is read.
+                If DataGridView1.CurrentCellAddress.X = 8 Then
                     ' The editing control is reused between edits. Removing the handler before
                     ' adding it keeps one subscription, so the rate lookup runs once per pick.
                     RemoveHandler comboBox.SelectionChangeCommitted, New EventHandler(AddressOf ComboBox_SelectionChangeCommitted)

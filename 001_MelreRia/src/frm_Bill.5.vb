@@ -112,7 +112,7 @@ Partial Public Class frm_Bill
 
             Dim strFilter As String = "comp_sr=" & ss
 
-            If Trim(strFilter) = "" Then
+            If Trim(ss) = "" Then
                 Exit Sub
             End If
 
@@ -257,6 +257,8 @@ Partial Public Class frm_Bill
         ' keeps the handler subscribed at most once.
         RemoveHandler cmb_Company.SelectedIndexChanged, New System.EventHandler(AddressOf cmb_Company__SelectedIndexChanged)
         AddHandler cmb_Company.SelectedIndexChanged, New System.EventHandler(AddressOf cmb_Company__SelectedIndexChanged)
+        ' Mono raises the pick's index change before this commit: the grid is built for it here too.
+        cmb_Company__SelectedIndexChanged(sender, e)
     End Sub
 
 #Region "Print Button "

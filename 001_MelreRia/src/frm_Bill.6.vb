@@ -194,10 +194,8 @@ Partial Public Class frm_Bill
             ' Later rows with the same size keep their current value.
             Dim IsPVC, IsHdPe, IsSprinkler, IsRiser, IsServiceS, IsBend, IsEndPlug, IsNipple, IsTee As Boolean
 
-            ' Every pass of the inner loop sets the same values again, so the result matches a
-            ' single pass.
-            For i = 0 To DataGridView1.RowCount - 1
-                For Each row As DataGridViewRow In DataGridView1.Rows
+            ' One pass over the rows: the PVC rows alternate between main and submain lengths.
+            For Each row As DataGridViewRow In DataGridView1.Rows
                     If Not row.Cells("ItemName").Value Is Nothing Then
                         Dim ItemName As String = row.Cells("ItemName").Value.ToString()
 
@@ -320,7 +318,6 @@ Partial Public Class frm_Bill
                         End If
 
                     End If
-                Next
             Next
 
 

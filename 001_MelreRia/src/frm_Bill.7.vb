@@ -73,15 +73,12 @@ Partial Public Class frm_Bill
 
     Private Sub cmb_MainItem_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles cmb_MainItem.SelectionChangeCommitted
 
-
-        Me.DataGridView1.Rows.Clear()
-        rowi = 0
-
-        ' Removing before adding keeps exactly one subscription, so repeated picks do not fill the
-        ' grid twice for one change. The handler is attached only once the user commits a pick,
-        ' not by code that sets the index.
+        ' Removing before adding keeps exactly one subscription. The handler is attached only once
+        ' the user commits a pick, not by code that sets the index.
         RemoveHandler cmb_MainItem.SelectedIndexChanged, AddressOf cmb_MainItem__SelectedIndexChanged
         AddHandler cmb_MainItem.SelectedIndexChanged, AddressOf cmb_MainItem__SelectedIndexChanged
+        ' Mono raises the pick's index change before this commit: the grid is built for it here too.
+        cmb_MainItem__SelectedIndexChanged(sender, e)
 
     End Sub
 
@@ -89,6 +86,8 @@ Partial Public Class frm_Bill
         ' Any failure in this handler is skipped silently and the next statement runs, so the grid
         ' can end up holding only some rows.
         On Error Resume Next
+        Me.DataGridView1.Rows.Clear()
+        rowi = 0
         cmb_itms.Items.Clear()
         Dim comp_sr = cmb_Company.SelectedItem.value.ToString
         Dim comp_name = cmb_Company.SelectedItem.text.ToString
@@ -100,7 +99,7 @@ Partial Public Class frm_Bill
         dupliitem = False
         For Each row As DataRow In foundAllItemsRows
             ' Only rows whose item_name exactly matches the main item text are added. Numbering
-            ' continues from rowi, which the commit handler resets to 0 after clearing the grid.
+            ' continues from rowi, which is reset to 0 above after clearing the grid.
             If row("item_name") = (Me.cmb_MainItem.Text) Then
 
                 create_New_row_Size(rowi, row, comp_sr)
@@ -149,10 +148,10 @@ Partial Public Class frm_Bill
     End Sub
 
     Private Sub Btn_Fitting_Click(sender As Object, e As EventArgs) Handles Btn_Fitting.Click
-        ' Setting the index raises SelectedIndexChanged, so the amount is recomputed from the
-        ' current total each time the panel opens. The list must hold at least one entry, or this
-        ' line throws.
+        ' The list must hold at least one entry, or this line throws. Setting the index it already
+        ' has raises no SelectedIndexChanged, so the amount is worked out from the current total here.
         cmb_fittingPerc.SelectedIndex = 0
+        cmb_fittingPerc_SelectedIndexChanged(sender, e)
         Panel_Fitting.Visible = True
         Panel_Fitting.BringToFront()
         ' Bills dated before the DateSerial cutoff default to 12% GST, and bills on or after it
@@ -230,6 +229,7 @@ Partial Public Class frm_Bill
         txt_discount_tot2.Text = str
         txt_discount_tot2.SelectionStart = txt_discount_tot2.Text.Length
         txt_discount_tot2.SelectionLength = 0
+        Calc_tot()
     End Sub
 
     Private Sub txt_fittingAmt_TextChanged(sender As Object, e As EventArgs) Handles txt_fittingAmt.TextChanged

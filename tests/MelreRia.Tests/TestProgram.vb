@@ -78,4 +78,25 @@ Public Class TestProgram
         If conreports IsNot Nothing Then conreports.Close()
         Directory.Delete(DataFolder, True)
     End Sub
+
+    ''' <summary>
+    ''' Clicks one of MDIParent1's buttons that show the loader form from another thread while they work,
+    ''' and waits until the loader has closed. Mono's X11 driver reads both threads' X events on one
+    ''' connection: when the loader's thread takes the event that this thread's window scrolling waits
+    ''' for (XIfEvent), this thread waits for ever. The click holds the driver's lock, which keeps the
+    ''' loader's thread from reading events until the click's work is done.
+    ''' </summary>
+    Public Sub ClickBehindLoader(button As Button)
+        Dim x11 As Type = GetType(Control).Assembly.GetType("System.Windows.Forms.XplatUIX11")
+        Dim xlibLock As Object = x11.GetField("XlibLock", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing)
+        SyncLock xlibLock
+            button.PerformClick()
+        End SyncLock
+        ' The loader's window is made on its own thread before this thread's timer ticks may close it.
+        Dim until As Date = Date.Now.AddSeconds(10)
+        While Date.Now < until AndAlso Not Application.OpenForms.OfType(Of LoaderForm)().Any(Function(f) f.IsHandleCreated)
+            Threading.Thread.Sleep(10)
+        End While
+        WaitForLoader()
+    End Sub
 End Class
