@@ -451,6 +451,7 @@ Partial Public Class MDIParent1
             Dim Payment_No As Integer
             If Me.Tag = "Open" Then
                 Payment_No = txt_SN.Text
+                frm_Voucher.txt_SN.Text = Payment_No
             End If
             Dim foundRows() As System.Data.DataRow
             foundRows = table_CashPmnt.Select("Sr_No = " & Payment_No)

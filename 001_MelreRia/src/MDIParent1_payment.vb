@@ -327,9 +327,10 @@ Partial Public Class MDIParent1
     End Sub
     ''' <summary>
     ''' Stores the selected scheme index in sentemail.emailid, which is used as a one-value settings
-    ''' table. SelectedIndex is −1 when nothing is selected, and that value is stored too.
+    ''' table. SelectedIndex is −1 when nothing is selected, and that value is stored too. get_yojna
+    ''' reads it back at Load.
     ''' </summary>
-    Sub store_yojana()
+    Sub store_yojana() Handles cmb_Yojna.SelectionChangeCommitted
         Try
 
             con.Open()

@@ -3,7 +3,7 @@ Imports System.Data.OleDb
 Partial Public Class frm_Print
     Inherits System.Windows.Forms.Form
 
-    Private Sub frm_Print_Load(sender As Object, e As EventArgs)
+    Private Sub frm_Print_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' mdiForm is Nothing when MDIParent1 is not open, and every later use of it then throws.
         mdiForm = Application.OpenForms("MDIParent1")
         DateTimePicker1.CustomFormat = "dd/MM/yyyy"
@@ -52,6 +52,8 @@ Partial Public Class frm_Print
         ' button loop both run zero times.
         RecCount = ds.Tables("Reports_Mast").Rows.Count() - 1
         conreports.Close()
+        ' One slot per report button.
+        ReDim Preserve Btn_Pages(RecCount)
 
         Dim btnpage As Integer
         Dim btnwidth As Integer
@@ -64,9 +66,8 @@ Partial Public Class frm_Print
         Dim Parametre_Base_Acre As Integer
 
         For i = 0 To RecCount
-            ' Btn_Pages must already hold at least RecCount + 1 slots. Panel_Print.Controls.Clear
-            ' above has already removed the old buttons from the panel, so this loop only hides
-            ' and drops the references.
+            ' Panel_Print.Controls.Clear above has already removed the old buttons from the
+            ' panel, so this loop only hides and drops the references.
             If Btn_Pages(i) Is Nothing Then
             Else
                 Btn_Pages(i).Visible = False

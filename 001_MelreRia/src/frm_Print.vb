@@ -116,7 +116,7 @@ Partial Public Class frm_Print
 
     ''' <summary>
     ''' This array is not WithEvents, so its buttons' Click handlers must be attached with
-    ''' AddHandler. It is Nothing until an array is assigned, so indexing it earlier throws. Being
+    ''' AddHandler. createprintbuttons sizes it to the report buttons it makes. Being
     ''' Public, other code can replace the whole array, which leaves handlers on the old buttons in
     ''' place.
     ''' </summary>

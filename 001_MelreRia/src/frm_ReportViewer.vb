@@ -69,7 +69,8 @@ Public Class frm_ReportViewer
             File.WriteAllBytes(pdfFile, PdfMerger.Merge(pdfs.ToArray()))
             MessageBox.Show(pdfFile, "PDF")
         End If
-        If Not preview Then Me.Close()
+        ' Closed once Load is over: Show, which runs Load, still uses the form after it.
+        If Not preview Then BeginInvoke(New MethodInvoker(AddressOf Close))
     End Sub
 
     ''' <summary>
