@@ -14,7 +14,8 @@ Public Class BillTests
     ''' <summary>Opens a mode from the menu, makes a new record and brings the bill to the front.</summary>
     Private Shared Function NewBill(program As TestProgram, mode As String, Optional setType As String = Nothing) As frm_Bill
         Dim mdi As MDIParent1 = program.OpenMode(mode)
-        program.ClickBehindLoader(mdi.btn_New)
+        mdi.btn_New.PerformClick()
+        program.WaitForLoader()
         If setType IsNot Nothing Then mdi.cmb_SetType.SelectedIndex = mdi.cmb_SetType.Items.IndexOf(setType)
         Dim bill As frm_Bill = mdi.MdiChildren.OfType(Of frm_Bill)().Single()
         bill.BringToFront()
