@@ -14,6 +14,10 @@ Partial Public Class MDIParent1
     ''' </summary>
     Private Sub ShowLoaderForm()
         loaderForm = New LoaderForm()
+        ' Mono's X11 driver shares one X connection and one modality among all threads: a dialog
+        ' here disables the UI thread's forms (their Close does nothing) and can take the X event
+        ' that the UI thread waits for, which then waits for ever. There the loader is not shown.
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then Exit Sub
         Try
             loaderForm.ShowDialog() ' Show loader form modally
         Catch ex As Exception
