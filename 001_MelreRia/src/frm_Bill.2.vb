@@ -20,6 +20,8 @@ Partial Public Class frm_Bill
 
     Public Sub New()
         InitializeComponent()
+        ' Activated can come with the window handle, before Load: the parent is known from here on.
+        mdiForm = CType(System.Windows.Forms.Application.OpenForms("MDIParent1"), MDIParent1)
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCode()>

@@ -3,7 +3,7 @@ Imports System.Data.OleDb
 Partial Public Class frm_Print
     Inherits System.Windows.Forms.Form
 
-    Private Sub frm_Print_Load(sender As Object, e As EventArgs)
+    Private Sub frm_Print_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' mdiForm is Nothing when MDIParent1 is not open, and every later use of it then throws.
         mdiForm = Application.OpenForms("MDIParent1")
         DateTimePicker1.CustomFormat = "dd/MM/yyyy"
