@@ -411,8 +411,9 @@ Partial Public Class MDIParent1
 
     End Sub
     ''' <summary>
-    ''' Extra receipts are deleted by Sr_No from frm_Receipt. All other types are deleted by the
-    ''' serial number in txt_SN. The confirmation message shows the number the user sees instead.
+    ''' Extra receipts are deleted by Sr_No from frm_Receipt, cash vouchers by the Sr_No in txt_SN.
+    ''' All other types are deleted by the serial number in txt_SN. The confirmation message shows
+    ''' the number the user sees instead.
     ''' </summary>
     Private Sub btn_Delete_Click(sender As Object, e As EventArgs) Handles btn_Delete.Click
 
@@ -448,6 +449,9 @@ Partial Public Class MDIParent1
                 ' t comes from CLng, so only a number is added to the SQL text.
                 sqlqr = "DELETE FROM Extra_Rcpt WHERE Sr_No = " & t
                 Cmd = New OleDbCommand(sqlqr, con)
+            ElseIf Trim(lblTitle.Text) = "कॅश व्हाउचर" Then
+                Cmd = New OleDbCommand("DELETE FROM CashPmnt WHERE Sr_No = ?", con)
+                Cmd.Parameters.AddWithValue("?", t)
             Else
                 sqlqr = "DELETE FROM Irrig WHERE Bill_No = " & t
                 Cmd = New OleDbCommand(sqlqr, con)

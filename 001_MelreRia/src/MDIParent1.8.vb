@@ -1096,10 +1096,11 @@ Partial Public Class MDIParent1
                         If frm_Bill.PicPhoto.Image IsNot Nothing Then
                             ' DrawToBitmap captures the control as it is displayed. The saved JPEG
                             ' therefore has the picture box's size, not the source image's
-                            ' resolution.
+                            ' resolution. GDI+ takes the path as given, so it gets this system's
+                            ' separators.
                             Using bmp As New Bitmap(frm_Bill.PicPhoto.Width, frm_Bill.PicPhoto.Height)
                                 frm_Bill.PicPhoto.DrawToBitmap(bmp, New Rectangle(0, 0, frm_Bill.PicPhoto.Width, frm_Bill.PicPhoto.Height))
-                                bmp.Save(PicPhotofullPath, System.Drawing.Imaging.ImageFormat.Jpeg)
+                                bmp.Save(PicPhotofullPath.Replace("\"c, Path.DirectorySeparatorChar), System.Drawing.Imaging.ImageFormat.Jpeg)
                             End Using
 
                         End If
@@ -1134,7 +1135,7 @@ Partial Public Class MDIParent1
                         If frm_Print.PicPhoto.Image IsNot Nothing Then
                             Using bmp As New Bitmap(frm_Print.PicPhoto.Width, frm_Print.PicPhoto.Height)
                                 frm_Print.PicPhoto.DrawToBitmap(bmp, New Rectangle(0, 0, frm_Print.PicPhoto.Width, frm_Print.PicPhoto.Height))
-                                bmp.Save(PicPhotofullPath, System.Drawing.Imaging.ImageFormat.Jpeg)
+                                bmp.Save(PicPhotofullPath.Replace("\"c, Path.DirectorySeparatorChar), System.Drawing.Imaging.ImageFormat.Jpeg)
                             End Using
 
                         End If
@@ -1145,7 +1146,7 @@ Partial Public Class MDIParent1
                         If frm_Print.PictureBox2.Image IsNot Nothing Then
                             Using bmp As New Bitmap(frm_Print.PictureBox3.Width, frm_Print.PictureBox3.Height)
                                 frm_Print.PictureBox3.DrawToBitmap(bmp, New Rectangle(0, 0, frm_Print.PictureBox3.Width, frm_Print.PictureBox3.Height))
-                                bmp.Save(PicFASAprovefullPath, System.Drawing.Imaging.ImageFormat.Jpeg)
+                                bmp.Save(PicFASAprovefullPath.Replace("\"c, Path.DirectorySeparatorChar), System.Drawing.Imaging.ImageFormat.Jpeg)
                             End Using
 
                         End If
@@ -1157,7 +1158,7 @@ Partial Public Class MDIParent1
                         If frm_Print.PictureBox4.Image IsNot Nothing Then
                             Using bmp As New Bitmap(frm_Print.PictureBox5.Width, frm_Print.PictureBox5.Height)
                                 frm_Print.PictureBox5.DrawToBitmap(bmp, New Rectangle(0, 0, frm_Print.PictureBox5.Width, frm_Print.PictureBox5.Height))
-                                bmp.Save(PicFASAprove2fullPath, System.Drawing.Imaging.ImageFormat.Jpeg)
+                                bmp.Save(PicFASAprove2fullPath.Replace("\"c, Path.DirectorySeparatorChar), System.Drawing.Imaging.ImageFormat.Jpeg)
                             End Using
 
                         End If
@@ -1169,7 +1170,7 @@ Partial Public Class MDIParent1
                         If frm_Print.PictureBox6.Image IsNot Nothing Then
                             Using bmp As New Bitmap(frm_Print.PictureBox7.Width, frm_Print.PictureBox7.Height)
                                 frm_Print.PictureBox7.DrawToBitmap(bmp, New Rectangle(0, 0, frm_Print.PictureBox7.Width, frm_Print.PictureBox7.Height))
-                                bmp.Save(PicFASAprove3fullPath, System.Drawing.Imaging.ImageFormat.Jpeg)
+                                bmp.Save(PicFASAprove3fullPath.Replace("\"c, Path.DirectorySeparatorChar), System.Drawing.Imaging.ImageFormat.Jpeg)
                             End Using
 
                         End If

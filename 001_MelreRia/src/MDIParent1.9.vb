@@ -444,13 +444,14 @@ Partial Public Class MDIParent1
             frm_Receipt.txt_Ref_No.Focus()
         End If
         If Trim(lblTitle.Text) = "कॅश व्हाउचर" Then
-
+            setwisesetting()
             createtableCashPmnt()
             ' Payment_No stays 0 unless the tag is "Open", so the lookup then searches for Sr_No =
             ' 0.
             Dim Payment_No As Integer
             If Me.Tag = "Open" Then
                 Payment_No = txt_SN.Text
+                frm_Voucher.txt_SN.Text = Payment_No
             End If
             Dim foundRows() As System.Data.DataRow
             foundRows = table_CashPmnt.Select("Sr_No = " & Payment_No)
