@@ -444,7 +444,7 @@ Partial Public Class MDIParent1
             frm_Receipt.txt_Ref_No.Focus()
         End If
         If Trim(lblTitle.Text) = "कॅश व्हाउचर" Then
-
+            setwisesetting()
             createtableCashPmnt()
             ' Payment_No stays 0 unless the tag is "Open", so the lookup then searches for Sr_No =
             ' 0.
