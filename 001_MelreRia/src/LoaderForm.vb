@@ -46,8 +46,9 @@ Public Class LoaderForm
 			' Change the progress value to create animation effect
 			progressBar.Value = (progressBar.Value + 10) Mod (progressBar.Maximum + 10)
 		Else
-			' If the animation is not active or a form should be closed, close the loader form
-			Me.Invoke(Sub() Me.Close())
+			' If the animation is not active or a form should be closed, close the loader form; one
+			' that was never shown (MDIParent1.ShowLoaderForm) only stops its timer
+			If IsHandleCreated Then Me.Invoke(Sub() Me.Close()) Else animationTimer.Stop()
 		End If
 	End Sub
 

@@ -14,17 +14,10 @@ Partial Public Class MDIParent1
     ''' </summary>
     Private Sub ShowLoaderForm()
         loaderForm = New LoaderForm()
-        ' Under Mono a second UI thread beside the main one hangs the main thread (the loader's loop
-        ' takes the X events that the main thread waits for), so there the loader shows on the main
-        ' thread once the work is done and it is free, and closes itself at once.
-        If Type.GetType("Mono.Runtime") IsNot Nothing Then
-            Dim loader As LoaderForm = loaderForm
-            BeginInvoke(New MethodInvoker(Sub()
-                                              loader.CloseForm = True
-                                              loader.Show()
-                                          End Sub))
-            Exit Sub
-        End If
+        ' Mono's X11 driver shares one X connection and one modality among all threads: a dialog
+        ' here disables the UI thread's forms (their Close does nothing) and can take the X event
+        ' that the UI thread waits for, which then waits for ever. There the loader is not shown.
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then Exit Sub
         Try
             loaderForm.ShowDialog() ' Show loader form modally
         Catch ex As Exception

@@ -15,7 +15,6 @@ Public Class BillTests
     Private Shared Function NewBill(program As TestProgram, mode As String, Optional setType As String = Nothing) As frm_Bill
         Dim mdi As MDIParent1 = program.OpenMode(mode)
         mdi.btn_New.PerformClick()
-        program.WaitForLoader()
         If setType IsNot Nothing Then mdi.cmb_SetType.SelectedIndex = mdi.cmb_SetType.Items.IndexOf(setType)
         Dim bill As frm_Bill = mdi.MdiChildren.OfType(Of frm_Bill)().Single()
         bill.BringToFront()
@@ -343,20 +342,9 @@ Public Class BillTests
             Using image As New Bitmap(40, 30)
                 image.Save(photo, Drawing.Imaging.ImageFormat.Png)
             End Using
-            ' In the open dialog the user goes to the photo's folder, then opens the photo.
-            Dim typed As New Queue(Of String)({program.DataFolder, "photo.png"})
-            Dim chooser As New Timer With {.Interval = 100}
-            AddHandler chooser.Tick,
-                Sub()
-                    Dim dialog As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.GetType().Name = "DialogForm")
-                    If dialog Is Nothing OrElse typed.Count = 0 Then Return
-                    dialog.Controls.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = typed.Dequeue()
-                    Raise(dialog.Controls.OfType(Of Button).First(Function(b) b.Text = "Open"), "OnClick", EventArgs.Empty)
-                End Sub
-            chooser.Start()
+            FormDriver.ChooseFileInNextDialog(photo)
             Assert.True(bill.GroupBox4.Visible)
             Raise(bill.PicPhoto, "OnClick", EventArgs.Empty)
-            chooser.Dispose()
             Assert.Equal(New Size(40, 30), bill.PicPhoto.Image.Size)
             Assert.Empty(program.Driver.Messages)
         End Using

@@ -14,7 +14,6 @@ Public Class GraphTests
         program.GiveRegistration()
         Dim mdi As MDIParent1 = program.OpenMode("btn_Subsidy")
         mdi.btn_New.PerformClick()
-        program.WaitForLoader()
         Dim graph As frm_graph = Application.OpenForms.OfType(Of frm_graph)().Single()
         ' The drawing measures with the screen's DPI, which its first paint records.
         program.Driver.WaitUntil(Function() edpiY <> 0)
@@ -335,7 +334,6 @@ Public Class GraphTests
             graph.Btn_SubmainH.PerformClick()
             mdi.cmb_Farmer.Text = "Ram"
             mdi.btn_Save.PerformClick()
-            program.WaitForLoader()
             Assert.Equal("Pic_SubmainH 10 250 130 0", program.Sql("SELECT controlname || ' ' || x1 || ' ' || y1 || ' ' || w1 || ' ' || h1 FROM GraphControls WHERE controlname = 'Pic_SubmainH'"))
             Assert.Equal("Pic_Well 30 30", program.Sql("SELECT controlname || ' ' || w1 || ' ' || h1 FROM GraphControls WHERE controlname = 'Pic_Well'"))
             Assert.Equal("100 600 " & graph.WeAnchor1.Left, program.Sql("SELECT FiA_x1 || ' ' || FiA_y1 || ' ' || We1_x1 FROM PlotDetails"))

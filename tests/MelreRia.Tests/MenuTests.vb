@@ -13,7 +13,6 @@ Public Class MenuTests
                 Dim button As Button = FormDriver.Find(Of Button)(menu, mode)
                 button.PerformClick()
                 Dim mdi As MDIParent1 = Application.OpenForms.OfType(Of MDIParent1)().Single()
-                program.WaitForLoader()
                 Assert.True(mdi.Visible, mode)
                 Assert.False(menu.Visible)
                 Assert.Equal(button.Text, mdi.lblTitle.Text)

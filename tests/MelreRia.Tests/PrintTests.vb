@@ -13,32 +13,13 @@ Public Class PrintTests
                     "(1, 2, 2, 'Screen Filter', 'Screen Filter', '1 inch', 1, 180, 0, 0, 180, '', '8421', 12, '', 'Sample Irrigation Company', 180, 1, '', 2, '')")
     End Sub
 
-    ''' <summary>
-    ''' Runs a step of MDIParent1 that shows the loader form from another thread while it works, and
-    ''' waits until the loader has closed. Mono's X11 driver reads both threads' X events on one
-    ''' connection: were the loader's thread to take the event that this thread waits for when a text
-    ''' box scrolls (XIfEvent), this thread would wait for ever. The step holds the driver's lock, so
-    ''' the loader's thread reads no events until the step is done.
-    ''' </summary>
-    Private Shared Sub BehindLoader(program As TestProgram, [step] As Action)
-        Dim x11 As Type = GetType(Control).Assembly.GetType("System.Windows.Forms.XplatUIX11")
-        SyncLock x11.GetField("XlibLock", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
-            [step]()
-        End SyncLock
-        Dim until As Date = Date.Now.AddSeconds(10)
-        While Date.Now < until AndAlso Not Application.OpenForms.OfType(Of LoaderForm)().Any()
-            Threading.Thread.Sleep(10)
-        End While
-        program.WaitForLoader()
-    End Sub
-
     ''' <summary>Opens the record as frm_open does and presses MDIParent1's print button.</summary>
     Private Shared Function OpenPrint(program As TestProgram) As frm_Print
         Dim mdi As MDIParent1 = program.OpenMode("btn_Subsidy")
         mdi.Tag = "Open"
         mdi.txt_SN.Text = "1"
-        BehindLoader(program, AddressOf mdi.openfile)
-        BehindLoader(program, AddressOf mdi.btn_Print.PerformClick)
+        mdi.openfile()
+        mdi.btn_Print.PerformClick()
         Return Application.OpenForms.OfType(Of frm_Print)().Single()
     End Function
 
@@ -118,7 +99,7 @@ Public Class PrintTests
             Assert.False(program.Sql("SELECT On_Off FROM Reports_Mast WHERE ReportTitle = 'अपाक शपथपत्र'", reports:=True))
             Assert.True(program.Sql("SELECT On_Off FROM Reports_Mast WHERE ReportTitle = 'हमीपत्र'", reports:=True))
             Dim mdi As MDIParent1 = Application.OpenForms.OfType(Of MDIParent1)().Single()
-            BehindLoader(program, AddressOf mdi.btn_Print.PerformClick)
+            mdi.btn_Print.PerformClick()
             Assert.Equal({"बिल", "हमीपत्र", "स्वयं घोषणापत्र", "सामाईक क्षेत्र संमतीपत्र", "ओलिताचे घोषणापत्र", "DC"}, print.Panel_Print.Controls.OfType(Of Button)().Select(Function(b) b.Text))
         End Using
     End Sub
@@ -158,7 +139,7 @@ Public Class PrintTests
     End Sub
 
     <Fact>
-    Public Sub AMissingReportFileIsToldAndTheWindowStaysEmpty()
+    Public Sub AMissingReportFileIsShownInTheReportWindow()
         Using program As New TestProgram()
             program.AddDealer()
             program.GiveRegistration()
@@ -167,8 +148,8 @@ Public Class PrintTests
             Dim print As frm_Print = OpenPrint(program)
             Dim dc As Button = print.Panel_Print.Controls.OfType(Of Button)().Single(Function(b) b.Text = "DC")
             Dim report = ShownReport(AddressOf dc.PerformClick)
-            Assert.Equal(0, report(1).Rows.Count)
-            Assert.Contains("Rpt_Missing.rdlc", Assert.Single(program.Driver.Messages))
+            Assert.Contains("Rpt_Missing.rdlc", CStr(report(1).Rows.Cast(Of DataRow).Single()("Error")))
+            Assert.Empty(program.Driver.Messages)
         End Using
     End Sub
 
@@ -180,7 +161,7 @@ Public Class PrintTests
             Dim mdi As MDIParent1 = program.OpenMode("btn_Subsidy")
             mdi.Tag = "Open"
             mdi.txt_SN.Text = "1"
-            BehindLoader(program, AddressOf mdi.openfile)
+            mdi.openfile()
             program.Driver.Messages.Clear()
             mdi.btn_Print.PerformClick()
             Assert.Contains("Register", Assert.Single(program.Driver.Messages))
@@ -209,10 +190,10 @@ Public Class PrintTests
             program.AddDealer()
             program.Sql("INSERT INTO CashPmnt (Sr_No, Ref_No, VDate, Exp_Name, Paid_Amount, Narration, Dukan_name, IYear) VALUES (1, 3, '2024-06-12 00:00:00', 'Diesel', 500, 'Tractor hire', 'Test Dealer', '2024-25')")
             Dim mdi As MDIParent1 = program.OpenMode("btn_Voucher")
-            BehindLoader(program, AddressOf mdi.btn_New.PerformClick)
+            mdi.btn_New.PerformClick()
             mdi.Tag = "Open"
             mdi.txt_SN.Text = "1"
-            BehindLoader(program, AddressOf mdi.openfile)
+            mdi.openfile()
             Dim voucher As frm_Voucher = Application.OpenForms.OfType(Of frm_Voucher)().Single()
             Dim report = ShownReport(AddressOf voucher.Btn_Print.PerformClick)
             Assert.Equal("Diesel", report(1).Rows(0)("Exp_Name"))
@@ -232,7 +213,7 @@ Public Class PrintTests
             Dim mdi As MDIParent1 = program.OpenMode("btn_Quotation")
             mdi.Tag = "Open"
             mdi.txt_SN.Text = "1"
-            BehindLoader(program, AddressOf mdi.openfile)
+            mdi.openfile()
             Dim graph As frm_graph = Application.OpenForms.OfType(Of frm_graph)().Single()
             Try
                 Dim report = ShownReport(AddressOf graph.btnPrint2.PerformClick)

@@ -44,26 +44,6 @@ Public Class RateBookTests
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
     End Sub
 
-    ' Answers the next open-file dialog with the given file, as a person picking it would.
-    Private Shared Sub ChooseFileInNextDialog(file As String)
-        Dim watch As New Timer With {.Interval = 200}
-        Dim seen As Boolean
-        AddHandler watch.Tick,
-            Sub()
-                ' Until the dialog has taken the file and closed: an early click may not take.
-                Dim dialog = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.GetType().Name = "DialogForm")
-                If dialog Is Nothing Then
-                    If seen Then watch.Dispose()
-                    Return
-                End If
-                seen = True
-                Dim label = dialog.Controls.OfType(Of Label).Single(Function(l) l.Text = "File name:")
-                dialog.Controls.OfType(Of ComboBox).OrderBy(Function(c) Math.Abs(c.Top - label.Top)).First().Text = file
-                dialog.Controls.OfType(Of Button).Single(Function(b) b.Text = "Open").PerformClick()
-            End Sub
-        watch.Start()
-    End Sub
-
     Private Shared Function Names(list As ListBox) As String()
         Return list.Items.Cast(Of Object).Select(Function(i) i.ToString()).ToArray()
     End Function
@@ -277,7 +257,7 @@ Public Class RateBookTests
                 Assert.True(form.Panel1.Visible)
                 Assert.Equal("", form.TextBox3.Text)
                 form.TextBox3.Text = "Ramesh Patil"
-                ChooseFileInNextDialog(picked)
+                FormDriver.ChooseFileInNextDialog(picked)
                 form.Cmd_Browse.PerformClick()
                 Assert.NotNull(form.PictureBox4.Image)
                 form.Cmd_AddSalesEng.PerformClick()

@@ -25,14 +25,12 @@ Public Class RecordTests
 
     Private Shared Sub NewRecord(program As TestProgram, mdi As MDIParent1)
         mdi.btn_New.PerformClick()
-        program.WaitForLoader()
         ' The drawing measures with the screen's DPI, which its first paint records.
         If mdi.MdiChildren.OfType(Of frm_graph)().Any() Then program.Driver.WaitUntil(Function() edpiY <> 0)
     End Sub
 
     Private Shared Sub Save(program As TestProgram, mdi As MDIParent1)
         mdi.btn_Save.PerformClick()
-        program.WaitForLoader()
     End Sub
 
     ''' <summary>
@@ -60,7 +58,6 @@ Public Class RecordTests
         Finally
             watch.Dispose()
         End Try
-        program.WaitForLoader()
         If failure IsNot Nothing Then Throw failure
     End Sub
 
@@ -523,11 +520,9 @@ Public Class RecordTests
             program.GiveRegistration()
             Dim mdi As MDIParent1 = program.OpenMode("btn_Subsidy")
             Press(mdi, Keys.Control Or Keys.N)
-            program.WaitForLoader()
             Assert.Equal("1", mdi.txt_SN.Text)
             mdi.cmb_Farmer.Text = "Ram Patil"
             Press(mdi, Keys.Control Or Keys.S)
-            program.WaitForLoader()
             Assert.Equal(1, Count(program, "Irrig"))
             Press(mdi, Keys.Control Or Keys.B)
             Assert.False(mdi.Panel1.Visible)

@@ -34,14 +34,6 @@ Public Class TestProgram
         End Using
     End Function
 
-    ''' <summary>
-    ''' Pumps the message loop until the loader form, which MDIParent1 shows modally from another
-    ''' thread while it loads, has closed itself; until then the program's other windows don't close.
-    ''' </summary>
-    Public Sub WaitForLoader()
-        Driver.WaitUntil(Function() Not Application.OpenForms.OfType(Of LoaderForm)().Any())
-    End Sub
-
     ''' <summary>Gives the owner a helper number, as the vendor's helper-code look-up would.</summary>
     Public Sub GiveHelperNumber()
         Sql("UPDATE User_M SET UserName = 'Test Owner', Dealer_Code = 'T1', Helpno = '9000000001'")
@@ -65,7 +57,6 @@ Public Class TestProgram
         Dim menu As frm_menu = Global.MelreRia.My.MyProject.Forms.frm_menu
         menu.Show()
         FormDriver.Find(Of Button)(menu, menuButton).PerformClick()
-        WaitForLoader()
         Return Application.OpenForms.OfType(Of MDIParent1)().Single()
     End Function
 
@@ -77,26 +68,5 @@ Public Class TestProgram
         If con IsNot Nothing Then con.Close()
         If conreports IsNot Nothing Then conreports.Close()
         Directory.Delete(DataFolder, True)
-    End Sub
-
-    ''' <summary>
-    ''' Clicks one of MDIParent1's buttons that show the loader form from another thread while they work,
-    ''' and waits until the loader has closed. Mono's X11 driver reads both threads' X events on one
-    ''' connection: when the loader's thread takes the event that this thread's window scrolling waits
-    ''' for (XIfEvent), this thread waits for ever. The click holds the driver's lock, which keeps the
-    ''' loader's thread from reading events until the click's work is done.
-    ''' </summary>
-    Public Sub ClickBehindLoader(button As Button)
-        Dim x11 As Type = GetType(Control).Assembly.GetType("System.Windows.Forms.XplatUIX11")
-        Dim xlibLock As Object = x11.GetField("XlibLock", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing)
-        SyncLock xlibLock
-            button.PerformClick()
-        End SyncLock
-        ' The loader's window is made on its own thread before this thread's timer ticks may close it.
-        Dim until As Date = Date.Now.AddSeconds(10)
-        While Date.Now < until AndAlso Not Application.OpenForms.OfType(Of LoaderForm)().Any(Function(f) f.IsHandleCreated)
-            Threading.Thread.Sleep(10)
-        End While
-        WaitForLoader()
     End Sub
 End Class

@@ -36,6 +36,24 @@ Public Class FormDriver
         End While
     End Sub
 
+    ''' <summary>
+    ''' Answers the next open-file dialog as a person would: goes to the file's folder, then opens
+    ''' the file (Mono's dialog may start in a folder that no longer exists).
+    ''' </summary>
+    Public Shared Sub ChooseFileInNextDialog(file As String)
+        Dim typed As New Queue(Of String)({IO.Path.GetDirectoryName(file), IO.Path.GetFileName(file)})
+        Dim chooser As New Timer With {.Interval = 100}
+        AddHandler chooser.Tick,
+            Sub()
+                Dim dialog As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.GetType().Name = "DialogForm")
+                If dialog Is Nothing Then Return
+                If typed.Count = 0 Then chooser.Dispose() : Return
+                dialog.Controls.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = typed.Dequeue()
+                GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(dialog.Controls.OfType(Of Button).First(Function(b) b.Text = "Open"), {EventArgs.Empty})
+            End Sub
+        chooser.Start()
+    End Sub
+
     Public Shared Function Find(Of T As Control)(parent As Control, name As String) As T
         Return CType(parent.Controls.Find(name, True).Single(), T)
     End Function
