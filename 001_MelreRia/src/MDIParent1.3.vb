@@ -208,7 +208,7 @@ Partial Public Class MDIParent1
                     msg = tagg & vbNewLine & "कृपया ह्या डीलर ला " & Me.cmb_Yojna.Text & " साठी Register करा. किंवा Files Recharge करा."
                     MessageBox.Show(msg, Me.Text)
                     blockDaccess = True
-                ElseIf InStr(lblExpiry.Text, "Registration is Expired") > 0 Then
+                ElseIf InStr(lblExpiry.Text, "Registration Expired") > 0 Then
                     msg = tagg & vbNewLine & "कृपया " & Me.cmb_Yojna.Text & "साठी ह्या डीलर ची AMC Renew करा."
                     MessageBox.Show(msg, Me.Text)
                     blockDaccess = False

@@ -513,6 +513,23 @@ Public Class RecordTests
     End Sub
 
     <Fact>
+    Public Sub AnExpiredRegistrationIsToldOnEverySaveAndTheCaseIsStillSaved()
+        Using program As New TestProgram()
+            appPath = program.DataFolder
+            program.AddDealer()
+            program.Sql("INSERT INTO Payment_Mast (Dealer_Name, pDate, amount, mahadbt, pokra, pfor) VALUES ('Test Dealer', '" & Date.Now.AddDays(-400).ToString("yyyy-MM-dd HH:mm:ss") & "', 0, -1, 0, 'One Time Registration')")
+            Dim mdi As MDIParent1 = program.OpenMode("btn_Subsidy")
+            NewRecord(program, mdi)
+            Assert.Equal("महा DBT Registration Expired", mdi.lblExpiry.Text)
+            mdi.cmb_Farmer.Text = "Ram Patil"
+            Save(program, mdi)
+            Save(program, mdi)
+            Assert.Equal(1, Count(program, "Irrig"))
+            Assert.Equal(2, program.Driver.Messages.Where(Function(m) m.Contains("AMC Renew")).Count())
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub CtrlKeysRunTheRecordButtons()
         Using program As New TestProgram()
             appPath = program.DataFolder ' photos are kept under appPath
