@@ -28,4 +28,30 @@ Public Class MenuTests
             Assert.Empty(program.Driver.Messages)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub TheUnitConverterOfMDIParent1ConvertsLengthsAndAreas()
+        Using program As New TestProgram()
+            program.AddDealer()
+            Dim mdi As MDIParent1 = program.OpenMode("btn_Subsidy")
+            Dim results As String() = Nothing
+            Dim watch As New Timer With {.Interval = 50}
+            AddHandler watch.Tick,
+                Sub()
+                    Dim converter = Application.OpenForms.OfType(Of frm_unitconverter)().FirstOrDefault(Function(f) f.Visible)
+                    If converter Is Nothing Then Return
+                    watch.Stop()
+                    converter.txt_Len.Text = "100"
+                    converter.txt_Area.Text = "2"
+                    converter.cmb_AreaTo.SelectedIndex = 3
+                    results = {converter.txt_LenResult.Text, converter.txt_AreaResult.Text}
+                    converter.Close()
+                End Sub
+            watch.Start()
+            mdi.Btn_UnitConverter.PerformClick()
+            watch.Dispose()
+            ' 100 m in feet; 2 acres in gunthas.
+            Assert.Equal({"328.084", "80"}, results)
+        End Using
+    End Sub
 End Class
