@@ -35,21 +35,13 @@ Public Class MenuTests
             program.AddDealer()
             Dim mdi As MDIParent1 = program.OpenMode("btn_Subsidy")
             Dim results As String() = Nothing
-            Dim watch As New Timer With {.Interval = 50}
-            AddHandler watch.Tick,
-                Sub()
-                    Dim converter = Application.OpenForms.OfType(Of frm_unitconverter)().FirstOrDefault(Function(f) f.Visible)
-                    If converter Is Nothing Then Return
-                    watch.Stop()
+            FormDriver.WhileShown(Of frm_unitconverter)(AddressOf mdi.Btn_UnitConverter.PerformClick,
+                Sub(converter)
                     converter.txt_Len.Text = "100"
                     converter.txt_Area.Text = "2"
                     converter.cmb_AreaTo.SelectedIndex = 3
                     results = {converter.txt_LenResult.Text, converter.txt_AreaResult.Text}
-                    converter.Close()
-                End Sub
-            watch.Start()
-            mdi.Btn_UnitConverter.PerformClick()
-            watch.Dispose()
+                End Sub)
             ' 100 m in feet; 2 acres in gunthas.
             Assert.Equal({"328.084", "80"}, results)
         End Using

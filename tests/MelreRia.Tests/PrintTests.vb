@@ -23,21 +23,11 @@ Public Class PrintTests
         Return Application.OpenForms.OfType(Of frm_Print)().Single()
     End Function
 
-    ''' <summary>Runs the click that shows the report window; returns its parameter and row grids' tables, and closes it.</summary>
+    ''' <summary>Runs the click that shows the report window; returns its parameter and row grids' tables.</summary>
     Private Shared Function ShownReport(click As Action) As DataTable()
         Dim shown As DataTable() = Nothing
-        Using watch As New Timer With {.Interval = 100}
-            AddHandler watch.Tick,
-                Sub()
-                    Dim viewer = Application.OpenForms.OfType(Of frm_ReportViewer)().FirstOrDefault(Function(f) f.Visible)
-                    If viewer Is Nothing Then Exit Sub
-                    watch.Stop()
-                    shown = {"Parameters", "Rows"}.Select(Function(n) If(CType(FormDriver.Find(Of DataGridView)(viewer.ReportViewer1, n).DataSource, DataTable), New DataTable).Copy()).ToArray()
-                    viewer.Close()
-                End Sub
-            watch.Start()
-            click()
-        End Using
+        FormDriver.WhileShown(Of frm_ReportViewer)(click,
+            Sub(viewer) shown = {"Parameters", "Rows"}.Select(Function(n) If(CType(FormDriver.Find(Of DataGridView)(viewer.ReportViewer1, n).DataSource, DataTable), New DataTable).Copy()).ToArray())
         Return shown
     End Function
 

@@ -33,34 +33,6 @@ Public Class RecordTests
         mdi.btn_Save.PerformClick()
     End Sub
 
-    ''' <summary>
-    ''' Runs the steps in frm_open once the opener has shown it (it is modal), then waits until it
-    ''' has closed. A failed step closes frm_open and fails the test.
-    ''' </summary>
-    Private Shared Sub InOpenWindow(program As TestProgram, opener As Action, steps As Action(Of frm_open))
-        Dim failure As Exception = Nothing
-        Dim watch As New Timer With {.Interval = 50}
-        AddHandler watch.Tick,
-            Sub()
-                Dim window As frm_open = Application.OpenForms.OfType(Of frm_open)().FirstOrDefault(Function(f) f.Visible)
-                If window Is Nothing Then Return
-                watch.Stop()
-                Try
-                    steps(window)
-                Catch ex As Exception
-                    failure = ex
-                    window.Close()
-                End Try
-            End Sub
-        watch.Start()
-        Try
-            opener()
-        Finally
-            watch.Dispose()
-        End Try
-        If failure IsNot Nothing Then Throw failure
-    End Sub
-
     ''' <summary>A key pressed in a control (or the form, which previews its controls' keys), through its KeyDown handlers.</summary>
     Private Shared Sub Press(target As Control, key As Keys)
         GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {New KeyEventArgs(key)})
@@ -169,7 +141,7 @@ Public Class RecordTests
             Assert.Equal({1, 1, 1, 1}, {Count(program, "Irrig"), Count(program, "Bill"), Count(program, "Extra_Rcpt"), Count(program, "PlotDetails")})
 
             mdi.btn_Closefile.PerformClick()
-            InOpenWindow(program, AddressOf mdi.btn_Open.PerformClick,
+            FormDriver.WhileShown(Of frm_open)(AddressOf mdi.btn_Open.PerformClick,
                          Sub(window)
                              Assert.Equal({FinancialYear(Date.Now)}, window.cmb_Year.Items.Cast(Of String))
                              Assert.Equal("Ram Patil", window.DataGridView1.CurrentRow.Cells("farmer_name").Value)
@@ -215,7 +187,7 @@ Public Class RecordTests
             Assert.True(File.Exists(Path.Combine(program.DataFolder, "1", "photo.jpg")))
 
             mdi.btn_Closefile.PerformClick()
-            InOpenWindow(program, AddressOf mdi.btn_Open.PerformClick, Sub(window) window.btn_OpenFile.PerformClick())
+            FormDriver.WhileShown(Of frm_open)(AddressOf mdi.btn_Open.PerformClick, Sub(window) window.btn_OpenFile.PerformClick())
             bill = Child(Of frm_Bill)(mdi)
             Assert.Equal({"Shyam Jadhav", "Mohan", "Shyam", "18"}, {mdi.cmb_Farmer.Text, bill.txt_Sakshidar1.Text, bill.txt_VihirMalak.Text, bill.NumericUpDown1.Value.ToString()})
             Assert.Equal("Rekha Jadhav", bill.DataGridView2.Rows(0).Cells("Varasdar").Value)
@@ -239,7 +211,7 @@ Public Class RecordTests
             Assert.Equal(1, Count(program, "Bill"))
 
             mdi.btn_Closefile.PerformClick()
-            InOpenWindow(program, AddressOf mdi.btn_Open.PerformClick,
+            FormDriver.WhileShown(Of frm_open)(AddressOf mdi.btn_Open.PerformClick,
                          Sub(window)
                              Dim grid As DataGridView = window.DataGridView1
                              GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(grid.CurrentCell.ColumnIndex, 0)})
@@ -267,7 +239,7 @@ Public Class RecordTests
             Assert.Equal("INV-77|Jain Pipes|27ABCDE1234F1Z5|2", program.Sql("SELECT BillNo||'|'||Pur_Party||'|'||Pur_Party_GSTN||'|'||Pur_SprinklerSet FROM Irrig"))
 
             mdi.btn_Closefile.PerformClick()
-            InOpenWindow(program, AddressOf mdi.btn_Open.PerformClick, Sub(window) window.btn_OpenFile.PerformClick())
+            FormDriver.WhileShown(Of frm_open)(AddressOf mdi.btn_Open.PerformClick, Sub(window) window.btn_OpenFile.PerformClick())
             Assert.Equal({"INV-77", "Jain Pipes", "27ABCDE1234F1Z5", "2"}, {mdi.cmb_PurBillNo.Text, mdi.Cmb_PurParty.Text, mdi.txt_PurGSTN.Text, mdi.NumericUD.Value.ToString()})
             Assert.Equal(1, Child(Of frm_Bill)(mdi).DataGridView1.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
         End Using
@@ -292,7 +264,7 @@ Public Class RecordTests
             Assert.Equal("7|700.0|Advance|Sunil More|Test Dealer|2023-24", program.Sql("SELECT Ref_No||'|'||Rcpt_Amount||'|'||Details||'|'||farmer_name||'|'||Dukan_name||'|'||IYear FROM Extra_Rcpt WHERE Sr_No = 2"))
 
             mdi.btn_Closefile.PerformClick()
-            InOpenWindow(program, AddressOf mdi.btn_Open.PerformClick, Sub(window) window.btn_OpenFile.PerformClick())
+            FormDriver.WhileShown(Of frm_open)(AddressOf mdi.btn_Open.PerformClick, Sub(window) window.btn_OpenFile.PerformClick())
             receipt = Child(Of frm_Receipt)(mdi)
             Assert.Equal({"7", "700", "Advance", "Sunil More"}, {receipt.txt_Ref_No.Text, receipt.txt_Rcpt_Amount.Text, receipt.txt_Details.Text, mdi.cmb_Farmer.Text})
             receipt.txt_Rcpt_Amount.Text = "750"
@@ -323,7 +295,7 @@ Public Class RecordTests
             Assert.Equal("1|Diesel|250.0|Tractor|Test Dealer", program.Sql("SELECT Ref_No||'|'||Exp_Name||'|'||Paid_Amount||'|'||Narration||'|'||Dukan_name FROM CashPmnt"))
 
             mdi.btn_Closefile.PerformClick()
-            InOpenWindow(program, AddressOf mdi.btn_Open.PerformClick, Sub(window) window.btn_OpenFile.PerformClick())
+            FormDriver.WhileShown(Of frm_open)(AddressOf mdi.btn_Open.PerformClick, Sub(window) window.btn_OpenFile.PerformClick())
             voucher = Child(Of frm_Voucher)(mdi)
             Assert.Equal({"1", "Diesel", "250", "Tractor"}, {voucher.txt_Ref_No.Text, voucher.Cmb_Exp_Name.Text, voucher.txt_Paid_Amount.Text, voucher.txt_Details.Text})
             voucher.txt_Paid_Amount.Text = "300"
@@ -351,7 +323,7 @@ Public Class RecordTests
             Save(program, mdi)
             mdi.btn_Closefile.PerformClick()
             Assert.False(mdi.btn_Delete.Enabled)
-            InOpenWindow(program, AddressOf mdi.btn_Open.PerformClick, Sub(window) window.btn_OpenFile.PerformClick())
+            FormDriver.WhileShown(Of frm_open)(AddressOf mdi.btn_Open.PerformClick, Sub(window) window.btn_OpenFile.PerformClick())
 
             ' Answered No, nothing goes.
             program.Driver.Answer = DialogResult.No
@@ -395,7 +367,7 @@ Public Class RecordTests
                 program.Sql("INSERT INTO Irrig (Bill_No, BillNo, farmer_name, comp_name, Dukan_name, Iyear, ProjectType, IDate) VALUES (" & row.Item1 & ", '" & row.Item2 & "', '" & row.Item3 & "', '" & row.Item4 & "', '" & row.Item5 & "', '" & row.Item6 & "', '" & Retail & "', '2024-05-01 00:00:00')")
             Next
             Dim mdi As MDIParent1 = program.OpenMode("btn_Retail")
-            InOpenWindow(program, AddressOf mdi.btn_Open.PerformClick,
+            FormDriver.WhileShown(Of frm_open)(AddressOf mdi.btn_Open.PerformClick,
                          Sub(window)
                              Assert.Equal({year, "2019-20"}, window.cmb_Year.Items.Cast(Of String).OrderByDescending(Function(y) y))
                              Assert.Equal(year, window.cmb_Year.Text)
@@ -444,8 +416,7 @@ Public Class RecordTests
             mdi = program.OpenMode("btn_Subsidy")
             NewRecord(program, mdi)
             Assert.True(mdi.lbl_quotwise.Visible)
-            InOpenWindow(program,
-                         Sub() GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(mdi.lbl_quotwise, {New LinkLabelLinkClickedEventArgs(mdi.lbl_quotwise.Links(0))}),
+            FormDriver.WhileShown(Of frm_open)(Sub() GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(mdi.lbl_quotwise, {New LinkLabelLinkClickedEventArgs(mdi.lbl_quotwise.Links(0))}),
                          Sub(window)
                              Assert.Equal(Quotation, window.lblTitle.Text)
                              window.btn_OpenFile.PerformClick()
@@ -543,7 +514,7 @@ Public Class RecordTests
             Assert.Equal(1, Count(program, "Irrig"))
             Press(mdi, Keys.Control Or Keys.B)
             Assert.False(mdi.Panel1.Visible)
-            InOpenWindow(program, Sub() Press(mdi, Keys.Control Or Keys.O), Sub(window) window.btn_OpenFile.PerformClick())
+            FormDriver.WhileShown(Of frm_open)(Sub() Press(mdi, Keys.Control Or Keys.O), Sub(window) window.btn_OpenFile.PerformClick())
             Assert.Equal("Ram Patil", mdi.cmb_Farmer.Text)
             program.Driver.Answer = DialogResult.Yes
             Press(mdi, Keys.Control Or Keys.D)

@@ -1,7 +1,6 @@
 Imports System.IO
 Imports System.Net
 Imports System.Reflection
-Imports System.Runtime.ExceptionServices
 Imports Xunit
 
 ''' <summary>
@@ -53,31 +52,6 @@ Public Class RegistrationTests
     ''' <summary>A dealer whose details pass saveDealer's checks.</summary>
     Private Sub AddFullDealer(name As String)
         program.Sql("INSERT INTO Dealer_Mast (Dealer_Name, D_Add, Jurisdiction, Dist, MobNo, OwnerName, GST_no, cnt) VALUES ('" & name & "', 'Main Road Pune', 'Haveli', 'Pune', '9876543210', 'Ram Patil', '27ABCDE1234F1Z5', 1)")
-    End Sub
-
-    ''' <summary>Runs open (which shows a modal window of type T) and, while it shows, act; then closes it.</summary>
-    Private Sub WhileShown(Of T As Form)(open As Action, act As Action(Of T))
-        Dim failure As ExceptionDispatchInfo = Nothing
-        Dim acted As Boolean = False
-        Dim watch As New Timer With {.Interval = 100}
-        AddHandler watch.Tick,
-            Sub()
-                Dim shown As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
-                If shown Is Nothing Then Return
-                watch.Stop()
-                acted = True
-                Try
-                    act(shown)
-                Catch ex As Exception
-                    failure = ExceptionDispatchInfo.Capture(ex)
-                End Try
-                If shown.Visible Then shown.Close()
-            End Sub
-        watch.Start()
-        open()
-        watch.Dispose()
-        If failure IsNot Nothing Then failure.Throw()
-        Assert.True(acted, GetType(T).Name & " was not shown")
     End Sub
 
     Private Sub FillDealer(form As frm_Registration, ParamArray values As String())
@@ -228,7 +202,7 @@ Public Class RegistrationTests
         form.TabControl1.SelectedTab = form.TabPage1
         Assert.False(form.Panel6.Enabled)
         form.CheckBox1.Checked = True
-        WhileShown(Of frm_payment2)(
+        FormDriver.WhileShown(Of frm_payment2)(
             Sub() form.Button5.PerformClick(),
             Sub(pay)
                 Assert.Equal("Shree Krishna Agro", pay.lblDealer.Text)
@@ -253,7 +227,7 @@ Public Class RegistrationTests
         Dim form As frm_Registration = OpenFromMenu()
         form.btn_ShowDealerDetails.PerformClick()
         form.TabControl1.SelectedTab = form.TabPage1
-        WhileShown(Of frm_payment2)(
+        FormDriver.WhileShown(Of frm_payment2)(
             Sub() form.Button5.PerformClick(),
             Sub(pay)
                 Assert.False(pay.CheckBox1.Visible)
@@ -273,7 +247,7 @@ Public Class RegistrationTests
         Assert.False(form.CheckBox1.Enabled)
         Assert.Equal({"MahaDBT", "MahaDBT + Pokra"}, form.cmb_reg_no.Items.Cast(Of Object).Select(Function(i) i.ToString()))
         form.cmb_reg_no.SelectedIndex = 0
-        WhileShown(Of frm_payment2)(
+        FormDriver.WhileShown(Of frm_payment2)(
             Sub() form.Button6.PerformClick(),
             Sub(pay)
                 Assert.True(pay.Panel5.Visible)
@@ -292,12 +266,12 @@ Public Class RegistrationTests
         form.btn_ShowDealerDetails.PerformClick()
         form.TabControl1.SelectedTab = form.TabPage1
         Dim terms As String = Nothing
-        WhileShown(Of frm_payment2)(
+        FormDriver.WhileShown(Of frm_payment2)(
             Sub() form.Button7.PerformClick(),
             Sub(pay)
                 Assert.True(pay.Panel3.Visible)
                 Assert.Equal("1062", pay.Lbl_AmountReg.Text)
-                WhileShown(Of TermsnConditions)(
+                FormDriver.WhileShown(Of TermsnConditions)(
                     Sub() GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(pay.LinkLabel1, {New LinkLabelLinkClickedEventArgs(pay.LinkLabel1.Links(0))}),
                     Sub(dialog)
                         terms = dialog.txt_Terms.Text

@@ -55,29 +55,20 @@ Public Class ReportMenuTests
 
     ''' <summary>
     ''' Clicks Btn_ShowReport; the report window opens modally, so its viewer's grids are read while it is
-    ''' shown, then it is closed. Returns the parameters (name -> value) and the rows.
+    ''' shown. Returns the parameters (name -> value) and the rows.
     ''' </summary>
     Private Shared Function ShowReport(pre As frm_PreReport) As (Parameters As Dictionary(Of String, String), Rows As DataTable)
+        Return ShowReport(AddressOf pre.Btn_ShowReport.PerformClick)
+    End Function
+
+    Private Shared Function ShowReport(click As Action) As (Parameters As Dictionary(Of String, String), Rows As DataTable)
         Dim parameters As Dictionary(Of String, String) = Nothing
         Dim rows As DataTable = Nothing
-        Dim watch As New Timer With {.Interval = 50}
-        AddHandler watch.Tick,
-            Sub()
-                Dim shown As frm_ReportsRegister = Application.OpenForms.OfType(Of frm_ReportsRegister)().FirstOrDefault(Function(f) f.Visible)
-                If shown Is Nothing Then Return
-                watch.Stop()
-                Dim viewer As Control = shown.ReportViewer1
-                rows = CType(FormDriver.Find(Of DataGridView)(viewer, "Rows").DataSource, DataTable)
-                If Not rows.Columns.Contains("Error") Then parameters = CType(FormDriver.Find(Of DataGridView)(viewer, "Parameters").DataSource, DataTable).Rows.Cast(Of DataRow).ToDictionary(Function(r) CStr(r(0)), Function(r) CStr(r(1)))
-                shown.Close()
-            End Sub
-        Try
-            watch.Start()
-            pre.Btn_ShowReport.PerformClick()
-        Finally
-            watch.Dispose()
-        End Try
-        Assert.True(rows IsNot Nothing, pre.Tag)
+        FormDriver.WhileShown(Of frm_ReportsRegister)(click,
+            Sub(shown)
+                rows = CType(FormDriver.Find(Of DataGridView)(shown.ReportViewer1, "Rows").DataSource, DataTable)
+                If Not rows.Columns.Contains("Error") Then parameters = CType(FormDriver.Find(Of DataGridView)(shown.ReportViewer1, "Parameters").DataSource, DataTable).Rows.Cast(Of DataRow).ToDictionary(Function(r) CStr(r(0)), Function(r) CStr(r(1)))
+            End Sub)
         Return (parameters, rows)
     End Function
 
@@ -245,30 +236,11 @@ Public Class ReportMenuTests
             SaveRecord(program, 3, "सबसिडी प्रकरणे", #8/20/2024 10:00#, "BillNo = '9', farmer_name = 'Sita Pawar', Yojna = 'पोकरा'")
             Dim mdi As MDIParent1 = program.OpenMode("btn_Subsidy")
             mdi.cmb_Yojna.Text = "महा DBT"
-            Dim parameters As Dictionary(Of String, String) = Nothing
-            Dim rows As DataTable = Nothing
-            Dim asked As Boolean = False
-            ' frm_open and the report window are both modal: open the report from frm_open, read it, close both.
-            Dim steps As New Timer With {.Interval = 50}
-            AddHandler steps.Tick,
-                Sub()
-                    Dim records As frm_open = Application.OpenForms.OfType(Of frm_open)().FirstOrDefault(Function(f) f.Visible)
-                    Dim shown As frm_ReportsRegister = Application.OpenForms.OfType(Of frm_ReportsRegister)().FirstOrDefault(Function(f) f.Visible)
-                    If shown IsNot Nothing Then
-                        parameters = CType(FormDriver.Find(Of DataGridView)(shown.ReportViewer1, "Parameters").DataSource, DataTable).Rows.Cast(Of DataRow).ToDictionary(Function(r) CStr(r(0)), Function(r) CStr(r(1)))
-                        rows = CType(FormDriver.Find(Of DataGridView)(shown.ReportViewer1, "Rows").DataSource, DataTable)
-                        shown.Close()
-                    ElseIf records IsNot Nothing AndAlso Not asked Then
-                        asked = True
-                        records.BeginInvoke(New Action(AddressOf records.btn_Report.PerformClick))
-                    ElseIf records IsNot Nothing AndAlso rows IsNot Nothing Then
-                        steps.Stop()
-                        records.Close()
-                    End If
-                End Sub
-            steps.Start()
-            mdi.btn_Open.PerformClick()
-            steps.Dispose()
+            Dim report As (Parameters As Dictionary(Of String, String), Rows As DataTable) = Nothing
+            ' frm_open and the report window are both modal: the report is opened from frm_open.
+            FormDriver.WhileShown(Of frm_open)(AddressOf mdi.btn_Open.PerformClick, Sub(records) report = ShowReport(AddressOf records.btn_Report.PerformClick))
+            Dim parameters = report.Parameters
+            Dim rows = report.Rows
             Assert.Equal({"12 Ram Jadhav 11800"}, rows.Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r("BillNo"), r("farmer_name"), r("Bill_Amt"))))
             Assert.Equal({"Test Dealer", "All", "2024-25", "सबसिडी प्रकरणे", "महा DBT"}, {"dealername", "companyname", "iyear", "title1", "yojna1"}.Select(Function(n) parameters(n)))
             Assert.Empty(program.Driver.Messages)

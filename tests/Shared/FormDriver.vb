@@ -54,6 +54,37 @@ Public Class FormDriver
         chooser.Start()
     End Sub
 
+    ''' <summary>
+    ''' Runs open, which shows a modal window of type T, and while it shows, act on it; then closes it
+    ''' if act has not. A failure in act fails the caller.
+    ''' </summary>
+    Public Shared Sub WhileShown(Of T As Form)(open As Action, act As Action(Of T))
+        Dim failure As Runtime.ExceptionServices.ExceptionDispatchInfo = Nothing
+        Dim acted As Boolean = False
+        Dim watch As New Timer With {.Interval = 50}
+        AddHandler watch.Tick,
+            Sub()
+                Dim shown As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
+                If shown Is Nothing Then Return
+                watch.Stop()
+                acted = True
+                Try
+                    act(shown)
+                Catch ex As Exception
+                    failure = Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(ex)
+                End Try
+                If shown.Visible Then shown.Close()
+            End Sub
+        watch.Start()
+        Try
+            open()
+        Finally
+            watch.Dispose()
+        End Try
+        If failure IsNot Nothing Then failure.Throw()
+        If Not acted Then Throw New Xunit.Sdk.XunitException(GetType(T).Name & " was not shown")
+    End Sub
+
     Public Shared Function Find(Of T As Control)(parent As Control, name As String) As T
         Return CType(parent.Controls.Find(name, True).Single(), T)
     End Function
