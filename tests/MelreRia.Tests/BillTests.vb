@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports Xunit
 
 ''' <summary>frm_Bill's jobs, in MDIParent1 opened from the menu and a new record made with New.</summary>
@@ -25,12 +24,8 @@ Public Class BillTests
     Private Shared Sub Pick(combo As ComboBox, index As Integer)
         Dim change As Boolean = combo.SelectedIndex <> index
         combo.SelectedIndex = index
-        Raise(combo, "OnSelectionChangeCommitted", EventArgs.Empty)
-        If Not change Then Raise(combo, "OnSelectedIndexChanged", EventArgs.Empty)
-    End Sub
-
-    Private Shared Sub Raise(target As Object, method As String, e As EventArgs)
-        target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {e})
+        FormDriver.Raise(combo, "OnSelectionChangeCommitted", EventArgs.Empty)
+        If Not change Then FormDriver.Raise(combo, "OnSelectedIndexChanged", EventArgs.Empty)
     End Sub
 
     Private Shared Function Cell(bill As frm_Bill, row As Integer, column As String) As String
@@ -235,7 +230,7 @@ Public Class BillTests
             bill.DataGridView1.Rows(0).Cells("qty").Value = "10"
             bill.DataGridView1.Rows(1).Cells("qty").Value = "10"
             bill.DataGridView1.CurrentCell = bill.DataGridView1.Rows(1).Cells("delete")
-            Raise(bill.DataGridView1, "OnCellContentClick", New DataGridViewCellEventArgs(bill.DataGridView1.Columns("delete").Index, 1))
+            FormDriver.Raise(bill.DataGridView1, "OnCellContentClick", New DataGridViewCellEventArgs(bill.DataGridView1.Columns("delete").Index, 1))
             Assert.Equal({"PVC Pipe", "Dripper", "Screen Filter"}, Column(bill, "ItemName"))
             Assert.Equal({"1", "2", "3"}, Column(bill, "sr"))
             Assert.Equal("1200.00", bill.txt_total.Text)
@@ -264,7 +259,7 @@ Public Class BillTests
             Assert.Equal({"1", "2", "3", "4", "5"}, Column(bill, "sr"))
             Assert.Equal("75 mm", Cell(bill, 1, "size_name"))
             Assert.Equal("1500", Cell(bill, 1, "sale_rate"))
-            Raise(bill.PictureBox1, "OnClick", EventArgs.Empty)
+            FormDriver.Raise(bill.PictureBox1, "OnClick", EventArgs.Empty)
             Assert.False(bill.Panel_Add_Item.Visible)
             Assert.True(bill.Panel7.Enabled)
             Assert.Empty(program.Driver.Messages)
@@ -344,7 +339,7 @@ Public Class BillTests
             End Using
             FormDriver.ChooseFileInNextDialog(photo)
             Assert.True(bill.GroupBox4.Visible)
-            Raise(bill.PicPhoto, "OnClick", EventArgs.Empty)
+            FormDriver.Raise(bill.PicPhoto, "OnClick", EventArgs.Empty)
             Assert.Equal(New Size(40, 30), bill.PicPhoto.Image.Size)
             Assert.Empty(program.Driver.Messages)
         End Using

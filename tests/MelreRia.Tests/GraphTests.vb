@@ -22,7 +22,7 @@ Public Class GraphTests
 
     ''' <summary>Raises a mouse event on a control, as the pointer would.</summary>
     Private Shared Sub Mouse(target As Control, action As String, x As Integer, y As Integer)
-        GetType(Control).GetMethod("OnMouse" & action, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {New MouseEventArgs(MouseButtons.Left, 1, x, y, 0)})
+        FormDriver.Raise(target, "OnMouse" & action, New MouseEventArgs(MouseButtons.Left, 1, x, y, 0))
     End Sub
 
     ''' <summary>Presses and releases the mouse on a control.</summary>
@@ -205,7 +205,7 @@ Public Class GraphTests
             Assert.Equal(New Point(start.X + 50, start.Y + 20), well.Location)
             Assert.True(graph.PanelSelected.Visible)
             Assert.Equal("0", graph.lblSelected.Text)
-            GetType(Form).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(graph, {New KeyEventArgs(Keys.Right)})
+            FormDriver.Raise(graph, "OnKeyDown", New KeyEventArgs(Keys.Right))
             Assert.Equal(New Point(start.X + 55, start.Y + 20), well.Location)
             graph.btnCopy.PerformClick()
             Dim copy As PictureBox = graph.Pic_Control(1)

@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports Xunit
 
 ''' <summary>The print documents of a subsidy case: frm_Print's report buttons, the viewer, the scheme choice.</summary>
@@ -167,7 +166,7 @@ Public Class PrintTests
             Assert.Equal("महा DBT", mdi.cmb_Yojna.Text)
             ' As the owner picks it from the list.
             mdi.cmb_Yojna.SelectedIndex = 1
-            GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(mdi.cmb_Yojna, {EventArgs.Empty})
+            FormDriver.Raise(mdi.cmb_Yojna, "OnSelectionChangeCommitted", EventArgs.Empty)
             Assert.Equal("1", program.Sql("SELECT emailid FROM sentemail"))
             mdi.Close()
             Assert.Equal("पोकरा", program.OpenMode("btn_Subsidy").cmb_Yojna.Text)

@@ -41,7 +41,7 @@ Public Class RateBookTests
 
     ' A click on a control that has no PerformClick (the panels' close icons).
     Private Shared Sub Click(control As Control)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
+        FormDriver.Raise(control, "OnClick", EventArgs.Empty)
     End Sub
 
     Private Shared Function Names(list As ListBox) As String()

@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Reflection
 Imports Xunit
 
 ''' <summary>
@@ -35,7 +34,7 @@ Public Class RecordTests
 
     ''' <summary>A key pressed in a control (or the form, which previews its controls' keys), through its KeyDown handlers.</summary>
     Private Shared Sub Press(target As Control, key As Keys)
-        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {New KeyEventArgs(key)})
+        FormDriver.Raise(target, "OnKeyDown", New KeyEventArgs(key))
     End Sub
 
     ''' <summary>A line of frm_Bill's grid as its item choice fills it: 10 m of 63 mm PVC pipe at 120.</summary>
@@ -214,7 +213,7 @@ Public Class RecordTests
             FormDriver.WhileShown(Of frm_open)(AddressOf mdi.btn_Open.PerformClick,
                          Sub(window)
                              Dim grid As DataGridView = window.DataGridView1
-                             GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(grid.CurrentCell.ColumnIndex, 0)})
+                             FormDriver.Raise(grid, "OnCellDoubleClick", New DataGridViewCellEventArgs(grid.CurrentCell.ColumnIndex, 0))
                          End Sub)
             Assert.Equal("Ganesh Shinde", mdi.cmb_Farmer.Text)
             Assert.True(mdi.ChkbNonISI.Checked)
@@ -416,7 +415,7 @@ Public Class RecordTests
             mdi = program.OpenMode("btn_Subsidy")
             NewRecord(program, mdi)
             Assert.True(mdi.lbl_quotwise.Visible)
-            FormDriver.WhileShown(Of frm_open)(Sub() GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(mdi.lbl_quotwise, {New LinkLabelLinkClickedEventArgs(mdi.lbl_quotwise.Links(0))}),
+            FormDriver.WhileShown(Of frm_open)(Sub() FormDriver.Raise(mdi.lbl_quotwise, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(mdi.lbl_quotwise.Links(0))),
                          Sub(window)
                              Assert.Equal(Quotation, window.lblTitle.Text)
                              window.btn_OpenFile.PerformClick()

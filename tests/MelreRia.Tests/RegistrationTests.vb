@@ -1,6 +1,5 @@
 Imports System.IO
 Imports System.Net
-Imports System.Reflection
 Imports Xunit
 
 ''' <summary>
@@ -123,7 +122,7 @@ Public Class RegistrationTests
         Dim order As New List(Of String)
         For Each box As TextBox In {form.txtDealer, form.txtUpvibhagiya, form.txtJuris, form.txtDAdd, form.txtGst, form.txtDist, form.txtProp, form.txtMobile}
             box.Focus()
-            GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {New KeyEventArgs(Keys.Enter)})
+            FormDriver.Raise(box, "OnKeyDown", New KeyEventArgs(Keys.Enter))
             order.Add(form.ActiveControl.Name)
         Next
         Assert.Equal({"txtUpvibhagiya", "txtJuris", "txtDAdd", "txtGst", "txtDist", "txtProp", "txtMobile", "btn_SaveDealer"}, order)
@@ -272,7 +271,7 @@ Public Class RegistrationTests
                 Assert.True(pay.Panel3.Visible)
                 Assert.Equal("1062", pay.Lbl_AmountReg.Text)
                 FormDriver.WhileShown(Of TermsnConditions)(
-                    Sub() GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(pay.LinkLabel1, {New LinkLabelLinkClickedEventArgs(pay.LinkLabel1.Links(0))}),
+                    Sub() FormDriver.Raise(pay.LinkLabel1, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(pay.LinkLabel1.Links(0))),
                     Sub(dialog)
                         terms = dialog.txt_Terms.Text
                         dialog.btn_OK.PerformClick()

@@ -36,6 +36,11 @@ Public Class FormDriver
         End While
     End Sub
 
+    ''' <summary>Raises a control's event through its protected On... method, as the control itself does.</summary>
+    Public Shared Sub Raise(target As Object, method As String, e As EventArgs)
+        target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {e})
+    End Sub
+
     ''' <summary>
     ''' Answers the next open-file dialog as a person would: goes to the file's folder, then opens
     ''' the file (Mono's dialog may start in a folder that no longer exists).
@@ -49,7 +54,7 @@ Public Class FormDriver
                 If dialog Is Nothing Then Return
                 If typed.Count = 0 Then chooser.Dispose() : Return
                 dialog.Controls.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = typed.Dequeue()
-                GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(dialog.Controls.OfType(Of Button).First(Function(b) b.Text = "Open"), {EventArgs.Empty})
+                Raise(dialog.Controls.OfType(Of Button).First(Function(b) b.Text = "Open"), "OnClick", EventArgs.Empty)
             End Sub
         chooser.Start()
     End Sub
