@@ -28,10 +28,6 @@ Public Class RecordTests
         If mdi.MdiChildren.OfType(Of frm_graph)().Any() Then program.Driver.WaitUntil(Function() edpiY <> 0)
     End Sub
 
-    Private Shared Sub Save(program As TestProgram, mdi As MDIParent1)
-        mdi.btn_Save.PerformClick()
-    End Sub
-
     ''' <summary>A key pressed in a control (or the form, which previews its controls' keys), through its KeyDown handlers.</summary>
     Private Shared Sub Press(target As Control, key As Keys)
         FormDriver.Raise(target, "OnKeyDown", New KeyEventArgs(key))
@@ -87,7 +83,7 @@ Public Class RecordTests
             Dim mdi As MDIParent1 = program.OpenMode("btn_Subsidy")
             NewRecord(program, mdi)
             mdi.cmb_Farmer.Text = "Ram Patil"
-            Save(program, mdi)
+            mdi.btn_Save.PerformClick()
             Assert.Equal({"Not Registered" & vbNewLine & "कृपया ह्या डीलर ला महा DBT साठी Register करा. किंवा Files Recharge करा."}, program.Driver.Messages)
             Assert.Equal(0, Count(program, "Irrig"))
             Assert.True(mdi.btn_Save.Enabled)
@@ -122,7 +118,7 @@ Public Class RecordTests
             print.PictureBox3.Image = print.PictureBox2.Image
             Child(Of frm_Receipt)(mdi).txt_Rcpt_Amount.Text = "5000"
             AddBillLine(Child(Of frm_Bill)(mdi))
-            Save(program, mdi)
+            mdi.btn_Save.PerformClick()
 
             Assert.Equal({"बिल क्र.: 1 सेव्ह झाले आहे."}, program.Driver.Messages)
             Assert.Equal("1|1|Ram Patil|Wagholi|112|40|Sita Patil|12345|" & Subsidy & "|महा DBT|" & FinancialYear(Date.Now),
@@ -136,7 +132,7 @@ Public Class RecordTests
             Assert.True(File.Exists(Path.Combine(program.DataFolder, "1", "tapasaniphoto.jpg")))
 
             ' Saved again, the open record is edited in place.
-            Save(program, mdi)
+            mdi.btn_Save.PerformClick()
             Assert.Equal({1, 1, 1, 1}, {Count(program, "Irrig"), Count(program, "Bill"), Count(program, "Extra_Rcpt"), Count(program, "PlotDetails")})
 
             mdi.btn_Closefile.PerformClick()
@@ -180,7 +176,7 @@ Public Class RecordTests
             bill.NumericUpDown1.Value = 18
             bill.DataGridView2.Rows.Add("Rekha Jadhav")
             bill.PicPhoto.Image = New Bitmap(40, 40)
-            Save(program, mdi)
+            mdi.btn_Save.PerformClick()
             Assert.Equal("कोटेशन|Mohan||||Shyam|18", program.Sql("SELECT ProjectType||'|'||Sakshidar1||'|'||VihirMalak||'|'||crop_age FROM Irrig"))
             Assert.Equal("Rekha Jadhav", program.Sql("SELECT Varasdar FROM Varasdar_Mast WHERE Bill_No = 1"))
             Assert.True(File.Exists(Path.Combine(program.DataFolder, "1", "photo.jpg")))
@@ -205,7 +201,7 @@ Public Class RecordTests
             mdi.cmb_Farmer.Text = "Ganesh Shinde"
             mdi.ChkbNonISI.Checked = True
             AddBillLine(Child(Of frm_Bill)(mdi))
-            Save(program, mdi)
+            mdi.btn_Save.PerformClick()
             Assert.Equal(Retail & "|Ganesh Shinde|-1", program.Sql("SELECT ProjectType||'|'||farmer_name||'|'||nonisiOn FROM Irrig"))
             Assert.Equal(1, Count(program, "Bill"))
 
@@ -233,7 +229,7 @@ Public Class RecordTests
             mdi.txt_PurGSTN.Text = "27ABCDE1234F1Z5"
             mdi.NumericUD.Value = 2
             AddBillLine(Child(Of frm_Bill)(mdi))
-            Save(program, mdi)
+            mdi.btn_Save.PerformClick()
             Assert.Equal({mdi.Label12.Text & " INV-77 सेव्ह झाले आहे."}, program.Driver.Messages)
             Assert.Equal("INV-77|Jain Pipes|27ABCDE1234F1Z5|2", program.Sql("SELECT BillNo||'|'||Pur_Party||'|'||Pur_Party_GSTN||'|'||Pur_SprinklerSet FROM Irrig"))
 
@@ -259,7 +255,7 @@ Public Class RecordTests
             receipt.txt_Details.Text = "Advance"
             ' The year is the receipt date's financial year, which ends in March.
             receipt.DateTimePicker1.Value = New Date(2024, 3, 31)
-            Save(program, mdi)
+            mdi.btn_Save.PerformClick()
             Assert.Equal("7|700.0|Advance|Sunil More|Test Dealer|2023-24", program.Sql("SELECT Ref_No||'|'||Rcpt_Amount||'|'||Details||'|'||farmer_name||'|'||Dukan_name||'|'||IYear FROM Extra_Rcpt WHERE Sr_No = 2"))
 
             mdi.btn_Closefile.PerformClick()
@@ -267,7 +263,7 @@ Public Class RecordTests
             receipt = Child(Of frm_Receipt)(mdi)
             Assert.Equal({"7", "700", "Advance", "Sunil More"}, {receipt.txt_Ref_No.Text, receipt.txt_Rcpt_Amount.Text, receipt.txt_Details.Text, mdi.cmb_Farmer.Text})
             receipt.txt_Rcpt_Amount.Text = "750"
-            Save(program, mdi)
+            mdi.btn_Save.PerformClick()
             Assert.Equal("750.0", program.Sql("SELECT group_concat(Rcpt_Amount) FROM Extra_Rcpt WHERE Sr_No = 2"))
 
             program.Driver.Answer = DialogResult.Yes
@@ -290,7 +286,7 @@ Public Class RecordTests
             voucher.Cmb_Exp_Name.Text = "Diesel"
             voucher.txt_Paid_Amount.Text = "250"
             voucher.txt_Details.Text = "Tractor"
-            Save(program, mdi)
+            mdi.btn_Save.PerformClick()
             Assert.Equal("1|Diesel|250.0|Tractor|Test Dealer", program.Sql("SELECT Ref_No||'|'||Exp_Name||'|'||Paid_Amount||'|'||Narration||'|'||Dukan_name FROM CashPmnt"))
 
             mdi.btn_Closefile.PerformClick()
@@ -298,7 +294,7 @@ Public Class RecordTests
             voucher = Child(Of frm_Voucher)(mdi)
             Assert.Equal({"1", "Diesel", "250", "Tractor"}, {voucher.txt_Ref_No.Text, voucher.Cmb_Exp_Name.Text, voucher.txt_Paid_Amount.Text, voucher.txt_Details.Text})
             voucher.txt_Paid_Amount.Text = "300"
-            Save(program, mdi)
+            mdi.btn_Save.PerformClick()
             Assert.Equal("300.0", program.Sql("SELECT group_concat(Paid_Amount) FROM CashPmnt"))
 
             program.Driver.Answer = DialogResult.Yes
@@ -319,7 +315,7 @@ Public Class RecordTests
             Child(Of frm_graph)(mdi).btn_ReadyGraph.PerformClick()
             Child(Of frm_Print)(mdi).DataGridView1.Rows.Add("Gita Patil")
             AddBillLine(Child(Of frm_Bill)(mdi))
-            Save(program, mdi)
+            mdi.btn_Save.PerformClick()
             mdi.btn_Closefile.PerformClick()
             Assert.False(mdi.btn_Delete.Enabled)
             FormDriver.WhileShown(Of frm_open)(AddressOf mdi.btn_Open.PerformClick, Sub(window) window.btn_OpenFile.PerformClick())
@@ -409,7 +405,7 @@ Public Class RecordTests
             mdi.cmb_Farmer.Text = "Shyam Jadhav"
             mdi.cmb_Village.Text = "Loni"
             AddBillLine(Child(Of frm_Bill)(mdi))
-            Save(program, mdi)
+            mdi.btn_Save.PerformClick()
             mdi.Close()
 
             mdi = program.OpenMode("btn_Subsidy")
@@ -423,7 +419,7 @@ Public Class RecordTests
             ' The case keeps its own numbers and takes the quotation's farmer and bill.
             Assert.Equal({"2", "1", "Shyam Jadhav", "Loni"}, {mdi.txt_SN.Text, mdi.txt_BillNo.Text, mdi.cmb_Farmer.Text, mdi.cmb_Village.Text})
             Assert.Equal("PVC Pipe", Child(Of frm_Bill)(mdi).DataGridView1.Rows(0).Cells("ItemName").Value)
-            Save(program, mdi)
+            mdi.btn_Save.PerformClick()
             Assert.Equal("1|" & Quotation & "|Shyam Jadhav;2|" & Subsidy & "|Shyam Jadhav", program.Sql("SELECT group_concat(Bill_No||'|'||ProjectType||'|'||farmer_name, ';') FROM (SELECT * FROM Irrig ORDER BY Bill_No)"))
             Assert.Equal(2, Count(program, "Bill"))
         End Using
@@ -476,7 +472,7 @@ Public Class RecordTests
             NewRecord(program, mdi)
             Assert.Equal({"File Recharge Expired", "Remaining Files: 0"}, {mdi.lblExpiry.Text, mdi.ToolStripStatusLabel.Text})
             mdi.cmb_Farmer.Text = "Ram Patil"
-            Save(program, mdi)
+            mdi.btn_Save.PerformClick()
             Assert.Equal({"File Recharge Expired" & vbNewLine & "कृपया Files Recharge करा."}, program.Driver.Messages)
             Assert.Equal(15, Count(program, "Irrig"))
         End Using
@@ -492,8 +488,8 @@ Public Class RecordTests
             NewRecord(program, mdi)
             Assert.Equal("महा DBT Registration Expired", mdi.lblExpiry.Text)
             mdi.cmb_Farmer.Text = "Ram Patil"
-            Save(program, mdi)
-            Save(program, mdi)
+            mdi.btn_Save.PerformClick()
+            mdi.btn_Save.PerformClick()
             Assert.Equal(1, Count(program, "Irrig"))
             Assert.Equal(2, program.Driver.Messages.Where(Function(m) m.Contains("AMC Renew")).Count())
         End Using
