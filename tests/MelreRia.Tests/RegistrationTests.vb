@@ -49,8 +49,8 @@ Public Class RegistrationTests
     End Function
 
     ''' <summary>A dealer whose details pass saveDealer's checks.</summary>
-    Private Sub AddFullDealer(name As String)
-        program.Sql("INSERT INTO Dealer_Mast (Dealer_Name, D_Add, Jurisdiction, Dist, MobNo, OwnerName, GST_no, cnt) VALUES ('" & name & "', 'Main Road Pune', 'Haveli', 'Pune', '9876543210', 'Ram Patil', '27ABCDE1234F1Z5', 1)")
+    Private Sub AddFullDealer(name As String, Optional cnt As Integer = 1)
+        program.Sql("INSERT INTO Dealer_Mast (Dealer_Name, D_Add, Jurisdiction, Dist, MobNo, OwnerName, GST_no, cnt) VALUES ('" & name & "', 'Main Road Pune', 'Haveli', 'Pune', '9876543210', 'Ram Patil', '27ABCDE1234F1Z5', " & cnt & ")")
     End Sub
 
     Private Sub FillDealer(form As frm_Registration, ParamArray values As String())
@@ -149,6 +149,23 @@ Public Class RegistrationTests
     End Sub
 
     <Fact>
+    Public Sub TheShownDealerIsTheCurrentRowNextTime()
+        AddFullDealer("Shree Krishna Agro", 1)
+        AddFullDealer("Shree Ganesh Traders", 0)
+        Dim form As frm_Registration = OpenFromMenu()
+        Assert.Equal("Shree Krishna Agro", form.DataGridView1.CurrentRow.Cells("Dealer_Name").Value)
+        form.DataGridView1.CurrentCell = form.DataGridView1.Rows(1).Cells("Dealer_Name")
+        FormDriver.Raise(form.DataGridView1, "OnDoubleClick", EventArgs.Empty)
+        Assert.Equal("Shree Ganesh Traders", form.txtDealer.Text)
+        form.btn_SaveDealer.PerformClick()
+        Assert.Empty(program.Driver.Messages)
+        Assert.Equal("Shree Krishna Agro=0,Shree Ganesh Traders=1", program.Sql("SELECT group_concat(Dealer_Name || '=' || cnt) FROM Dealer_Mast"))
+        form.Close()
+        form = OpenFromMenu()
+        Assert.Equal("Shree Ganesh Traders", form.DataGridView1.CurrentRow.Cells("Dealer_Name").Value)
+    End Sub
+
+    <Fact>
     Public Sub ADealerIsDeleted()
         AddFullDealer("Shree Krishna Agro")
         Dim form As frm_Registration = OpenFromMenu()
@@ -214,6 +231,13 @@ Public Class RegistrationTests
                 pay.Button1.PerformClick()
                 Assert.Equal("Register Payment", pay.btn_RegLT.Text)
                 Assert.False(pay.btn_RegLT.Enabled)
+                ' The bill without GST: no 18%, and no online payment even when it was asked for.
+                pay.CheckBox3.Checked = True
+                pay.RadioButton1.Checked = True
+                Assert.Equal("6000", pay.Lbl_AmountReg.Text)
+                Assert.False(pay.CheckBox3.Visible)
+                Assert.Equal("Register Payment", pay.btn_RegLT.Text)
+                Assert.False(pay.btn_RegLT.Enabled)
             End Sub)
         Assert.Equal({"Can't Find MRN Record. Try Again"}, program.Driver.Messages)
         Assert.Equal(0L, program.Sql("SELECT COUNT(*) FROM Payment_Mast"))
@@ -241,6 +265,8 @@ Public Class RegistrationTests
         program.Sql("INSERT INTO Payment_Mast (Dealer_Name, pDate, amount, mahadbt, pokra, pfor, reg_no) VALUES ('Shree Krishna Agro', '2024-04-01 10:00:00', 0, -1, 0, 'One Time Registration', 7)")
         Dim form As frm_Registration = OpenFromMenu()
         form.btn_ShowDealerDetails.PerformClick()
+        Assert.Equal({"One Time Registration"}, form.DataGridView2.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells("pfor").Value)))
+        Assert.False(form.GroupBox1.Enabled)
         form.TabControl1.SelectedTab = form.TabPage1
         Assert.True(form.Panel6.Enabled)
         Assert.False(form.CheckBox1.Enabled)
@@ -282,6 +308,8 @@ Public Class RegistrationTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         program.Dispose()
+        ' The payment form's default instance is only hidden after its dialog: the next test gets a new one.
+        Global.MelreRia.My.MyProject.Forms.frm_payment2 = Nothing
         vendor.Kill()
         vendor.WaitForExit()
         vendor.Dispose()
