@@ -4,13 +4,15 @@ Imports Xunit
 
 Public Class CloudBackupTests
 
+    ' Where Frm_Backup looks for the data file: beside the program that runs it.
+    Private ReadOnly dataFile As String = Path.Combine(Application.StartupPath, "Irrigati.accdb")
+
     ' The cloud backup uploads the data file to customerDataBackup/<MAC address>/ on the backup server's
     ' FTP site; here that server is a real FTP server on this machine, where the setting points.
     <Fact>
     Public Sub StartBackupUploadsTheDataFileIntoTheMachinesFolderOnTheServer()
         Dim site As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
         Directory.CreateDirectory(Path.Combine(site, "public_html/irrigation/customerDataBackup"))
-        Dim dataFile As String = Path.Combine(Application.StartupPath, "Irrigati.accdb")
         File.WriteAllBytes(dataFile, {7, 8, 9})
         Dim server As Process = Process.Start(New ProcessStartInfo("/usr/bin/python3", $"-m pyftpdlib -i 127.0.0.1 -p 21 -w -d ""{site}"" -u uploader@files.example -P ""<FTP_PASSWORD>""") With {.UseShellExecute = False, .RedirectStandardError = True})
         Global.Backup.My.MySettings.Default("ServerIP") = "127.0.0.1"
@@ -35,8 +37,25 @@ Public Class CloudBackupTests
             End Using
         Finally
             server.Kill()
+            server.WaitForExit()
             File.Delete(dataFile)
             Directory.Delete(site, True)
+        End Try
+    End Sub
+
+    ' The server answers pings but runs no FTP server: the backup stops at the folder check with the code's error.
+    <Fact>
+    Public Sub WithoutAnFtpServerStartBackupShowsTheConnectionError()
+        File.WriteAllBytes(dataFile, {7, 8, 9})
+        Global.Backup.My.MySettings.Default("ServerIP") = "127.0.0.1"
+        Try
+            Using form As New Frm_Backup(), driver As New FormDriver()
+                form.Show()
+                form.Btn_StartBackup2.PerformClick()
+                Assert.Equal({"An error occurred: Unable to connect to the remote server"}, driver.Messages)
+            End Using
+        Finally
+            File.Delete(dataFile)
         End Try
     End Sub
 End Class
