@@ -390,7 +390,7 @@ Public Class frm_payment2
             End If
         End If
         If RadioButton2.Checked Then
-
+            CheckBox3.Visible = True
             amount = CInt(amount + amount * 18 / 100)
         Else
             CheckBox3.Visible = False

@@ -10,7 +10,7 @@ Public Class RegistrationTests
     Implements IDisposable
 
     Private ReadOnly program As New TestProgram()
-    Private ReadOnly vendor As Process
+    Private ReadOnly vendor As Diagnostics.Process
 
     Public Sub New()
         Dim listener As New Sockets.TcpListener(IPAddress.Loopback, 0)
@@ -21,7 +21,7 @@ Public Class RegistrationTests
         While Not File.Exists(Path.Combine(folder, "stubs", "VendorServices", "vendor_services.py"))
             folder = Path.GetDirectoryName(folder)
         End While
-        vendor = Process.Start(New ProcessStartInfo("/usr/bin/python3", """" & Path.Combine(folder, "stubs", "VendorServices", "vendor_services.py") & """ " & port) With {.UseShellExecute = False, .RedirectStandardError = True})
+        vendor = Diagnostics.Process.Start(New ProcessStartInfo("/usr/bin/python3", """" & Path.Combine(folder, "stubs", "VendorServices", "vendor_services.py") & """ " & port) With {.UseShellExecute = False, .RedirectStandardError = True})
         program.Driver.WaitUntil(Function()
                                      Try
                                          Using client As New Sockets.TcpClient("127.0.0.1", port)
@@ -238,6 +238,8 @@ Public Class RegistrationTests
                 Assert.False(pay.CheckBox3.Visible)
                 Assert.Equal("Register Payment", pay.btn_RegLT.Text)
                 Assert.False(pay.btn_RegLT.Enabled)
+                pay.RadioButton2.Checked = True
+                Assert.True(pay.CheckBox3.Visible)
             End Sub)
         Assert.Equal({"Can't Find MRN Record. Try Again"}, program.Driver.Messages)
         Assert.Equal(0L, program.Sql("SELECT COUNT(*) FROM Payment_Mast"))
@@ -304,6 +306,44 @@ Public Class RegistrationTests
                     End Sub)
             End Sub)
         Assert.Contains("terms and conditions", terms)
+    End Sub
+
+    <Fact>
+    Public Sub AnOnlinePaymentOpensTheOrderInTheBrowserAndStaysUnpaid()
+        AddFullDealer("Shree Krishna Agro")
+        ' Mono's Process.Start hands the payment link to xdg-open, which opens it with $BROWSER:
+        ' here curl, saving the page.
+        Dim page As String = Path.GetTempFileName()
+        Dim browser As String = Environment.GetEnvironmentVariable("BROWSER")
+        Environment.SetEnvironmentVariable("BROWSER", "curl -s -o " & page)
+        Try
+            Dim form As frm_Registration = OpenFromMenu()
+            form.btn_ShowDealerDetails.PerformClick()
+            form.TabControl1.SelectedTab = form.TabPage1
+            FormDriver.WhileShown(Of frm_payment2)(
+                Sub() form.Button5.PerformClick(),
+                Sub(pay)
+                    pay.txtDealerName.Text = "Shree Krishna Agro"
+                    pay.txtDealerAddress.Text = "Main Road Pune"
+                    Assert.True(pay.RadioButton2.Checked)
+                    pay.CheckBox3.Checked = True
+                    pay.CheckBox5.Checked = True
+                    Assert.Equal("Pay Now (Online)", pay.btn_RegLT.Text)
+                    pay.btn_RegLT.PerformClick()
+                End Sub)
+        Finally
+            Environment.SetEnvironmentVariable("BROWSER", browser)
+        End Try
+        Dim messages As List(Of String) = program.Driver.Messages
+        Assert.Equal(4, messages.Count)
+        Assert.StartsWith("Generated Order ID: ORD", messages(0))
+        Dim order As String = messages(0).Substring("Generated Order ID: ".Length)
+        Assert.StartsWith("1) First Complete payment process in your browser.", messages(1))
+        Assert.Equal({"Invalid", "Thank you for Payment Registration"}, messages.Skip(2))
+        Dim shown As String = File.ReadAllText(page)
+        File.Delete(page)
+        Assert.Contains("Order: " & order & vbLf & "Dealer: Shree Krishna Agro", shown)
+        Assert.Equal(0L, program.Sql("SELECT COUNT(*) FROM Payment_Mast"))
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose

@@ -60,9 +60,9 @@ Public Class StartTests
             IO.File.Copy(file, Path.Combine(folder, Path.GetFileName(file)))
         Next
         SetHelperNumber(Path.Combine(folder, "Irrigati.accdb"), "")
-        Dim program As Process = Process.Start(New ProcessStartInfo("mono", """" & Path.Combine(folder, "MelreRia.exe") & """") With {.UseShellExecute = False})
+        Dim program As Diagnostics.Process = Diagnostics.Process.Start(New ProcessStartInfo("mono", """" & Path.Combine(folder, "MelreRia.exe") & """") With {.UseShellExecute = False})
         Try
-            Dim closer As Process = Process.Start("/usr/bin/python3", """" & Path.Combine(TestProgram.ProgramFolder, "close_window.py") & """ ""माझे डीलर्स""")
+            Dim closer As Diagnostics.Process = Diagnostics.Process.Start("/usr/bin/python3", """" & Path.Combine(TestProgram.ProgramFolder, "close_window.py") & """ ""माझे डीलर्स""")
             closer.WaitForExit()
             Assert.Equal(0, closer.ExitCode)
             Assert.True(program.WaitForExit(20000), "the program goes on")
