@@ -48,6 +48,14 @@ Public Class RegistrationTests
         Return Application.OpenForms.OfType(Of frm_Registration)().Single()
     End Function
 
+    ''' <summary>Shows the dealer and its registration tab, whose buttons open the payment form.</summary>
+    Private Function OpenRegistrationTab() As frm_Registration
+        Dim form As frm_Registration = OpenFromMenu()
+        form.btn_ShowDealerDetails.PerformClick()
+        form.TabControl1.SelectedTab = form.TabPage1
+        Return form
+    End Function
+
     ''' <summary>A dealer whose details pass saveDealer's checks.</summary>
     Private Sub AddFullDealer(name As String, Optional cnt As Integer = 1)
         program.Sql("INSERT INTO Dealer_Mast (Dealer_Name, D_Add, Jurisdiction, Dist, MobNo, OwnerName, GST_no, cnt) VALUES ('" & name & "', 'Main Road Pune', 'Haveli', 'Pune', '9876543210', 'Ram Patil', '27ABCDE1234F1Z5', " & cnt & ")")
@@ -213,9 +221,7 @@ Public Class RegistrationTests
     <Fact>
     Public Sub AOneTimeRegistrationIsPricedAndStaysUnregistered()
         AddFullDealer("Shree Krishna Agro")
-        Dim form As frm_Registration = OpenFromMenu()
-        form.btn_ShowDealerDetails.PerformClick()
-        form.TabControl1.SelectedTab = form.TabPage1
+        Dim form As frm_Registration = OpenRegistrationTab()
         Assert.False(form.Panel6.Enabled)
         form.CheckBox1.Checked = True
         FormDriver.WhileShown(Of frm_payment2)(
@@ -249,9 +255,7 @@ Public Class RegistrationTests
     Public Sub AProductAlreadyRegisteredIsNotOfferedAgain()
         AddFullDealer("Shree Krishna Agro")
         program.Sql("INSERT INTO Payment_Mast (Dealer_Name, pDate, amount, mahadbt, pokra, pfor, reg_no) VALUES ('Shree Krishna Agro', '2024-04-01 10:00:00', 0, -1, 0, 'One Time Registration', 7)")
-        Dim form As frm_Registration = OpenFromMenu()
-        form.btn_ShowDealerDetails.PerformClick()
-        form.TabControl1.SelectedTab = form.TabPage1
+        Dim form As frm_Registration = OpenRegistrationTab()
         FormDriver.WhileShown(Of frm_payment2)(
             Sub() form.Button5.PerformClick(),
             Sub(pay)
@@ -265,11 +269,9 @@ Public Class RegistrationTests
     Public Sub AnAMCRenewalNeedsTheOneTimeRegistration()
         AddFullDealer("Shree Krishna Agro")
         program.Sql("INSERT INTO Payment_Mast (Dealer_Name, pDate, amount, mahadbt, pokra, pfor, reg_no) VALUES ('Shree Krishna Agro', '2024-04-01 10:00:00', 0, -1, 0, 'One Time Registration', 7)")
-        Dim form As frm_Registration = OpenFromMenu()
-        form.btn_ShowDealerDetails.PerformClick()
+        Dim form As frm_Registration = OpenRegistrationTab()
         Assert.Equal({"One Time Registration"}, form.DataGridView2.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells("pfor").Value)))
         Assert.False(form.GroupBox1.Enabled)
-        form.TabControl1.SelectedTab = form.TabPage1
         Assert.True(form.Panel6.Enabled)
         Assert.False(form.CheckBox1.Enabled)
         Assert.Equal({"MahaDBT", "MahaDBT + Pokra"}, form.cmb_reg_no.Items.Cast(Of Object).Select(Function(i) i.ToString()))
@@ -289,9 +291,7 @@ Public Class RegistrationTests
     <Fact>
     Public Sub ThePaymentFormShowsTheTerms()
         AddFullDealer("Shree Krishna Agro")
-        Dim form As frm_Registration = OpenFromMenu()
-        form.btn_ShowDealerDetails.PerformClick()
-        form.TabControl1.SelectedTab = form.TabPage1
+        Dim form As frm_Registration = OpenRegistrationTab()
         Dim terms As String = Nothing
         FormDriver.WhileShown(Of frm_payment2)(
             Sub() form.Button7.PerformClick(),
@@ -317,9 +317,7 @@ Public Class RegistrationTests
         Dim browser As String = Environment.GetEnvironmentVariable("BROWSER")
         Environment.SetEnvironmentVariable("BROWSER", "curl -s -o " & page)
         Try
-            Dim form As frm_Registration = OpenFromMenu()
-            form.btn_ShowDealerDetails.PerformClick()
-            form.TabControl1.SelectedTab = form.TabPage1
+            Dim form As frm_Registration = OpenRegistrationTab()
             FormDriver.WhileShown(Of frm_payment2)(
                 Sub() form.Button5.PerformClick(),
                 Sub(pay)
