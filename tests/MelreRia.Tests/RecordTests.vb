@@ -38,6 +38,12 @@ Public Class RecordTests
         bill.DataGridView1.Rows.Add(1, 1, 1, "Sample Irrigation Company", "PVC Pipe", "3917", "CML-1", Nothing, Nothing, "B1", 10, 100, 120, 0, 0, 1200, 12, "x", "IS-4985")
     End Sub
 
+    ''' <summary>Closes the record, then opens the one that frm_open shows first, as the owner does.</summary>
+    Private Shared Sub Reopen(mdi As MDIParent1)
+        mdi.btn_Closefile.PerformClick()
+        FormDriver.WhileShown(Of frm_open)(AddressOf mdi.btn_Open.PerformClick, Sub(window) window.btn_OpenFile.PerformClick())
+    End Sub
+
     Private Shared Function Count(program As TestProgram, table As String) As Integer
         Return CInt(program.Sql("SELECT COUNT(*) FROM " & table))
     End Function
@@ -181,8 +187,7 @@ Public Class RecordTests
             Assert.Equal("Rekha Jadhav", program.Sql("SELECT Varasdar FROM Varasdar_Mast WHERE Bill_No = 1"))
             Assert.True(File.Exists(Path.Combine(program.DataFolder, "1", "photo.jpg")))
 
-            mdi.btn_Closefile.PerformClick()
-            FormDriver.WhileShown(Of frm_open)(AddressOf mdi.btn_Open.PerformClick, Sub(window) window.btn_OpenFile.PerformClick())
+            Reopen(mdi)
             bill = Child(Of frm_Bill)(mdi)
             Assert.Equal({"Shyam Jadhav", "Mohan", "Shyam", "18"}, {mdi.cmb_Farmer.Text, bill.txt_Sakshidar1.Text, bill.txt_VihirMalak.Text, bill.NumericUpDown1.Value.ToString()})
             Assert.Equal("Rekha Jadhav", bill.DataGridView2.Rows(0).Cells("Varasdar").Value)
@@ -233,8 +238,7 @@ Public Class RecordTests
             Assert.Equal({mdi.Label12.Text & " INV-77 सेव्ह झाले आहे."}, program.Driver.Messages)
             Assert.Equal("INV-77|Jain Pipes|27ABCDE1234F1Z5|2", program.Sql("SELECT BillNo||'|'||Pur_Party||'|'||Pur_Party_GSTN||'|'||Pur_SprinklerSet FROM Irrig"))
 
-            mdi.btn_Closefile.PerformClick()
-            FormDriver.WhileShown(Of frm_open)(AddressOf mdi.btn_Open.PerformClick, Sub(window) window.btn_OpenFile.PerformClick())
+            Reopen(mdi)
             Assert.Equal({"INV-77", "Jain Pipes", "27ABCDE1234F1Z5", "2"}, {mdi.cmb_PurBillNo.Text, mdi.Cmb_PurParty.Text, mdi.txt_PurGSTN.Text, mdi.NumericUD.Value.ToString()})
             Assert.Equal(1, Child(Of frm_Bill)(mdi).DataGridView1.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
         End Using
@@ -258,8 +262,7 @@ Public Class RecordTests
             mdi.btn_Save.PerformClick()
             Assert.Equal("7|700.0|Advance|Sunil More|Test Dealer|2023-24", program.Sql("SELECT Ref_No||'|'||Rcpt_Amount||'|'||Details||'|'||farmer_name||'|'||Dukan_name||'|'||IYear FROM Extra_Rcpt WHERE Sr_No = 2"))
 
-            mdi.btn_Closefile.PerformClick()
-            FormDriver.WhileShown(Of frm_open)(AddressOf mdi.btn_Open.PerformClick, Sub(window) window.btn_OpenFile.PerformClick())
+            Reopen(mdi)
             receipt = Child(Of frm_Receipt)(mdi)
             Assert.Equal({"7", "700", "Advance", "Sunil More"}, {receipt.txt_Ref_No.Text, receipt.txt_Rcpt_Amount.Text, receipt.txt_Details.Text, mdi.cmb_Farmer.Text})
             receipt.txt_Rcpt_Amount.Text = "750"
@@ -289,8 +292,7 @@ Public Class RecordTests
             mdi.btn_Save.PerformClick()
             Assert.Equal("1|Diesel|250.0|Tractor|Test Dealer", program.Sql("SELECT Ref_No||'|'||Exp_Name||'|'||Paid_Amount||'|'||Narration||'|'||Dukan_name FROM CashPmnt"))
 
-            mdi.btn_Closefile.PerformClick()
-            FormDriver.WhileShown(Of frm_open)(AddressOf mdi.btn_Open.PerformClick, Sub(window) window.btn_OpenFile.PerformClick())
+            Reopen(mdi)
             voucher = Child(Of frm_Voucher)(mdi)
             Assert.Equal({"1", "Diesel", "250", "Tractor"}, {voucher.txt_Ref_No.Text, voucher.Cmb_Exp_Name.Text, voucher.txt_Paid_Amount.Text, voucher.txt_Details.Text})
             voucher.txt_Paid_Amount.Text = "300"
