@@ -375,7 +375,7 @@ Public Class frm_Registration
 
                     ' Save image to ImagePath with JPEG format
 
-                    bmp.Save(ImageLogoPath, System.Drawing.Imaging.ImageFormat.Jpeg)
+                    bmp.Save(ImageLogoPath.Replace("\"c, IO.Path.DirectorySeparatorChar), System.Drawing.Imaging.ImageFormat.Jpeg)
 
                 End Using
 
@@ -392,7 +392,7 @@ Public Class frm_Registration
 
                     ' Save image to ImagePath with JPEG format
 
-                    bmp.Save(ImageSignPath, System.Drawing.Imaging.ImageFormat.Jpeg)
+                    bmp.Save(ImageSignPath.Replace("\"c, IO.Path.DirectorySeparatorChar), System.Drawing.Imaging.ImageFormat.Jpeg)
 
                 End Using
 

@@ -143,6 +143,32 @@ Public Class RegistrationTests
     End Sub
 
     <Fact>
+    Public Sub ADealersLogoAndSignatureAreKeptInItsFolder()
+        Dim picture As String = Path.Combine(program.DataFolder, "picture.png")
+        Using image As New Bitmap(40, 30)
+            image.Save(picture, Drawing.Imaging.ImageFormat.Png)
+        End Using
+        Dim folder As String = Path.Combine(TestProgram.ProgramFolder, "Shree Krishna Agro")
+        Try
+            Dim form As frm_Registration = OpenFromMenu()
+            form.btn_AddNewDealer.PerformClick()
+            FillDealer(form, "Shree Krishna Agro", "SDO Pune", "Haveli", "Main Road Pune", "27ABCDE1234F1Z5", "Pune", "Ram Patil", "9876543210")
+            For Each browse As Button In {form.btn_browseLogo, form.btn_browseSign}
+                FormDriver.ChooseFileInNextDialog(picture)
+                browse.PerformClick()
+            Next
+            form.btn_SaveDealer.PerformClick()
+            Assert.Empty(program.Driver.Messages)
+            Assert.True(File.Exists(Path.Combine(folder, "logo.jpg")) And File.Exists(Path.Combine(folder, "sign.jpg")))
+            form.btn_ShowDealerDetails.PerformClick()
+            Assert.NotNull(form.PicLogo.Image)
+            Assert.NotNull(form.PicSign.Image)
+        Finally
+            If Directory.Exists(folder) Then Directory.Delete(folder, True)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub ADealerIsEditedFromTheGrid()
         AddFullDealer("Shree Krishna Agro")
         Dim form As frm_Registration = OpenFromMenu()
