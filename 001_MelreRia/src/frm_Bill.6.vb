@@ -7,7 +7,7 @@ Partial Public Class frm_Bill
     ''' and checking again recounts and overwrites them.
     ''' </summary>
     Private Sub CheckBox2_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox2.CheckedChanged
-        Dim frmg As frm_graph = Application.OpenForms.OfType(Of frm_graph)().FirstOrDefault()
+        Dim frmg As frm_graph = Application.OpenForms.OfType(Of frm_graph)().LastOrDefault()
         If CheckBox2.Checked = True Then
             ' The quantities are written into rows already in the grid, so an empty grid means
             ' there is nothing to fill. The box is unchecked again so the next check retries.

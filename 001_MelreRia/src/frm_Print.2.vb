@@ -13,7 +13,7 @@ Partial Public Class frm_Print
 
         ' frm_graph must already be open. Otherwise frmForm is Nothing and the land total below
         ' throws.
-        Dim frmForm As frm_graph = Application.OpenForms.OfType(Of frm_graph)().FirstOrDefault()
+        Dim frmForm As frm_graph = Application.OpenForms.OfType(Of frm_graph)().LastOrDefault()
 
         Dim da As New OleDbDataAdapter
         Dim cmd As New OleDbCommand

@@ -36,7 +36,7 @@ Public Class frm_ReportViewer
         Dim reports As New List(Of String)
         If Me.Tag = "All" Then
             ' The report buttons that frm_Print.createprintbuttons put on Panel_Print, in their order.
-            For Each btn As Button In Application.OpenForms.OfType(Of frm_Print)().First().Panel_Print.Controls.OfType(Of Button)()
+            For Each btn As Button In Application.OpenForms.OfType(Of frm_Print)().Last().Panel_Print.Controls.OfType(Of Button)()
                 reports.Add(btn.Tag)
             Next
             preview = False
@@ -85,7 +85,7 @@ Public Class frm_ReportViewer
         Try
             con.Open()
             If rdlc.EndsWith("Rpt_voucher.rdlc") Then
-                FillTable(Table_Report, "SELECT * FROM CashPmnt WHERE Sr_No=?", CLng(Application.OpenForms.OfType(Of frm_Voucher)().First().txt_SN.Text))
+                FillTable(Table_Report, "SELECT * FROM CashPmnt WHERE Sr_No=?", CLng(Application.OpenForms.OfType(Of frm_Voucher)().Last().txt_SN.Text))
             Else
                 Dim Irrig_Table As New DataTable
                 FillTable(Irrig_Table, "SELECT * FROM Irrig WHERE Bill_No=?", CLng(mdiForm.txt_SN.Text))

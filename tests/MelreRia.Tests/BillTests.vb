@@ -300,10 +300,17 @@ Public Class BillTests
             program.AddDealer()
             AddCompany(program)
             Dim bill As frm_Bill = NewBill(program, "btn_Subsidy")
-            Dim graph As frm_graph = bill.MdiParent.MdiChildren.OfType(Of frm_graph)().Single()
             bill.CheckBox2.Checked = True
             Assert.False(bill.CheckBox2.Checked)    ' nothing to fill before a company is chosen
             Assert.Equal({"First select Company"}, program.Driver.Messages)
+            ' The quantities of a second record come from its own drawing, not the closed first one's.
+            Dim mdi As MDIParent1 = bill.MdiParent
+            mdi.btn_Closefile.PerformClick()
+            mdi.btn_New.PerformClick()
+            bill = mdi.MdiChildren.OfType(Of frm_Bill)().Single(Function(f) f.Visible)
+            Dim graph As frm_graph = mdi.MdiChildren.OfType(Of frm_graph)().Single(Function(f) f.Visible)
+            graph.TBWestLen1.Text = "70"
+            graph.TBEastLen1.Text = "70"
             Pick(bill.cmb_Company, 0)
             graph.cmb_Online1.Text = "ऑनलाईन"
             graph.btn_ReadyGraph.PerformClick()

@@ -48,12 +48,24 @@ Public Class PrintTests
     End Sub
 
     <Fact>
-    Public Sub PrintAllPutsEveryReportOfTheListIntoOnePdf()
+    Public Sub ASecondRecordPrintsItsOwnAreaAndPrintAllPutsItsReportListIntoOnePdf()
         Using program As New TestProgram()
             program.AddDealer()
             program.GiveRegistration()
-            AddSubsidyCase(program)
-            Dim print As frm_Print = OpenPrint(program)
+            ' A first new record prints every report; it is closed, a report turned off, and a second drawn 55 m by 220 m.
+            Dim mdi As MDIParent1 = program.OpenMode("btn_Subsidy")
+            mdi.btn_New.PerformClick()
+            mdi.btn_Print.PerformClick()
+            mdi.btn_Closefile.PerformClick()
+            program.Sql("UPDATE Reports_Mast SET On_Off = 0 WHERE ReportTitle = 'DC'", reports:=True)
+            mdi.btn_New.PerformClick()
+            Dim graph As frm_graph = mdi.MdiChildren.OfType(Of frm_graph)().Single(Function(f) f.Visible)
+            graph.TBWestLen1.Text = "220"
+            graph.TBEastLen1.Text = "220"
+            mdi.btn_Print.PerformClick()
+            Dim print As frm_Print = mdi.MdiChildren.OfType(Of frm_Print)().Single(Function(f) f.Visible)
+            Assert.Equal({"1", "21"}, {print.txt_DripArea_h.Text, print.txt_DripArea_r.Text})
+            Assert.Equal(6, print.Panel_Print.Controls.Count)
             Dim pdf As String = IO.Path.Combine(TestProgram.ProgramFolder, "PDF", "All.pdf")
             Try
                 ' Print All and its choice of printer or PDF show once Print Preview is unticked.

@@ -295,6 +295,9 @@ Public Class RecordTests
             Reopen(mdi)
             voucher = Child(Of frm_Voucher)(mdi)
             Assert.Equal({"1", "Diesel", "250", "Tractor"}, {voucher.txt_Ref_No.Text, voucher.Cmb_Exp_Name.Text, voucher.txt_Paid_Amount.Text, voucher.txt_Details.Text})
+            ' Its print reads this voucher form, not the hidden one of the new voucher before it.
+            FormDriver.WhileShown(Of frm_ReportViewer)(AddressOf voucher.Btn_Print.PerformClick,
+                         Sub(viewer) Assert.Equal("Diesel", CType(FormDriver.Find(Of DataGridView)(viewer.ReportViewer1, "Rows").DataSource, DataTable).Rows(0)("Exp_Name")))
             voucher.txt_Paid_Amount.Text = "300"
             mdi.btn_Save.PerformClick()
             Assert.Equal("300.0", program.Sql("SELECT group_concat(Paid_Amount) FROM CashPmnt"))
