@@ -193,6 +193,7 @@ Partial Class frm_PreReport
         '
         'DateTimePicker2
         '
+        Me.DateTimePicker2.CustomFormat = "dd/MM/yyyy"
         Me.DateTimePicker2.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.DateTimePicker2.Location = New System.Drawing.Point(520, 13)
         Me.DateTimePicker2.Name = "DateTimePicker2"
@@ -211,6 +212,7 @@ Partial Class frm_PreReport
         '
         'DateTimePicker1
         '
+        Me.DateTimePicker1.CustomFormat = "dd/MM/yyyy"
         Me.DateTimePicker1.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.DateTimePicker1.Location = New System.Drawing.Point(310, 14)
         Me.DateTimePicker1.Name = "DateTimePicker1"

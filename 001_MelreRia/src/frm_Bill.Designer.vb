@@ -243,6 +243,7 @@ Partial Class frm_Bill
         '
         'DateTimePicker2
         '
+        Me.DateTimePicker2.CustomFormat = "dd/MM/yyyy"
         Me.DateTimePicker2.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.DateTimePicker2.Location = New System.Drawing.Point(762, 29)
         Me.DateTimePicker2.Name = "DateTimePicker2"
@@ -318,6 +319,7 @@ Partial Class frm_Bill
         '
         'DateTimePicker1
         '
+        Me.DateTimePicker1.CustomFormat = "dd/MM/yyyy"
         Me.DateTimePicker1.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.DateTimePicker1.Location = New System.Drawing.Point(294, 28)
         Me.DateTimePicker1.Name = "DateTimePicker1"

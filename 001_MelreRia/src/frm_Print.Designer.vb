@@ -323,6 +323,7 @@ Partial Class frm_Print
         '
         'DateTimePicker3
         '
+        Me.DateTimePicker3.CustomFormat = "dd/MM/yyyy"
         Me.DateTimePicker3.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.DateTimePicker3.Location = New System.Drawing.Point(273, 38)
         Me.DateTimePicker3.Name = "DateTimePicker3"
@@ -360,6 +361,7 @@ Partial Class frm_Print
         '
         'DateTimePicker2
         '
+        Me.DateTimePicker2.CustomFormat = "dd/MM/yyyy"
         Me.DateTimePicker2.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.DateTimePicker2.Location = New System.Drawing.Point(142, 38)
         Me.DateTimePicker2.Name = "DateTimePicker2"
@@ -389,6 +391,7 @@ Partial Class frm_Print
         '
         'DateTimePicker1
         '
+        Me.DateTimePicker1.CustomFormat = "dd/MM/yyyy"
         Me.DateTimePicker1.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.DateTimePicker1.Location = New System.Drawing.Point(11, 38)
         Me.DateTimePicker1.Name = "DateTimePicker1"

@@ -116,6 +116,7 @@ Partial Class frm_Receipt
         '
         'DateTimePicker1
         '
+        Me.DateTimePicker1.CustomFormat = "dd/MM/yyyy"
         Me.DateTimePicker1.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.DateTimePicker1.Location = New System.Drawing.Point(209, 26)
         Me.DateTimePicker1.Name = "DateTimePicker1"
