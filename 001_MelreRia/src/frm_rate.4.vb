@@ -15,6 +15,8 @@ Partial Public Class frm_rate
         ' with those values.
         On Error Resume Next
         Panel_Shift_items.Enabled = True
+        ' An edit cancelled with Esc raises no CellEndEdit under Mono: the reload must not save.
+        RemoveHandler DataGridView1.CellValueChanged, AddressOf DataGridView1_cellvaluechanged
 
         DataGridView1.Rows.Clear()
 

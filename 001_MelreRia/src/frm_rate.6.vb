@@ -8,7 +8,8 @@ Partial Public Class frm_rate
 
     ''' <summary>
     ''' This handler has no Handles clause, so it only saves while attached to CellValueChanged.
-    ''' CellEndEdit detaches it, so later value changes write nothing until it is attached again.
+    ''' CellEndEdit and ShowMyRates detach it, so later value changes write nothing until it is
+    ''' attached again.
     ''' </summary>
     Private Sub DataGridView1_cellvaluechanged(sender As Object, e As DataGridViewCellEventArgs)
         Dim currentTab As TabPage = TabControl1.SelectedTab

@@ -229,6 +229,25 @@ Public Class RateBookTests
     End Sub
 
     <Fact>
+    Public Sub EscOnARateBeingEditedSavesNothingWhenAnotherItemIsChosen()
+        Using program As New TestProgram(), form = OpenRates()
+            AddCompany(form, True)
+            ChooseItem(form, form.tab_drip, form.ListBox_drip, "PVC Pipe")
+            Dim rates As String = "SELECT group_concat(item_size || '|' || rate || '|' || sale_rate || '|' || gst) FROM default_rates_trans"
+            Dim before As Object = program.Sql(rates)
+            Dim grid = form.DataGridView1
+            grid.CurrentCell = grid.Rows(0).Cells(3)
+            grid.BeginEdit(True)
+            grid.EditingControl.Text = "999"
+            grid.CancelEdit() ' as Esc does: under Mono no CellEndEdit follows
+            ChooseItem(form, form.tab_sprinkler, form.ListBox_sprinkler, "HDPE Pipe")
+
+            Assert.Empty(program.Driver.Messages)
+            Assert.Equal(before, program.Sql(rates))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub DeletingASizeRemovesItsRate()
         Using program As New TestProgram(), form = OpenRates()
             AddCompany(form, True)
