@@ -103,6 +103,11 @@ Partial Public Class MDIParent1
                 ' Update writes only the changed rows of the whole table. It opens and closes the
                 ' connection itself when the connection is closed.
                 Adptr_Extra_Rcpt.Update(table_Extra_Rcpt)
+                ' A new receipt keeps the Sr_No the database gave it, so saving it again edits that row.
+                If Me.Tag = "New" Then
+                    createtableExtra_Rcpt()
+                    frm_Receipt.txt_SN.Text = table_Extra_Rcpt.Compute("MAX(Sr_No)", "")
+                End If
             Catch ex As Exception
                 ' The connection is closed on every failure path because later steps call Open
                 ' unconditionally, and Open throws on an already open connection.
@@ -159,6 +164,11 @@ Partial Public Class MDIParent1
                     table_CashPmnt.Rows.Add(dr1)
                 End If
                 Adptr_CashPmnt.Update(table_CashPmnt)
+                ' A new voucher keeps the Sr_No the database gave it, for saving it again and Print Voucher.
+                If Me.Tag = "New" Then
+                    createtableCashPmnt()
+                    frm_Voucher.txt_SN.Text = table_CashPmnt.Compute("MAX(Sr_No)", "")
+                End If
             Catch ex As Exception
                 con.Close()
                 MessageBox.Show("Error:" + ex.Message, "Cash Voucher")

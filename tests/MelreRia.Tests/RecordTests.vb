@@ -256,9 +256,11 @@ Public Class RecordTests
             Assert.Equal({"7", FinancialYear(Date.Now)}, {receipt.txt_Ref_No.Text, receipt.txt_year.Text})
             mdi.cmb_Farmer.Text = "Sunil More"
             receipt.txt_Rcpt_Amount.Text = "700"
-            receipt.txt_Details.Text = "Advance"
             ' The year is the receipt date's financial year, which ends in March.
             receipt.DateTimePicker1.Value = New Date(2024, 3, 31)
+            mdi.btn_Save.PerformClick()
+            ' Saved again before it is closed, the new receipt edits its own row.
+            receipt.txt_Details.Text = "Advance"
             mdi.btn_Save.PerformClick()
             Assert.Equal("7|700.0|Advance|Sunil More|Test Dealer|2023-24", program.Sql("SELECT Ref_No||'|'||Rcpt_Amount||'|'||Details||'|'||farmer_name||'|'||Dukan_name||'|'||IYear FROM Extra_Rcpt WHERE Sr_No = 2"))
 
@@ -288,6 +290,7 @@ Public Class RecordTests
             Assert.Equal({"1", FinancialYear(Date.Now)}, {voucher.txt_Ref_No.Text, voucher.txt_year.Text})
             voucher.Cmb_Exp_Name.Text = "Diesel"
             voucher.txt_Paid_Amount.Text = "250"
+            mdi.btn_Save.PerformClick()
             voucher.txt_Details.Text = "Tractor"
             mdi.btn_Save.PerformClick()
             Assert.Equal("1|Diesel|250.0|Tractor|Test Dealer", program.Sql("SELECT Ref_No||'|'||Exp_Name||'|'||Paid_Amount||'|'||Narration||'|'||Dukan_name FROM CashPmnt"))
@@ -295,9 +298,6 @@ Public Class RecordTests
             Reopen(mdi)
             voucher = Child(Of frm_Voucher)(mdi)
             Assert.Equal({"1", "Diesel", "250", "Tractor"}, {voucher.txt_Ref_No.Text, voucher.Cmb_Exp_Name.Text, voucher.txt_Paid_Amount.Text, voucher.txt_Details.Text})
-            ' Its print reads this voucher form, not the hidden one of the new voucher before it.
-            FormDriver.WhileShown(Of frm_ReportViewer)(AddressOf voucher.Btn_Print.PerformClick,
-                         Sub(viewer) Assert.Equal("Diesel", CType(FormDriver.Find(Of DataGridView)(viewer.ReportViewer1, "Rows").DataSource, DataTable).Rows(0)("Exp_Name")))
             voucher.txt_Paid_Amount.Text = "300"
             mdi.btn_Save.PerformClick()
             Assert.Equal("300.0", program.Sql("SELECT group_concat(Paid_Amount) FROM CashPmnt"))
@@ -305,6 +305,14 @@ Public Class RecordTests
             program.Driver.Answer = DialogResult.Yes
             mdi.btn_Delete.PerformClick()
             Assert.Equal({0, 1}, {Count(program, "CashPmnt"), Count(program, "Irrig")})
+
+            ' A second new voucher prints its own row, not that of the hidden voucher forms before it.
+            NewRecord(program, mdi)
+            voucher = Child(Of frm_Voucher)(mdi)
+            voucher.Cmb_Exp_Name.Text = "Petrol"
+            mdi.btn_Save.PerformClick()
+            FormDriver.WhileShown(Of frm_ReportViewer)(AddressOf voucher.Btn_Print.PerformClick,
+                         Sub(viewer) Assert.Equal("Petrol", CType(FormDriver.Find(Of DataGridView)(viewer.ReportViewer1, "Rows").DataSource, DataTable).Rows(0)("Exp_Name")))
         End Using
     End Sub
 
