@@ -135,6 +135,7 @@ Public Class frm_PreReport
     End Sub
     Private Sub FillCombos()
         con.Open()
+        Try
         Me.Cmb_Year.Items.Clear()
         Dim Str As String = "SELECT IYear, COUNT(*) as CountYear FROM Irrig GROUP BY IYear HAVING COUNT(*) > 0"
         Dim cmd As New OleDbCommand(Str, con)
@@ -161,7 +162,9 @@ Public Class frm_PreReport
         ' Setting the index raises Cmb_Company_SelectedIndexChanged, which reads Me.Tag to decide
         ' whether to load items, so Tag must already be set.
         Me.Cmb_Company.SelectedIndex = 0
-        con.Close()
+        Finally
+            con.Close()
+        End Try
     End Sub
 
 
@@ -186,6 +189,7 @@ Public Class frm_PreReport
         ' The report form receives the same Tag, so it can tell which report to build.
         ShowReport.Tag = Me.Tag
         ShowReport.ShowDialog()
+        ShowReport.Dispose()
     End Sub
 
     Private Sub Btn_Close_Click(sender As Object, e As EventArgs) Handles Btn_Close.Click
@@ -353,7 +357,7 @@ Public Class frm_PreReport
                     ' handled: yearn "2024" gives 29 Feb, "2023" gives 28 Feb.
                     L_date = DateAdd(DateInterval.Day, -1, DateAdd(DateInterval.Month, 1, F_date))
                 Case "मार्च"
-                    F_date = CDate(year + "/" + "04/" + "01")
+                    F_date = CDate(yearn + "/" + "03/" + "01")
                     L_date = CDate(yearn + "/" + "03/" + "31")
             End Select
         End If
