@@ -11,10 +11,10 @@ Partial Public Class frm_graph
 
         For a = 0 To Pic_Control.Length - 1
 
-            ' Scanning stops at the first empty slot, so entries after a slot cleared by
-            ' Btn_Delete_Click are not visited.
+            ' Empty slots, such as those cleared by Btn_Delete_Click, are skipped so later
+            ' entries are still visited.
             If Pic_Control(a) Is Nothing Then
-                Exit For
+                Continue For
             End If
 
             ' Each placed symbol takes its image from the matching toolbox picture.
@@ -134,6 +134,7 @@ Partial Public Class frm_graph
             g.DrawRectangle(p, r)
         End If
         g.Dispose()
+        p.Dispose()
 
         PanelSelected.Visible = True
 
@@ -426,6 +427,10 @@ Partial Public Class frm_graph
             If s >= 0 AndAlso s < Shapes.Count Then
                 Shapes.RemoveAt(s)
                 PanelSelected.Visible = False
+                Pic1.Controls.Remove(leftAnchor)
+                Pic1.Controls.Remove(rightAnchor)
+                Pic1.Controls.Remove(topAnchor)
+                Pic1.Controls.Remove(bottomAnchor)
                 leftAnchor = Nothing
                 rightAnchor = Nothing
                 topAnchor = Nothing
