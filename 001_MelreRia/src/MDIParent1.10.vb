@@ -160,10 +160,11 @@ Partial Public Class MDIParent1
             End Using
 
         End If
-        ' The connection is opened here without a Try, so it has to be closed when this point is
-        ' reached. The reader is closed before the connection in both branches.
+        ' The connection is opened here and the Finally below closes it, even when a call
+        ' throws. The reader is closed before the connection in both branches.
         If (Trim(lblTitle.Text) = "सबसिडी प्रकरणे") Or (Trim(lblTitle.Text) = "कोटेशन") Then
             con.Open()
+            Try
             If (Trim(lblTitle.Text) = "सबसिडी प्रकरणे") Then
                 Dim query As String = "SELECT Varsdar1, Varsdar2, crop_age, anaudanaName FROM Irrig WHERE Bill_No = ?"
                 Dim reader3 As OleDbCommand
@@ -193,7 +194,9 @@ Partial Public Class MDIParent1
                 End If
                 dataReader.Close()
             End If
-            con.Close()
+            Finally
+                con.Close()
+            End Try
 
         End If
         ' The quotation grid is filled last, after the connection was closed above, because this
