@@ -12,6 +12,7 @@ Partial Public Class MDIParent1
         ' thread until Load returns.
         Dim loaderThread As New System.Threading.Thread(AddressOf ShowLoaderForm)
         loaderThread.Start()
+        Try
 
         con.Open()
         cmdDealer_Mast.Connection = con
@@ -42,7 +43,7 @@ Partial Public Class MDIParent1
         ' selected.
         If Not cmbDealer.Tag Is Nothing Then
             cmbDealer.SelectedIndex = Val(cmbDealer.Tag)
-        Else
+        ElseIf cmbDealer.Items.Count > 0 Then
             cmbDealer.SelectedIndex = 0
         End If
 
@@ -130,7 +131,9 @@ Partial Public Class MDIParent1
             End If
         End If
         ' Load uses CloseForm to tell the loader form, which runs on its own thread, to close.
-        loaderForm.CloseForm = True
+        Finally
+            loaderForm.CloseForm = True
+        End Try
 
     End Sub
     ''' <summary>
@@ -178,7 +181,7 @@ Partial Public Class MDIParent1
                 cmb_Yojna.SelectedIndex = 0
             End If
         Catch ex As Exception
-
+            con.Close()
         End Try
 
     End Sub
