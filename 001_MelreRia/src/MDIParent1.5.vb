@@ -36,8 +36,9 @@ Partial Public Class MDIParent1
                     For i As Integer = 0 To n
 
                         ' Blank values are skipped. A NULL column gives "" from ToString, so NULL
-                        ' rows are skipped too.
-                        If dst4.Tables("pik").Rows(i).Item("crop_name").ToString <> "" Then
+                        ' rows are skipped too, and so are names already listed (the built-in
+                        ' crops, or an earlier fill of the same form).
+                        If dst4.Tables("pik").Rows(i).Item("crop_name").ToString <> "" AndAlso Not Me.frm_graph.cmb_Pik1.Items.Contains(dst4.Tables("pik").Rows(i).Item("crop_name").ToString) Then
 
                             ' All four crop lists get the same names in the same order.
                             Me.frm_graph.cmb_Pik1.Items.Add(dst4.Tables("pik").Rows(i).Item("crop_name").ToString)
@@ -253,6 +254,7 @@ Partial Public Class MDIParent1
 
                 '------------------Add Supervisor item-------------------------------
 
+                Me.frm_Print.Cmb_filestatus.Items.Clear()
                 Me.frm_Print.Cmb_filestatus.Items.Add("Desk-4 (Supervisor)")
 
                 ' The desk list depends on the scheme chosen when New is pressed. With "पोकरा" the
@@ -426,7 +428,7 @@ Partial Public Class MDIParent1
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show("Error: " & ex.Message, "New ")
         End Try
 
         ' Dealer and scheme are locked only after the lists are filled, because FillCombos reads
