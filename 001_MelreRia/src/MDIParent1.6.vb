@@ -222,6 +222,7 @@ Partial Public Class MDIParent1
                 frm_Bill.DataGridView1.Columns("ItemName").Visible = False
                 frm_Bill.DataGridView1.Columns("size_name").HeaderText = "तपशील"
                 frm_Bill.DataGridView1.Columns("size_name").Width = DGVwidth / 3.5
+                frm_Bill.DataGridView1.Columns("qty").HeaderText = "मी/संख्या"
                 frm_Bill.DataGridView1.Columns("BIS").Visible = False
                 frm_Bill.DataGridView1.Columns("CMLNo").Visible = True
             Else
