@@ -458,7 +458,13 @@ Partial Public Class MDIParent1
             End If
 
             con.Open()
+            Err.Clear()
             Cmd.ExecuteNonQuery()
+            If Err.Number <> 0 Then
+                MessageBox.Show("Error: " & Err.Description, "Delete", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                con.Close()
+                Exit Sub
+            End If
             con.Close()
 
             ' Extra receipts have no linked rows. Every other type also has its linked tables
