@@ -112,6 +112,7 @@ Partial Public Class MDIParent1
                 ' The connection is closed on every failure path because later steps call Open
                 ' unconditionally, and Open throws on an already open connection.
                 con.Close()
+                loaderForm.CloseForm = True
                 MessageBox.Show("Error:" + ex.Message, "Extra Receipt")
                 Return
             End Try
@@ -171,6 +172,7 @@ Partial Public Class MDIParent1
                 End If
             Catch ex As Exception
                 con.Close()
+                loaderForm.CloseForm = True
                 MessageBox.Show("Error:" + ex.Message, "Cash Voucher")
                 Return
             End Try
@@ -477,6 +479,7 @@ Partial Public Class MDIParent1
                     con.Close()
                     ' The message includes the stack trace, serial text and Tag, to show which
                     ' record and which mode failed.
+                    loaderForm.CloseForm = True
                     MessageBox.Show("Error: " & ex.Message & vbCrLf & "Location: " & ex.StackTrace & vbCrLf & "txt_SN: " & txt_SN.Text & vbCrLf & "Me.Tag: " & Me.Tag, "Irrig")
 
                     Return
@@ -558,6 +561,7 @@ Partial Public Class MDIParent1
 
                     Catch ex As Exception
                         con.Close()
+                        loaderForm.CloseForm = True
                         MessageBox.Show("Error:" + ex.Message, "Graph Controls")
                         Return
                     End Try
@@ -653,6 +657,7 @@ Partial Public Class MDIParent1
                             End If
                         Catch ex As Exception
                             con.Close()
+                            loaderForm.CloseForm = True
                             MessageBox.Show("Error:" + ex.Message, "Plot Details 1")
                             Return
                         End Try
@@ -728,6 +733,7 @@ Partial Public Class MDIParent1
                         Catch ex As Exception
 
                             con.Close()
+                            loaderForm.CloseForm = True
                             MessageBox.Show("Error:" + ex.Message, "Plot Details 2")
                             Return
                         End Try
@@ -798,6 +804,7 @@ Partial Public Class MDIParent1
                         Catch ex As Exception
 
                             con.Close()
+                            loaderForm.CloseForm = True
                             MessageBox.Show("Error:" + ex.Message, "Plot Details 3")
                             Return
                         End Try
@@ -866,6 +873,7 @@ Partial Public Class MDIParent1
                             End If
                         Catch ex As Exception
                             con.Close()
+                            loaderForm.CloseForm = True
                             MessageBox.Show("Error:" + ex.Message, "Plot Details 4")
                             Return
                         End Try
@@ -935,6 +943,7 @@ Partial Public Class MDIParent1
                             End If
                         Catch ex As Exception
                             con.Close()
+                            loaderForm.CloseForm = True
                             MessageBox.Show("Error:" + ex.Message, "Plot Details 4")
                             Return
                         End Try
@@ -1005,6 +1014,7 @@ Partial Public Class MDIParent1
                             End If
                         Catch ex As Exception
                             con.Close()
+                            loaderForm.CloseForm = True
                             MessageBox.Show("Error:" + ex.Message, "Plot Details 4")
                             Return
                         End Try
@@ -1047,6 +1057,7 @@ Partial Public Class MDIParent1
                         Next
                     Catch ex As Exception
                         con.Close()
+                        loaderForm.CloseForm = True
                         MessageBox.Show("Error:" + ex.Message, "Varasdar")
                         Return
                     End Try
@@ -1083,6 +1094,7 @@ Partial Public Class MDIParent1
                         Next
                     Catch ex As Exception
                         con.Close()
+                        loaderForm.CloseForm = True
                         MessageBox.Show("Error:" + ex.Message, "Varasdar")
                         Return
                     End Try
@@ -1114,7 +1126,7 @@ Partial Public Class MDIParent1
                             End Using
 
                         End If
-                    Catch ex As OleDbException
+                    Catch ex As Exception
                         MessageBox.Show(ex.Message, "PicPhoto Save")
                     End Try
                 End If
@@ -1185,7 +1197,7 @@ Partial Public Class MDIParent1
 
                         End If
 
-                    Catch ex As OleDbException
+                    Catch ex As Exception
                         MessageBox.Show(ex.Message, "PicPhoto Save")
                     End Try
                 End If
@@ -1246,6 +1258,7 @@ Partial Public Class MDIParent1
                         End If
                     Catch ex As Exception
                         con.Close()
+                        loaderForm.CloseForm = True
                         MessageBox.Show("Error:" + ex.Message, "Receipt")
                         Return
                     End Try
@@ -1353,6 +1366,7 @@ Partial Public Class MDIParent1
                     Next
                 Catch ex As Exception
                     con.Close()
+                    loaderForm.CloseForm = True
                     MessageBox.Show("Error:" + ex.Message, "Bill")
                     Return
                 End Try
