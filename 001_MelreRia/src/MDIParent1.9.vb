@@ -58,7 +58,7 @@ Partial Public Class MDIParent1
                         End If
                     Next
                     Dim tmpBillChar As String = ""
-                    If ind > 0 Then
+                    If ind >= 0 Then
                         tmpBillChar = strBillNo.Substring(0, ind + 1)
                     End If
                     Dim billing As Integer = strBillNo.Substring(ind + 1)
@@ -73,7 +73,7 @@ Partial Public Class MDIParent1
                         ' Kept after cmb_SetType is assigned, so setwisesetting sees the loaded
                         ' set type.
                         setwisesetting()
-                        frm_Bill.DateTimePicker1.Value = !IDate
+                        If Me.Tag <> "New" Then frm_Bill.DateTimePicker1.Value = !IDate
                     Else
                         If Me.Tag = "Open" Then
                             txtStringBillNo.Text = tmpBillChar
@@ -141,7 +141,7 @@ Partial Public Class MDIParent1
                             End If
 
                             ' A stored dripper count of 0 shows as 2.
-                            If IsDBNull(!Driper_Type) Or !Driper_per_Plant = 0 Then
+                            If IsDBNull(!Driper_per_Plant) Or !Driper_per_Plant = 0 Then
                                 frm_graph.Num_Dripper1.Text = "2"
                             Else
                                 frm_graph.Num_Dripper1.Text = !Driper_per_Plant
@@ -481,7 +481,7 @@ Partial Public Class MDIParent1
                 ' The bytes are read into memory instead of using Image.FromFile, so the picture
                 ' box does not keep the file open.
                 Using ms As New MemoryStream(System.IO.File.ReadAllBytes(strPicFilePath))
-                    Dim PicPhoto As System.Drawing.Image = System.Drawing.Image.FromStream(ms)
+                    Dim PicPhoto As System.Drawing.Image = New System.Drawing.Bitmap(System.Drawing.Image.FromStream(ms))
                     frm_Bill.PicPhoto.Image = PicPhoto
                 End Using
             Else
@@ -493,7 +493,7 @@ Partial Public Class MDIParent1
             strPicFilePath = appPath & "\" & Trim(txt_SN.Text) & "\" & "photo.jpg"
             If System.IO.File.Exists(strPicFilePath) Then
                 Using ms As New MemoryStream(System.IO.File.ReadAllBytes(strPicFilePath))
-                    Dim PicPhoto As System.Drawing.Image = System.Drawing.Image.FromStream(ms)
+                    Dim PicPhoto As System.Drawing.Image = New System.Drawing.Bitmap(System.Drawing.Image.FromStream(ms))
                     frm_Print.PicPhoto.Image = PicPhoto
                 End Using
             Else
@@ -505,7 +505,7 @@ Partial Public Class MDIParent1
             strPic2FilePath = appPath & "\" & Trim(txt_SN.Text) & "\" & "tapasaniphoto.jpg"
             If System.IO.File.Exists(strPic2FilePath) Then
                 Using ms As New MemoryStream(System.IO.File.ReadAllBytes(strPic2FilePath))
-                    Dim Pic2Photo As System.Drawing.Image = System.Drawing.Image.FromStream(ms)
+                    Dim Pic2Photo As System.Drawing.Image = New System.Drawing.Bitmap(System.Drawing.Image.FromStream(ms))
                     ' The same Image instance is shown in both boxes.
                     frm_Print.PictureBox2.Image = Pic2Photo
                     frm_Print.PictureBox3.Image = Pic2Photo
@@ -518,7 +518,7 @@ Partial Public Class MDIParent1
             strPic3FilePath = appPath & "\" & Trim(txt_SN.Text) & "\" & "tapasaniphoto2.jpg"
             If System.IO.File.Exists(strPic3FilePath) Then
                 Using ms As New MemoryStream(System.IO.File.ReadAllBytes(strPic3FilePath))
-                    Dim Pic3Photo As System.Drawing.Image = System.Drawing.Image.FromStream(ms)
+                    Dim Pic3Photo As System.Drawing.Image = New System.Drawing.Bitmap(System.Drawing.Image.FromStream(ms))
                     frm_Print.PictureBox4.Image = Pic3Photo
                     frm_Print.PictureBox5.Image = Pic3Photo
                 End Using
@@ -530,7 +530,7 @@ Partial Public Class MDIParent1
             strPic4FilePath = appPath & "\" & Trim(txt_SN.Text) & "\" & "tapasaniphoto3.jpg"
             If System.IO.File.Exists(strPic4FilePath) Then
                 Using ms As New MemoryStream(System.IO.File.ReadAllBytes(strPic4FilePath))
-                    Dim Pic4Photo As System.Drawing.Image = System.Drawing.Image.FromStream(ms)
+                    Dim Pic4Photo As System.Drawing.Image = New System.Drawing.Bitmap(System.Drawing.Image.FromStream(ms))
                     frm_Print.PictureBox6.Image = Pic4Photo
                     frm_Print.PictureBox7.Image = Pic4Photo
 
