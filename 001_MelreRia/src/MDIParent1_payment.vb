@@ -426,7 +426,7 @@ Partial Public Class MDIParent1
                     If Not row("dist") Is DBNull.Value Then cmb_Dist.Text = row("dist")
                     If Not row("FarmerMobile") Is DBNull.Value Then txt_Mob.Text = row("FarmerMobile")
                     ' Aadhaar is filled only when its box is shown for the current set type.
-                    If txt_Adharno.Visible Then txt_Adharno.Text = row("AdharCardNo")
+                    If txt_Adharno.Visible Then txt_Adharno.Text = row("AdharCardNo").ToString()
 
                 End With
             End If
@@ -450,7 +450,7 @@ Partial Public Class MDIParent1
 
             txt_PurGSTN.Text = ""
             With row
-                txt_PurGSTN.Text = row("Pur_Party_GSTN")
+                txt_PurGSTN.Text = row("Pur_Party_GSTN").ToString()
             End With
         End If
     End Sub
