@@ -29,6 +29,7 @@ Partial Public Class frm_Bill
         ' Fill appends rows. Clearing first stops a reload from duplicating companies and rates.
         defaultRatesTransTable.Rows.Clear()
         defaultCompanyTransTable.Rows.Clear()
+        defaultItemsTransTable.Rows.Clear()
 
         ' The connection is opened once for all three fills. Fill leaves an already-open
         ' connection open, so all three run on one connection.
