@@ -431,10 +431,11 @@ Partial Public Class frm_Bill
                     amount = amount - cat2discp
                     Dim cat3discp As Double
                     If newFinalDiscp2 = 0 Then
-                        cat3discp = Val(txt_discount_tot2.Text)
+                        cat3discp = Val(txt_discount_tot2.Text) * (amount + cat2discp) / princamount
                     Else
                         cat3discp = amount * newFinalDiscp2 / 100
                     End If
+                    amount = amount - cat3discp
 
                     If mdiForm IsNot Nothing AndAlso mdiForm.lblTitle IsNot Nothing Then
 

@@ -160,7 +160,9 @@ Public Class BillTests
             Assert.Equal("102.00", bill.txt_cgst.Text)
             Assert.Equal("1904.00", bill.txt_net_tot.Text)
             bill.txt_discount_tot2.Text = "100"
-            Assert.Equal("1804.00", bill.txt_net_tot.Text)
+            ' The second discount also comes off the GST base: 1100 at 12% gives 66 + 30 each.
+            Assert.Equal("96.00", bill.txt_cgst.Text)
+            Assert.Equal("1792.00", bill.txt_net_tot.Text)
         End Using
     End Sub
 
