@@ -14,6 +14,7 @@ Partial Public Class frm_graph
         Dim MyPen3 As Pen = New System.Drawing.Pen(Color.Black, 2)
         MyPen3.DashStyle = Drawing2D.DashStyle.Dash
         Dim MyPen4 As Pen = New System.Drawing.Pen(Color.Black, 2)
+        Dim MyFont As Font = New System.Drawing.Font("Arial Unicode MS", 10, FontStyle.Bold)
         ' Tag holds this box's index into Duplicatecntrl. Only the Name of that entry is used.
         ' "Oppo" marks a line from bottom-left to top-right, or from top-right to bottom-left for
         ' vertical items. For text items the Name is the text drawn.
@@ -156,7 +157,7 @@ Partial Public Class frm_graph
                     e.Graphics.DrawLine(MyPen3, myPictureBox.Width, 5, 0, myPictureBox.Height - 5)
                     ' The two short strokes form the arrowhead at the line's left end.
                     e.Graphics.DrawLine(MyPen3, 0, myPictureBox.Height - 5, 5, myPictureBox.Height - 10)
-                    e.Graphics.DrawLine(MyPen3, 0, myPictureBox.Height - 5, 5, myPictureBox.Height + 5)
+                    e.Graphics.DrawLine(MyPen3, 0, myPictureBox.Height - 5, 5, myPictureBox.Height - 0)
                 Else
                     e.Graphics.DrawLine(MyPen3, 0, 5, myPictureBox.Width, myPictureBox.Height - 5)
                     e.Graphics.DrawLine(MyPen3, 0, 5, 5, 0)
@@ -202,8 +203,8 @@ Partial Public Class frm_graph
                 If Duplicatecntrl(myPictureBoxIndex).Name = "Oppo" Then
                     e.Graphics.DrawLine(MyPen3, myPictureBox.Width, 5, 5, myPictureBox.Height - 5)
                     ' The shaft is dashed (MyPen3) and the arrowhead solid (MyPen4).
-                    e.Graphics.DrawLine(MyPen4, myPictureBox.Width - 5, 5, myPictureBox.Width - 10, 0)
-                    e.Graphics.DrawLine(MyPen4, myPictureBox.Width - 5, 5, myPictureBox.Width - 10, 10)
+                    e.Graphics.DrawLine(MyPen4, myPictureBox.Width, 5, myPictureBox.Width - 5, 0)
+                    e.Graphics.DrawLine(MyPen4, myPictureBox.Width, 5, myPictureBox.Width - 5, 10)
                 Else
                     e.Graphics.DrawLine(MyPen3, 0, 5, myPictureBox.Width, myPictureBox.Height - 5)
                     e.Graphics.DrawLine(MyPen4, myPictureBox.Width, myPictureBox.Height - 5, myPictureBox.Width - 5, myPictureBox.Height - 0)
@@ -309,19 +310,21 @@ Partial Public Class frm_graph
         If myPictureBox.Name = "MyText" Then
             ' For text items, the Name of the matching Duplicatecntrl entry is the label text.
             Dim bg As String = Duplicatecntrl(myPictureBoxIndex).Name
-            e.Graphics.DrawString(bg, New Font("Arial Unicode MS", 10, FontStyle.Bold), Brushes.Black, 1, 1)
+            e.Graphics.DrawString(bg, MyFont, Brushes.Black, 1, 1)
         End If
         If myPictureBox.Name = "akshansh" Then
             Dim bg As String = Duplicatecntrl(myPictureBoxIndex).Name
-            e.Graphics.DrawString(bg, New Font("Arial Unicode MS", 10, FontStyle.Bold), Brushes.Black, 1, 1)
+            e.Graphics.DrawString(bg, MyFont, Brushes.Black, 1, 1)
         End If
         If myPictureBox.Name = "rekhansh" Then
             Dim bg As String = Duplicatecntrl(myPictureBoxIndex).Name
-            e.Graphics.DrawString(bg, New Font("Arial Unicode MS", 10, FontStyle.Bold), Brushes.Black, 1, 1)
+            e.Graphics.DrawString(bg, MyFont, Brushes.Black, 1, 1)
         End If
         MyPen1.Dispose()
         MyPen2.Dispose()
         MyPen3.Dispose()
+        MyPen4.Dispose()
+        MyFont.Dispose()
     End Sub
 
 
