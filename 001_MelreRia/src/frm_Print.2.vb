@@ -24,6 +24,7 @@ Partial Public Class frm_Print
         Panel_Print.Controls.Clear()
 
         conreports.Open()
+        Try
         cmd.Connection = conreports
         If mdiForm.cmb_SetType.Text = "" Then
             ' An empty set type falls back to "ठिबक", so the query still has a Set_Type to match.
@@ -51,7 +52,9 @@ Partial Public Class frm_Print
         ' RecCount is the last row index. With no rows it is -1, so the clearing loop and the
         ' button loop both run zero times.
         RecCount = ds.Tables("Reports_Mast").Rows.Count() - 1
-        conreports.Close()
+        Finally
+            conreports.Close()
+        End Try
         ' One slot per report button.
         ReDim Preserve Btn_Pages(RecCount)
 
@@ -168,6 +171,7 @@ Partial Public Class frm_Print
         Frm.Text = btn.Text
         Frm.Tag = btn.Tag
         Frm.ShowDialog()
+        Frm.Dispose()
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
@@ -253,16 +257,17 @@ Partial Public Class frm_Print
         ' SQL query to retrieve data
         Dim query As String
         Dim queryParams As New List(Of String)
-        ' Only three set types take the fixed group here, against six in createprintbuttons. This
-        ' branch has no scheme filter, so it lists rows from every scheme.
-        If mdiForm.cmb_SetType.Text = "पॉवर विडर" Or mdiForm.cmb_SetType.Text = "स्प्रे-पंप" Or mdiForm.cmb_SetType.Text = "पॉवर टिलर" Then
-            query = "SELECT ReportTitle, On_Off, Effect1, EffectOn_Off1, Effect2, EffectOn_Off2, Effect3, EffectOn_Off3 FROM Reports_Mast WHERE Set_Type='पॉवर टिलर' or Set_Type='पॉवर विडर' or Set_Type='यांत्रिकीकरण' order by Sr_No"
+        ' The same six set types as in createprintbuttons take the fixed group here, filtered by
+        ' the scheme.
+        If mdiForm.cmb_SetType.Text = "पॉवर विडर" Or mdiForm.cmb_SetType.Text = "स्प्रे-पंप" Or mdiForm.cmb_SetType.Text = "पॉवर टिलर" _
+                              Or mdiForm.cmb_SetType.Text = "टोकन यंत्र" Or mdiForm.cmb_SetType.Text = "कुट्टी यंत्र" Or mdiForm.cmb_SetType.Text = "चाफ कटर" Then
+            query = "SELECT ReportTitle, On_Off, Effect1, EffectOn_Off1, Effect2, EffectOn_Off2, Effect3, EffectOn_Off3 FROM Reports_Mast WHERE yojna=? AND (Set_Type='पॉवर टिलर' or Set_Type='पॉवर विडर' or Set_Type='स्प्रे-पंप' or Set_Type='यांत्रिकीकरण') order by Sr_No"
+            queryParams.Add(mdiForm.cmb_Yojna.Text)
         Else
             query = "SELECT ReportTitle, On_Off, Effect1, EffectOn_Off1, Effect2, EffectOn_Off2, Effect3, EffectOn_Off3 FROM Reports_Mast WHERE yojna=? AND (Set_Type=? OR Set_Type='Common') order by Sr_No"
             queryParams.Add(mdiForm.cmb_Yojna.Text)
-            ' The set type is passed as shown, without the drip default that createprintbuttons
-            ' applies to an empty value.
-            queryParams.Add(mdiForm.cmb_SetType.Text)
+            ' An empty set type falls back to "ठिबक", as in createprintbuttons.
+            queryParams.Add(If(mdiForm.cmb_SetType.Text = "", "ठिबक", mdiForm.cmb_SetType.Text))
         End If
 
         ' Create the database command
@@ -361,7 +366,11 @@ Partial Public Class frm_Print
         ofd.Filter = "Image Files (*.bmp;*.jpg;*.jpeg,*.png)|*.bmp;*.jpg;*.jpeg;*.png"
         If ofd.ShowDialog = DialogResult.OK Then
             ' Image.FromFile keeps the file open until the image is disposed.
-            PicPhoto.Image = Image.FromFile(ofd.FileName)
+            Dim oldImage As Image = PicPhoto.Image
+            Using img As Image = Image.FromFile(ofd.FileName)
+                PicPhoto.Image = New Bitmap(img)
+            End Using
+            If oldImage IsNot Nothing Then oldImage.Dispose()
         End If
     End Sub
 
@@ -384,6 +393,7 @@ Partial Public Class frm_Print
         Frm.Text = btn.Text
         Frm.Tag = btn.Tag
         Frm.ShowDialog()
+        Frm.Dispose()
     End Sub
 
     Private Sub Btn_DealerAgreement_Click(sender As Object, e As EventArgs) Handles Btn_DealerAgreement.Click
@@ -394,6 +404,7 @@ Partial Public Class frm_Print
         Frm.Text = btn.Text
         Frm.Tag = btn.Tag
         Frm.ShowDialog()
+        Frm.Dispose()
     End Sub
 
     Private Sub Btn_SetActive_Click(sender As Object, e As EventArgs) Handles Btn_SetActive.Click
@@ -404,6 +415,7 @@ Partial Public Class frm_Print
         Frm.Text = btn.Text
         Frm.Tag = btn.Tag
         Frm.ShowDialog()
+        Frm.Dispose()
     End Sub
 
     Private Sub BtnServiceCoupan_Click(sender As Object, e As EventArgs) Handles BtnServiceCoupan.Click
@@ -413,15 +425,22 @@ Partial Public Class frm_Print
         Frm.Text = btn.Text
         Frm.Tag = btn.Tag
         Frm.ShowDialog()
+        Frm.Dispose()
     End Sub
 
     Private Sub PictureBox2_Click(sender As Object, e As EventArgs) Handles PictureBox2.Click
         Dim ofd As New OpenFileDialog
         ofd.Filter = "Image Files (*.bmp;*.jpg;*.jpeg,*.png)|*.bmp;*.jpg;*.jpeg;*.png"
         If ofd.ShowDialog = DialogResult.OK Then
-            ' The file is loaded twice, so the two picture boxes hold separate Image objects.
-            PictureBox2.Image = Image.FromFile(ofd.FileName)
-            PictureBox3.Image = Image.FromFile(ofd.FileName)
+            ' The file is read once and copied twice, so the two picture boxes hold separate Image objects.
+            Dim oldImage2 As Image = PictureBox2.Image
+            Dim oldImage3 As Image = PictureBox3.Image
+            Using img As Image = Image.FromFile(ofd.FileName)
+                PictureBox2.Image = New Bitmap(img)
+                PictureBox3.Image = New Bitmap(img)
+            End Using
+            If oldImage2 IsNot Nothing Then oldImage2.Dispose()
+            If oldImage3 IsNot Nothing Then oldImage3.Dispose()
 
         End If
     End Sub
@@ -430,8 +449,14 @@ Partial Public Class frm_Print
         Dim ofd As New OpenFileDialog
         ofd.Filter = "Image Files (*.bmp;*.jpg;*.jpeg,*.png)|*.bmp;*.jpg;*.jpeg;*.png"
         If ofd.ShowDialog = DialogResult.OK Then
-            PictureBox4.Image = Image.FromFile(ofd.FileName)
-            PictureBox5.Image = Image.FromFile(ofd.FileName)
+            Dim oldImage4 As Image = PictureBox4.Image
+            Dim oldImage5 As Image = PictureBox5.Image
+            Using img As Image = Image.FromFile(ofd.FileName)
+                PictureBox4.Image = New Bitmap(img)
+                PictureBox5.Image = New Bitmap(img)
+            End Using
+            If oldImage4 IsNot Nothing Then oldImage4.Dispose()
+            If oldImage5 IsNot Nothing Then oldImage5.Dispose()
         End If
     End Sub
 
@@ -439,8 +464,14 @@ Partial Public Class frm_Print
         Dim ofd As New OpenFileDialog
         ofd.Filter = "Image Files (*.bmp;*.jpg;*.jpeg,*.png)|*.bmp;*.jpg;*.jpeg;*.png"
         If ofd.ShowDialog = DialogResult.OK Then
-            PictureBox6.Image = Image.FromFile(ofd.FileName)
-            PictureBox7.Image = Image.FromFile(ofd.FileName)
+            Dim oldImage6 As Image = PictureBox6.Image
+            Dim oldImage7 As Image = PictureBox7.Image
+            Using img As Image = Image.FromFile(ofd.FileName)
+                PictureBox6.Image = New Bitmap(img)
+                PictureBox7.Image = New Bitmap(img)
+            End Using
+            If oldImage6 IsNot Nothing Then oldImage6.Dispose()
+            If oldImage7 IsNot Nothing Then oldImage7.Dispose()
 
         End If
     End Sub
