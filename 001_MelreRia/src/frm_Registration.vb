@@ -355,6 +355,9 @@ Public Class frm_Registration
             End Try
 
             .Item("folder_loc") = appPath
+            For Each drCnt As DataRow In table_Dealer.Rows
+                drCnt("cnt") = 0
+            Next
             .Item("cnt") = 1
         End With
         Try
@@ -398,7 +401,7 @@ Public Class frm_Registration
 
             End If
 
-        Catch ex As OleDb.OleDbException
+        Catch ex As Exception
 
             MessageBox.Show(ex.Message, "Logo Save")
 
@@ -569,16 +572,20 @@ Public Class frm_Registration
         signmytime = appPath + "\" + txtDealer.Text + "\sign.jpg"
         If IO.File.Exists(logomytime) Then
             Using ms = New IO.MemoryStream(IO.File.ReadAllBytes(logomytime))
-                Dim myimage As Image = Bitmap.FromStream(ms)
-                PicLogo.Image = myimage
+                Using srcimage As Image = Bitmap.FromStream(ms)
+                    Dim myimage As Image = New Bitmap(srcimage)
+                    PicLogo.Image = myimage
+                End Using
             End Using
         Else
             PicLogo.Image = Nothing
         End If
         If IO.File.Exists(signmytime) Then
             Using ms = New IO.MemoryStream(IO.File.ReadAllBytes(signmytime))
-                Dim myimage As Image = Bitmap.FromStream(ms)
-                PicSign.Image = myimage
+                Using srcimage As Image = Bitmap.FromStream(ms)
+                    Dim myimage As Image = New Bitmap(srcimage)
+                    PicSign.Image = myimage
+                End Using
             End Using
         Else
             PicSign.Image = Nothing
@@ -710,6 +717,7 @@ Public Class frm_Registration
         CheckBox2.Checked = False
         CheckPrinthead.Checked = False
         CheckComposition.Checked = False
+        CheckHsn.Checked = False
 
         CheckBox1.Enabled = True
         CheckBox2.Enabled = True
@@ -723,7 +731,9 @@ Public Class frm_Registration
         Dim dialog As New OpenFileDialog
         dialog.Filter = "Image Files (*.bmp;*.jpg;*.jpeg,*.png)|*.bmp;*.jpg;*.jpeg;*.png"
         If dialog.ShowDialog() = DialogResult.OK Then
-            Me.PicLogo.Image = Image.FromFile(dialog.FileName)
+            Using ms As New IO.MemoryStream(IO.File.ReadAllBytes(dialog.FileName)), srcimage As Image = Image.FromStream(ms)
+                Me.PicLogo.Image = New Bitmap(srcimage)
+            End Using
         End If
 
     End Sub
@@ -1048,7 +1058,9 @@ Public Class frm_Registration
         Dim dialog As New OpenFileDialog
         dialog.Filter = "Image Files (*.bmp;*.jpg;*.jpeg,*.png)|*.bmp;*.jpg;*.jpeg;*.png"
         If dialog.ShowDialog() = DialogResult.OK Then
-            Me.PicSign.Image = Image.FromFile(dialog.FileName)
+            Using ms As New IO.MemoryStream(IO.File.ReadAllBytes(dialog.FileName)), srcimage As Image = Image.FromStream(ms)
+                Me.PicSign.Image = New Bitmap(srcimage)
+            End Using
         End If
 
     End Sub
