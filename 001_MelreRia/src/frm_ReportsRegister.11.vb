@@ -18,11 +18,11 @@ Partial Public Class frm_ReportsRegister
 
         ' Jet reads #...# date literals in month/day order, which is why this format is used
         ' rather than dd/MM.
-        Dim FromDate = Format(frm_PreReport.DateTimePicker1.Value, "MM/dd/yyyy")
-        ' BETWEEN is inclusive at both ends, so ending at midnight after the chosen date takes in
-        ' every time on that date. A row stamped exactly at that midnight is also included.
+        Dim FromDate = frm_PreReport.DateTimePicker1.Value.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture)
+        ' The range stops before midnight after the chosen date, so it takes in every time on
+        ' that date and nothing from the next day.
         Dim ToDt As Date = frm_PreReport.DateTimePicker2.Value.AddDays(1.0)
-        Dim ToDate = Format(ToDt, "MM/dd/yyyy")
+        Dim ToDate = ToDt.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture)
 
         ' Filling from Report2 gives Table_Report the FieldN, Dt and SN columns that the rows
         ' below write to.
@@ -41,7 +41,7 @@ Partial Public Class frm_ReportsRegister
 
         SqlStr_Irrig = "SELECT Irrig.Pur_Party, Irrig.BillNo, Irrig.IDate, Bill.Qty " _
         & "FROM Irrig LEFT JOIN Bill ON Irrig.Bill_No = Bill.Bill_No  " _
-        & "WHERE Irrig.Dukan_name=? and Irrig.IDate between #" + FromDate + "# and #" + ToDate + "# and Irrig.ProjectType = 'खरेदी डिलीव्हरी चलन' " _
+        & "WHERE Irrig.Dukan_name=? and Irrig.IDate >= #" + FromDate + "# and Irrig.IDate < #" + ToDate + "# and Irrig.ProjectType = 'खरेदी डिलीव्हरी चलन' " _
         & " and Bill.Item_Name=?" _
         & " and Bill.Comp_Name=?"
 
@@ -77,7 +77,7 @@ Partial Public Class frm_ReportsRegister
         SqlStr_Retail = "SELECT Irrig.farmer_name, Irrig.Village, Irrig.taluka, Irrig.tot_areaunder_drip_irr, Irrig.BillNo, Irrig.IDate, Irrig.ProjectType, " _
         & " Bill.Qty " _
         & "FROM Irrig LEFT JOIN Bill ON Irrig.Bill_No = Bill.Bill_No  " _
-        & "WHERE Irrig.Dukan_name=? and Irrig.IDate between #" + FromDate + "# and #" + ToDate + "#"
+        & "WHERE Irrig.Dukan_name=? and Irrig.IDate >= #" + FromDate + "# and Irrig.IDate < #" + ToDate + "#"
         If frm_PreReport.ChkbIncRetailSale.Checked = True Then
             SqlStr_Retail += " and (Irrig.ProjectType = 'सबसिडी प्रकरणे' or Irrig.ProjectType = 'किरकोळ विक्री' )"
         Else
@@ -126,9 +126,9 @@ Partial Public Class frm_ReportsRegister
     ''' balances per category.
     ''' </summary>
     Private Sub StockReport28()
-        Dim FromDate = Format(frm_PreReport.DateTimePicker1.Value, "MM/dd/yyyy")
+        Dim FromDate = frm_PreReport.DateTimePicker1.Value.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture)
         Dim ToDt As Date = frm_PreReport.DateTimePicker2.Value.AddDays(1.0)
-        Dim ToDate = Format(ToDt, "MM/dd/yyyy")
+        Dim ToDate = ToDt.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture)
 
 
         Dim SqlStr As String = "select * FROM Report2"
@@ -158,7 +158,7 @@ Partial Public Class frm_ReportsRegister
         " or Bill.Item_Name LIKE '%Dripper%' or Bill.Item_Name LIKE '%ड्रीपर%', Bill.Qty, 0)), " & _
         "SUM(IIF(Bill.Item_Name LIKE '%Filter%' or Bill.Item_Name LIKE '%फिल्टर%', Bill.Qty, 0)) " & _
         "FROM Irrig LEFT JOIN Bill ON Irrig.Bill_No = Bill.Bill_No  " & _
-        "WHERE Irrig.Dukan_name=? and Irrig.IDate between #" + FromDate + "# and #" + ToDate + "#"
+        "WHERE Irrig.Dukan_name=? and Irrig.IDate >= #" + FromDate + "# and Irrig.IDate < #" + ToDate + "#"
         ' When checked, non-ISI challans are included; when unchecked, only rows with nonisiOn=0
         ' are kept.
         If frm_PreReport.ChkbNonISI.Checked = True Then
@@ -219,7 +219,7 @@ Partial Public Class frm_ReportsRegister
        " or Bill.Item_Name LIKE '%Dripper%' or Bill.Item_Name LIKE '%ड्रीपर%', Bill.Qty, 0)), " & _
        "SUM(IIF(Bill.Item_Name LIKE '%Filter%' or Bill.Item_Name LIKE '%फिल्टर%', Bill.Qty, 0)) " & _
        "FROM Irrig LEFT JOIN Bill ON Irrig.Bill_No = Bill.Bill_No  " & _
-       "WHERE Irrig.Dukan_name=? and Irrig.IDate between #" + FromDate + "# and #" + ToDate + "#"
+       "WHERE Irrig.Dukan_name=? and Irrig.IDate >= #" + FromDate + "# and Irrig.IDate < #" + ToDate + "#"
         If frm_PreReport.ChkbNonISI.Checked = True Then
             If frm_PreReport.ChkbIncRetailSale.Checked = True Then
                 SqlStr_Retail += " and (Irrig.ProjectType = 'सबसिडी प्रकरणे' or Irrig.ProjectType = 'किरकोळ विक्री' )"
