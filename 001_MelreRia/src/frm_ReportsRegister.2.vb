@@ -98,11 +98,11 @@ Partial Public Class frm_ReportsRegister
 
         If Me.Tag.ToString.Contains("अनुदान प्रस्ताव यादी") Or Me.Tag = "परिशिष्ट - ९" Or Me.Tag = "परिशिष्ट - २२" Then
             Dim whereParams As New List(Of OleDb.OleDbParameter)
-            ' The upper bound is the To date plus one day with <=, so rows stamped at any time on
-            ' the To date are included, as are rows at exactly midnight of the next day. Dates go
+            ' The upper bound is the To date plus one day with <, so rows stamped at any time on
+            ' the To date are included, but not rows of the next day. Dates go
             ' into # literals as yyyy-MM-dd so the query does not depend on the machine's date
             ' format.
-            whereclause = "SELECT * FROM Irrig WHERE IDate >= #" & Me.frm_PreReport.DateTimePicker1.Value.ToString("yyyy-MM-dd") & "# AND IDate <= #" & Me.frm_PreReport.DateTimePicker2.Value.AddDays(1).ToString("yyyy-MM-dd") & "# and ProjectType='सबसिडी प्रकरणे' and Dukan_name=?"
+            whereclause = "SELECT * FROM Irrig WHERE IDate >= #" & Me.frm_PreReport.DateTimePicker1.Value.ToString("yyyy-MM-dd") & "# AND IDate < #" & Me.frm_PreReport.DateTimePicker2.Value.AddDays(1).ToString("yyyy-MM-dd") & "# and ProjectType='सबसिडी प्रकरणे' and Dukan_name=?"
             whereParams.Add(New OleDb.OleDbParameter("@Dukan_name", mdiForm.cmbDealer.Text))
 
             ' Each filter applies only when its group box is visible on frm_PreReport and its
@@ -226,10 +226,10 @@ Partial Public Class frm_ReportsRegister
             ' Extra receipts come from Extra_Rcpt and are filtered on RDate and dealer only. The
             ' set-type filter below applies only to Irrig rows.
             If Me.Tag = "एक्स्ट्रा जमा पावती रजिस्टर" Then
-                whereclause = "SELECT * FROM Extra_Rcpt WHERE RDate >= #" & Me.frm_PreReport.DateTimePicker1.Value.ToString("yyyy-MM-dd") & "# AND RDate <= #" & Me.frm_PreReport.DateTimePicker2.Value.AddDays(1).ToString("yyyy-MM-dd") & "# and Dukan_name=?"
+                whereclause = "SELECT * FROM Extra_Rcpt WHERE RDate >= #" & Me.frm_PreReport.DateTimePicker1.Value.ToString("yyyy-MM-dd") & "# AND RDate < #" & Me.frm_PreReport.DateTimePicker2.Value.AddDays(1).ToString("yyyy-MM-dd") & "# and Dukan_name=?"
                 whereParams.Add(New OleDb.OleDbParameter("@Dukan_name", mdiForm.cmbDealer.Text))
             Else
-                whereclause = "SELECT * FROM Irrig WHERE IDate >= #" & Me.frm_PreReport.DateTimePicker1.Value.ToString("yyyy-MM-dd") & "# AND IDate <= #" & Me.frm_PreReport.DateTimePicker2.Value.AddDays(1).ToString("yyyy-MM-dd") & "# and Dukan_name=?"
+                whereclause = "SELECT * FROM Irrig WHERE IDate >= #" & Me.frm_PreReport.DateTimePicker1.Value.ToString("yyyy-MM-dd") & "# AND IDate < #" & Me.frm_PreReport.DateTimePicker2.Value.AddDays(1).ToString("yyyy-MM-dd") & "# and Dukan_name=?"
                 whereParams.Add(New OleDb.OleDbParameter("@Dukan_name", mdiForm.cmbDealer.Text))
 
                 If Me.Tag = "कोटेशन रजिस्टर" Then
