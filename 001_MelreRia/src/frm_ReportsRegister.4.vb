@@ -6,10 +6,10 @@ Partial Public Class frm_ReportsRegister
 
         ' Access date literals between # marks are read month first, hence MM/dd/yyyy whatever the
         ' machine's locale.
-        Dim Date1 As String = Format(frm_PreReport.DateTimePicker1.Value, "MM/dd/yyyy")
-        ' One day is added so that entries stamped later on the end date fall in range. BETWEEN is
-        ' inclusive, so an entry at midnight of the following day also matches.
-        Dim Date2 As String = Format(frm_PreReport.DateTimePicker2.Value.AddDays(1), "MM/dd/yyyy")
+        Dim Date1 As String = frm_PreReport.DateTimePicker1.Value.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture)
+        ' One day is added so that entries stamped later on the end date fall in range; that
+        ' following day is an exclusive bound.
+        Dim Date2 As String = frm_PreReport.DateTimePicker2.Value.AddDays(1).ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture)
         Dim cmd As OleDb.OleDbCommand
 
         ' Report2 is emptied first, so it holds only this run's subsidy cases.
@@ -26,10 +26,10 @@ Partial Public Class frm_ReportsRegister
         If frm_PreReport.Cmb_Company.Text <> "सर्व" Then
 
             SQL = "INSERT INTO Report2 (Field1, Field2, Field3, Field4, Field5, Field6, Field7,  Field16, Field8, Field9) SELECT Irrig.farmer_name, Irrig.Village, Irrig.taluka, Irrig.tot_areaunder_drip_irr, format(Irrig.IDate,'dd/MM/yyyy'), Irrig.BillNo, Irrig.Yojna, Irrig.Bill_Amt, Irrig.HName, Irrig.Fname FROM Irrig " & _
-            " WHERE Irrig.Dukan_name=? and IDate between #" & (Date1) & "# and #" & (Date2) & "# And Irrig.ProjectType = 'सबसिडी प्रकरणे' and comp_name=?"
+            " WHERE Irrig.Dukan_name=? and IDate >= #" & (Date1) & "# and IDate < #" & (Date2) & "# And Irrig.ProjectType = 'सबसिडी प्रकरणे' and comp_name=?"
         Else
             SQL = "INSERT INTO Report2 (Field1, Field2, Field3, Field4, Field5, Field6, Field7,  Field16, Field8, Field9) SELECT Irrig.farmer_name, Irrig.Village, Irrig.taluka, Irrig.tot_areaunder_drip_irr, format(Irrig.IDate,'dd/MM/yyyy'), Irrig.BillNo, Irrig.Yojna, Irrig.Bill_Amt, Irrig.HName, Irrig.Fname FROM Irrig " & _
-           " WHERE Irrig.Dukan_name=? and IDate between #" & (Date1) & "# and #" & (Date2) & "# And Irrig.ProjectType = 'सबसिडी प्रकरणे'"
+           " WHERE Irrig.Dukan_name=? and IDate >= #" & (Date1) & "# and IDate < #" & (Date2) & "# And Irrig.ProjectType = 'सबसिडी प्रकरणे'"
         End If
 
 
@@ -38,6 +38,7 @@ Partial Public Class frm_ReportsRegister
         SQL = SQL & " ORDER BY Val(Irrig.BillNo), Irrig.Bill_No,  Irrig.IDate"
 
         con.Open()
+        Try
         cmd = New OleDb.OleDbCommand(SQL, con)
         ' OLE DB binds ? markers by position and ignores these names, so the dealer value must be
         ' added before the company value, matching their order in the SQL.
@@ -46,12 +47,14 @@ Partial Public Class frm_ReportsRegister
             cmd.Parameters.AddWithValue("@Company", frm_PreReport.Cmb_Company.Text)
         End If
         cmd.ExecuteNonQuery()
+        Finally
         con.Close()
+        End Try
     End Sub
 
     Private Sub StockReport48()
-        Dim Date1 As String = Format(frm_PreReport.DateTimePicker1.Value, "MM/dd/yyyy")
-        Dim Date2 As String = Format(frm_PreReport.DateTimePicker2.Value.AddDays(1), "MM/dd/yyyy")
+        Dim Date1 As String = frm_PreReport.DateTimePicker1.Value.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture)
+        Dim Date2 As String = frm_PreReport.DateTimePicker2.Value.AddDays(1).ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture)
 
         Dim SQL As String = "select * FROM Report2"
         con.Open()
@@ -74,7 +77,7 @@ Partial Public Class frm_ReportsRegister
         ' An item name that matches the patterns of more than one category adds its quantity to
         ' each of them. The HDPE column divides the quantity by 30, so 90 becomes 3.
         SQL1 = "SELECT Irrig.Pur_Party, Irrig.BillNo, Irrig.IDate, SUM(IIF(Bill.Item_Name LIKE '%Submain%' or Bill.Item_Name LIKE '%pvc pipe%'  or Bill.Item_Name LIKE '%पीव्हीसी पाईप%' or Bill.Item_Name LIKE '%पिव्हीसी पाईप%' or Bill.Item_Name LIKE '%मेन / सबमेन पाईप लाईन%', Bill.Qty, 0)), SUM(IIF(Bill.Item_Name LIKE '%Emitting Pipe%'  or Bill.Item_Name LIKE '%inline lat%'  or Bill.Item_Name LIKE '%in line lat%' or Bill.Item_Name LIKE '%इनलाईन लॅटरल%', Bill.Qty, 0)), SUM(IIF(Bill.Item_Name LIKE '%Plain Lateral%' or Bill.Item_Name LIKE '%प्लेन लॅटरल%', Bill.Qty, 0)), SUM(IIF(Bill.Item_Name LIKE '%Emitter%'   or Bill.Item_Name LIKE '%Dripper%' or Bill.Item_Name LIKE '%ड्रीपर%', Bill.Qty, 0)), SUM(IIF(Bill.Item_Name LIKE '%Filter%' or Bill.Item_Name LIKE '%फिल्टर%', Bill.Qty, 0)), SUM(IIF(Bill.Item_Name LIKE '%Ventur%' or Bill.Item_Name LIKE '%Ferti%' or Bill.Item_Name LIKE '%व्हेन्चुरी%'  or Bill.Item_Name LIKE '%फर्टिलायझर%' , Bill.Qty, 0)), SUM(IIF(Bill.Item_Name LIKE '%Ball Valve%' or Bill.Item_Name LIKE '%कंट्रोल व्हाल्व%', Bill.Qty, 0)), SUM(IIF(Bill.Item_Name LIKE '%Flush Valve%' or Bill.Item_Name LIKE '%फ्लश व्हाल्व%', Bill.Qty, 0)), SUM(IIF(Bill.Item_Name LIKE '%elbow%' or Bill.Item_Name LIKE '%reducer%' or Bill.Item_Name LIKE '%Tee%'  or Bill.Item_Name LIKE '%FTA%' or Bill.Item_Name LIKE '%एलबो%' or Bill.Item_Name LIKE '%रेड्यूसर%' or Bill.Item_Name LIKE 'टी%'  or Bill.Item_Name LIKE '%एफटीए%', Bill.Qty, 0)), SUM(IIF(Bill.Item_Name LIKE '%End Cap%' or Bill.Item_Name LIKE '%GTO%' or Bill.Item_Name LIKE '%Joiner%' or Bill.Item_Name LIKE '%एंड कॅप%' or Bill.Item_Name LIKE '%जिटीओ%' or Bill.Item_Name LIKE '%जॉईनर%', Bill.Qty, 0)), SUM(IIF(Bill.Item_Size LIKE '%HDPE Pipe%' or Bill.Item_Size LIKE '%स्प्रिंकलर पाईप%' or Bill.Item_Name LIKE '%HDPE Pipe%',(Bill.Qty/30), 0)) FROM Irrig LEFT JOIN Bill ON Irrig.Bill_No = Bill.Bill_No " & _
-        " WHERE Irrig.Dukan_name=? and Irrig.IDate between #" & (Date1) & "# and #" & (Date2) & "#"
+        " WHERE Irrig.Dukan_name=? and Irrig.IDate >= #" & (Date1) & "# and Irrig.IDate < #" & (Date2) & "#"
 
         If frm_PreReport.ChkbNonISI.Checked = True Then
             'to search all the data admin=0 and nonision are 0 or 1
@@ -144,7 +147,7 @@ Partial Public Class frm_ReportsRegister
         Dim TableSQL1 As New DataTable
         Dim SQL3 As String
         SQL3 = "SELECT Irrig.farmer_name, Irrig.Village, Irrig.taluka, Irrig.FCast, Irrig.tot_farm_area, Irrig.gat_no, Irrig.crop_name, Irrig.tot_areaunder_drip_irr, Irrig.lag1, Irrig.lag2, Irrig.BillNo, Irrig.IDate, Irrig.Bill_Amt, Irrig.Yojna, Irrig.ProjectType, SUM(IIF(Bill.Item_Name LIKE '%Submain%' or Bill.Item_Name LIKE '%pvc pipe%'  or Bill.Item_Name LIKE '%पीव्हीसी पाईप%' or Bill.Item_Name LIKE '%पिव्हीसी पाईप%' or Bill.Item_Name LIKE '%मेन / सबमेन पाईप लाईन%', Bill.Qty, 0)), SUM(IIF(Bill.Item_Name LIKE '%Emitting Pipe%'  or Bill.Item_Name LIKE '%inline lat%'  or Bill.Item_Name LIKE '%in line lat%' or Bill.Item_Name LIKE '%इनलाईन लॅटरल%', Bill.Qty, 0)), SUM(IIF(Bill.Item_Name LIKE '%Plain Lateral%' or Bill.Item_Name LIKE '%प्लेन लॅटरल%', Bill.Qty, 0)), SUM(IIF(Bill.Item_Name LIKE '%Emitter%'   or Bill.Item_Name LIKE '%Dripper%' or Bill.Item_Name LIKE '%ड्रीपर%', Bill.Qty, 0)), SUM(IIF(Bill.Item_Name LIKE '%Filter%' or Bill.Item_Name LIKE '%फिल्टर%', Bill.Qty, 0)), SUM(IIF(Bill.Item_Name LIKE '%Ventur%' or Bill.Item_Name LIKE '%Ferti%' or Bill.Item_Name LIKE '%व्हेन्चुरी%'  or Bill.Item_Name LIKE '%फर्टिलायझर%' , Bill.Qty, 0)), SUM(IIF(Bill.Item_Name LIKE '%Ball Valve%' or Bill.Item_Name LIKE '%कंट्रोल व्हाल्व%', Bill.Qty, 0)), SUM(IIF(Bill.Item_Name LIKE '%Flush Valve%' or Bill.Item_Name LIKE '%फ्लश व्हाल्व%', Bill.Qty, 0)), SUM(IIF(Bill.Item_Name LIKE '%elbow%' or Bill.Item_Name LIKE '%reducer%' or Bill.Item_Name LIKE '%Tee%'  or Bill.Item_Name LIKE '%FTA%' or Bill.Item_Name LIKE '%एलबो%' or Bill.Item_Name LIKE '%रेड्यूसर%' or Bill.Item_Name LIKE 'टी%'  or Bill.Item_Name LIKE '%एफटीए%', Bill.Qty, 0)), SUM(IIF(Bill.Item_Name LIKE '%End Cap%' or Bill.Item_Name LIKE '%GTO%' or Bill.Item_Name LIKE '%Joiner%' or Bill.Item_Name LIKE '%एंड कॅप%' or Bill.Item_Name LIKE '%जिटीओ%' or Bill.Item_Name LIKE '%जॉईनर%', Bill.Qty, 0)), SUM(IIF(Bill.Item_Size LIKE '%HDPE Pipe%' or Bill.Item_Size LIKE '%स्प्रिंकलर पाईप%' or Bill.Item_Name LIKE '%HDPE Pipe%',(Bill.Qty/30), 0)) FROM Irrig LEFT JOIN Bill ON Irrig.Bill_No = Bill.Bill_No " & _
-        " WHERE Irrig.Dukan_name=? and Irrig.IDate between #" & (Date1) & "# and #" & (Date2) & "#"
+        " WHERE Irrig.Dukan_name=? and Irrig.IDate >= #" & (Date1) & "# and Irrig.IDate < #" & (Date2) & "#"
 
         If frm_PreReport.ChkbNonISI.Checked = True Then
             'to search all the data admin=0 and nonision are 0 or 1
