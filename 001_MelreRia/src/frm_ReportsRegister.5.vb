@@ -140,10 +140,10 @@ Partial Public Class frm_ReportsRegister
     Private Sub ghoshwara()
         Dim st_Dt As String
         Dim Ed_Dt As String
-        st_Dt = Format((frm_PreReport.DateTimePicker1.Value), "MM/dd/yyyy")
-        ' Between is inclusive and the end date is moved one day on, so entries stamped with a
-        ' time of day on the last selected day still fall inside the range.
-        Ed_Dt = Format((frm_PreReport.DateTimePicker2.Value).AddDays(1), "MM/dd/yyyy")
+        st_Dt = (frm_PreReport.DateTimePicker1.Value).ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture)
+        ' The end date is moved one day on and used as an exclusive bound, so entries stamped with
+        ' a time of day on the last selected day still fall inside the range.
+        Ed_Dt = (frm_PreReport.DateTimePicker2.Value).AddDays(1).ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture)
         Dim Str_FetchData As String = "select * FROM Report2"
         con.Open()
         Dim ComndAdptr As OleDbCommand = New OleDbCommand(Str_FetchData, con)
@@ -162,7 +162,7 @@ Partial Public Class frm_ReportsRegister
         End If
         ' Same nine-column purchase query as the opening stock, but limited to the selected range
         ' instead of everything before the start.
-        Str_FetchData = Str_FetchData + "    Bill.Bill_No IN (  SELECT Bill_No  FROM Irrig  WHERE  Irrig.Dukan_name=? and Irrig.IDate between #" + st_Dt + "# and #" + Ed_Dt + "#"
+        Str_FetchData = Str_FetchData + "    Bill.Bill_No IN (  SELECT Bill_No  FROM Irrig  WHERE  Irrig.Dukan_name=? and Irrig.IDate >= #" + st_Dt + "# and Irrig.IDate < #" + Ed_Dt + "#"
         If frm_PreReport.Chk_Thibak.Checked Then
             Str_FetchData += " and Irrig.SanchPrakar = 'ठिबक' "
         End If
@@ -206,7 +206,7 @@ Partial Public Class frm_ReportsRegister
         If frm_PreReport.Cmb_Company.Text <> "सर्व" Then
             Str_FetchData = Str_FetchData + " Comp_Name=? and "
         End If
-        Str_FetchData = Str_FetchData + "    Bill.Bill_No IN ( SELECT Bill_No  FROM Irrig  WHERE  Irrig.Dukan_name=? and Irrig.IDate between #" + st_Dt + "# and #" + Ed_Dt + "#"
+        Str_FetchData = Str_FetchData + "    Bill.Bill_No IN ( SELECT Bill_No  FROM Irrig  WHERE  Irrig.Dukan_name=? and Irrig.IDate >= #" + st_Dt + "# and Irrig.IDate < #" + Ed_Dt + "#"
 
         'Sale of Bill
 
