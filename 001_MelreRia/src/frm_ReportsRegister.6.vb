@@ -77,8 +77,11 @@ Partial Public Class frm_ReportsRegister
         End If
         Comm_Amt.Parameters.AddWithValue("@Dukan_name", mdiForm.cmbDealer.Text)
         Adptr_Irrig.SelectCommand = Comm_Amt
-        Adptr_Irrig.Fill(Dt_Bill1)
-        con.Close()
+        Try
+            Adptr_Irrig.Fill(Dt_Bill1)
+        Finally
+            con.Close()
+        End Try
 
         Dim Row_Bill1 As DataRow
         ' An aggregate without GROUP BY returns one row even when no bill matches; each SUM is
@@ -180,8 +183,11 @@ Partial Public Class frm_ReportsRegister
         End If
         Comm_Amt1.Parameters.AddWithValue("@Dukan_name", mdiForm.cmbDealer.Text)
         Adptr_Irrig.SelectCommand = Comm_Amt1
-        Adptr_Irrig.Fill(Dt_Bill)
-        con.Close()
+        Try
+            Adptr_Irrig.Fill(Dt_Bill)
+        Finally
+            con.Close()
+        End Try
 
         Dim Row_Bill As DataRow
         Row_Bill = Dt_Bill.Rows(0)
