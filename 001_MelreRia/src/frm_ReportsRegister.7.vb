@@ -13,10 +13,10 @@ Partial Public Class frm_ReportsRegister
 
         ' Access date literals between # signs are read month-first, so the MM/dd/yyyy format is
         ' needed regardless of the machine's culture.
-        fDate1 = Format(frm_PreReport.DateTimePicker1.Value, "MM/dd/yyyy")
-        ' One day is added so entries stamped at any time on the last chosen day fall inside the
-        ' inclusive BETWEEN range.
-        fDate2 = Format(frm_PreReport.DateTimePicker2.Value.AddDays(1), "MM/dd/yyyy")
+        fDate1 = frm_PreReport.DateTimePicker1.Value.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture)
+        ' One day is added so entries stamped at any time on the last chosen day fall before the
+        ' exclusive upper bound.
+        fDate2 = frm_PreReport.DateTimePicker2.Value.AddDays(1).ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture)
 
         ' This fill gives Table_Report its columns; any rows it loads stay in the report ahead of
         ' the rows added below.
@@ -39,7 +39,7 @@ Partial Public Class frm_ReportsRegister
         ' The eight SUM columns have no alias and are read by position: 3 to 10 here, after
         ' Pur_Party, BillNo and IDate. A challan with no Bill lines gives nulls.
         strQry = "SELECT Irrig.Pur_Party, Irrig.BillNo, Irrig.IDate, SUM(IIF(Bill.Item_Size LIKE '%HDPE Pipe%' or Bill.Item_Size LIKE '%स्प्रिंकलर पाईप%' or Bill.Item_Name LIKE '%HDPE Pipe%',(Bill.Qty), 0)) ,SUM(IIF(Bill.Item_Size LIKE '%Nozzles%'  or Bill.Item_Size LIKE '%नोझल%', Bill.Qty, 0)), SUM(IIF(Bill.Item_Size LIKE '%Riser pipe%' or Bill.Item_Size LIKE '%रायझर पाईप%', Bill.Qty, 0)), SUM(IIF(Bill.Item_Size LIKE '%Bend%'  or Bill.Item_Size LIKE '%बेंड ९० डिग्री%', Bill.Qty, 0)), SUM(IIF(Bill.Item_Size LIKE '%Base Batton%' or Bill.Item_Size LIKE '%बेस बॅटन%' or Bill.Item_Size LIKE '%service saddle%' or Bill.Item_Size LIKE '%सर्व्हिस सॅडल %', Bill.Qty, 0)), SUM(IIF(Bill.Item_Size LIKE '%End Plug%' or Bill.Item_Size LIKE '%एंड प्लग%' , Bill.Qty, 0)), SUM(IIF(Bill.Item_Size LIKE '%Pump Connecting Nipple%' or Bill.Item_Size LIKE '%पंप कनेक्टिंग निप्पल%', Bill.Qty, 0)), SUM(IIF(Bill.Item_Size LIKE '%Tee%' or Bill.Item_Size LIKE '%प्रेशर गेज/टी%', Bill.Qty, 0))" _
-        & " FROM Irrig LEFT JOIN Bill ON Irrig.Bill_No = Bill.Bill_No WHERE Irrig.SanchPrakar= 'तुषार'and  Irrig.Dukan_name=? and Irrig.IDate between #" & fDate1 & "# and #" & fDate2 & "#"
+        & " FROM Irrig LEFT JOIN Bill ON Irrig.Bill_No = Bill.Bill_No WHERE Irrig.SanchPrakar= 'तुषार'and  Irrig.Dukan_name=? and Irrig.IDate >= #" & fDate1 & "# and Irrig.IDate < #" & fDate2 & "#"
 
         If frm_PreReport.ChkbNonISI.Checked Then
             strQry = strQry & " and Irrig.ProjectType = 'खरेदी डिलीव्हरी चलन' "
@@ -109,7 +109,7 @@ Partial Public Class frm_ReportsRegister
         ' 22 below.
         strQry2 = "SELECT Irrig.farmer_name, Irrig.Village, Irrig.taluka, Irrig.FCast, Irrig.tot_farm_area, Irrig.gat_no, Irrig.crop_name, Irrig.tot_areaunder_drip_irr, Irrig.lag1, Irrig.lag2, Irrig.BillNo, Irrig.IDate, Irrig.Bill_Amt, Irrig.Yojna, Irrig.ProjectType, SUM(IIF(Bill.Item_Size LIKE '%HDPE Pipe%' or Bill.Item_Size LIKE '%स्प्रिंकलर पाईप%' or Bill.Item_Name LIKE '%HDPE Pipe%',(Bill.Qty), 0)) ,SUM(IIF(Bill.Item_Size LIKE '%Nozzles%'  or Bill.Item_Size LIKE '%नोझल%', Bill.Qty, 0)), SUM(IIF(Bill.Item_Size LIKE '%Riser pipe%' or Bill.Item_Size LIKE '%रायझर पाईप%', Bill.Qty, 0)), SUM(IIF(Bill.Item_Size LIKE '%Bend%'  or Bill.Item_Size LIKE '%बेंड ९० डिग्री%', Bill.Qty, 0)), SUM(IIF(Bill.Item_Size LIKE '%Base Batton%' or Bill.Item_Size LIKE '%बेस बॅटन%' or Bill.Item_Size LIKE '%service saddle%' or Bill.Item_Size LIKE '%सर्व्हिस सॅडल %', Bill.Qty, 0)), SUM(IIF(Bill.Item_Size LIKE '%End Plug%' or Bill.Item_Size LIKE '%एंड प्लग%' , Bill.Qty, 0)), SUM(IIF(Bill.Item_Size LIKE '%Pump Connecting Nipple%' or Bill.Item_Size LIKE '%पंप कनेक्टिंग निप्पल%', Bill.Qty, 0)), SUM(IIF(Bill.Item_Size LIKE '%Tee%' or Bill.Item_Size LIKE '%प्रेशर गेज/टी%', Bill.Qty, 0))" _
         & " FROM Irrig LEFT JOIN Bill ON Irrig.Bill_No = Bill.Bill_No " _
-            & " WHERE Irrig.SanchPrakar= 'तुषार'and Irrig.Dukan_name=? and Irrig.IDate between #" & fDate1 & "# and #" & fDate2 & "#"
+            & " WHERE Irrig.SanchPrakar= 'तुषार'and Irrig.Dukan_name=? and Irrig.IDate >= #" & fDate1 & "# and Irrig.IDate < #" & fDate2 & "#"
 
 
         If frm_PreReport.ChkbNonISI.Checked Then
@@ -342,7 +342,7 @@ Partial Public Class frm_ReportsRegister
         Dim StrQry2 As String
         Dim Table_Item2 As New DataTable
 
-        StrQry2 = "SELECT SUM(IIF(Bill.Item_Size LIKE '%HDPE Pipe%' or Bill.Item_Size LIKE '%स्प्रिंकलर पाईप%' or Bill.Item_Name LIKE '%HDPE Pipe%',(Bill.Qty), 0)) ,SUM(IIF(Bill.Item_Size LIKE '%Nozzles%'  or Bill.Item_Size LIKE '%नोझल%', Bill.Qty, 0)), SUM(IIF(Bill.Item_Size LIKE '%Riser pipe%' or Bill.Item_Size LIKE '%रायझर पाईप%', Bill.Qty, 0)), SUM(IIF(Bill.Item_Size LIKE '%Bend%'  or Bill.Item_Size LIKE '%बेंड ९० डिग्री%', Bill.Qty, 0)), SUM(IIF(Bill.Item_Size LIKE '%Base Batton%' or Bill.Item_Size LIKE '%बेस बॅटन%' or Bill.Item_Size LIKE '%service saddle%' or Bill.Item_Size LIKE '%सर्व्हिस सॅडल %', Bill.Qty, 0)), SUM(IIF(Bill.Item_Size LIKE '%End Plug%' or Bill.Item_Size LIKE '%एंड प्लग%' , Bill.Qty, 0)), SUM(IIF(Bill.Item_Size LIKE '%Pump Connecting Nipple%' or Bill.Item_Name LIKE '%पंप कनेक्टिंग निप्पल%', Bill.Qty, 0)), SUM(IIF(Bill.Item_Size LIKE '%Tee%' or Bill.Item_Name LIKE '%प्रेशर गेज/टी%', Bill.Qty, 0))  FROM Bill Where "
+        StrQry2 = "SELECT SUM(IIF(Bill.Item_Size LIKE '%HDPE Pipe%' or Bill.Item_Size LIKE '%स्प्रिंकलर पाईप%' or Bill.Item_Name LIKE '%HDPE Pipe%',(Bill.Qty), 0)) ,SUM(IIF(Bill.Item_Size LIKE '%Nozzles%'  or Bill.Item_Size LIKE '%नोझल%', Bill.Qty, 0)), SUM(IIF(Bill.Item_Size LIKE '%Riser pipe%' or Bill.Item_Size LIKE '%रायझर पाईप%', Bill.Qty, 0)), SUM(IIF(Bill.Item_Size LIKE '%Bend%'  or Bill.Item_Size LIKE '%बेंड ९० डिग्री%', Bill.Qty, 0)), SUM(IIF(Bill.Item_Size LIKE '%Base Batton%' or Bill.Item_Size LIKE '%बेस बॅटन%' or Bill.Item_Size LIKE '%service saddle%' or Bill.Item_Size LIKE '%सर्व्हिस सॅडल %', Bill.Qty, 0)), SUM(IIF(Bill.Item_Size LIKE '%End Plug%' or Bill.Item_Size LIKE '%एंड प्लग%' , Bill.Qty, 0)), SUM(IIF(Bill.Item_Size LIKE '%Pump Connecting Nipple%' or Bill.Item_Size LIKE '%पंप कनेक्टिंग निप्पल%', Bill.Qty, 0)), SUM(IIF(Bill.Item_Size LIKE '%Tee%' or Bill.Item_Size LIKE '%प्रेशर गेज/टी%', Bill.Qty, 0))  FROM Bill Where "
 
         If Not frm_PreReport.Cmb_Company.Text = "सर्व" Then
             StrQry2 = StrQry2 & " Comp_Name=? and "
