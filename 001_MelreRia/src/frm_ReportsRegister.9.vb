@@ -12,10 +12,10 @@ Partial Public Class frm_ReportsRegister
 
         ' Jet reads #...# date literals as month/day/year, so both bounds are formatted that way
         ' whatever the machine's culture.
-        Dim FDate As String = Format(frm_PreReport.DateTimePicker1.Value, "MM/dd/yyyy")
+        Dim FDate As String = frm_PreReport.DateTimePicker1.Value.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture)
         ' The end date is moved one day on so that rows stamped with a time later on the last
-        ' chosen day still fall inside the BETWEEN.
-        Dim TDate As String = Format(frm_PreReport.DateTimePicker2.Value.AddDays(1), "MM/dd/yyyy")
+        ' chosen day still fall inside the range, whose upper bound is exclusive.
+        Dim TDate As String = frm_PreReport.DateTimePicker2.Value.AddDays(1).ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture)
 
 
         ' Loads Report2 into Table_Report, which gives it the Field1..Field50, Dt and SN columns
@@ -54,7 +54,7 @@ Partial Public Class frm_ReportsRegister
           " or Bill.Item_Name LIKE '%स्प्रिंकलर%',(Bill.Qty), 0))" +
           " FROM Irrig LEFT JOIN Bill ON Irrig.Bill_No = Bill.Bill_No " +
           " WHERE Irrig.Dukan_name=? " &
-          "and Irrig.IDate between #" & FDate & "# and #" & TDate & "#"
+          "and Irrig.IDate >= #" & FDate & "# and Irrig.IDate < #" & TDate & "#"
 
         If frm_PreReport.ChkbNonISI.Checked Then
             str1 = str1 & " and Irrig.ProjectType = 'खरेदी डिलीव्हरी चलन' "
@@ -133,7 +133,7 @@ Partial Public Class frm_ReportsRegister
                "SUM(IIF(Bill.Item_Size LIKE '%Sprinkler Nozzle%' or Bill.Item_Size LIKE '%Sprinkler Nozzles%'  or Bill.Item_Name LIKE '%स्प्रिंकलर%',(Bill.Qty), 0))" +
                " FROM Irrig LEFT JOIN Bill ON Irrig.Bill_No = Bill.Bill_No " +
                " WHERE Irrig.Dukan_name=? " &
-               "and Irrig.IDate between #" & FDate & "# and #" & TDate & "#"
+               "and Irrig.IDate >= #" & FDate & "# and Irrig.IDate < #" & TDate & "#"
 
         ' When non-ISI is unchecked, only retail sales are limited to nonisiOn = 0. Subsidy cases
         ' are kept whatever their flag.
