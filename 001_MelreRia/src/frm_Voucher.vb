@@ -46,6 +46,7 @@ Public Class frm_Voucher
         frm.Tag = ("ReportsM\Rpt_voucher.rdlc")
         ' Modal, so this form waits until the viewer closes; each click builds a new viewer.
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
 End Class
