@@ -165,13 +165,13 @@ Partial Public Class frm_graph
                 End If
 
 
-                If EaAnchor1.Left() < thirdAnchor1.Left() Then
+                If EaAnchor1.Left() > thirdAnchor1.Left() Then
                     Catheter = EaAnchor1.Left() * EaAnchor2.Top() + EaAnchor2.Left() * thirdAnchor1.Top() + thirdAnchor1.Left() * EaAnchor1.Top() - (EaAnchor1.Top() * EaAnchor2.Left() + EaAnchor2.Top() * thirdAnchor1.Left() + thirdAnchor1.Top() * EaAnchor1.Left())
                     Catheter = Math.Abs(Catheter) / 2 / (CInt(edpiY * 0.0394) * CInt(edpiX * 0.0394)) * Val(TxtScale.Text) / 10
                     totalArea = totalArea + Catheter
                 End If
 
-                If EaAnchor4.Left() < fourthAnchor1.Left() Then
+                If EaAnchor4.Left() > fourthAnchor1.Left() Then
                     Catheter = EaAnchor4.Left() * EaAnchor3.Top() + EaAnchor3.Left() * fourthAnchor1.Top() + fourthAnchor1.Left() * EaAnchor4.Top() - (EaAnchor4.Top() * EaAnchor3.Left() + EaAnchor3.Top() * fourthAnchor1.Left() + fourthAnchor1.Top() * EaAnchor4.Left())
                     Catheter = Math.Abs(Catheter) / 2 / (CInt(edpiY * 0.0394) * CInt(edpiX * 0.0394)) * Val(TxtScale.Text) / 10
                     totalArea = totalArea + Catheter
@@ -247,9 +247,12 @@ Partial Public Class frm_graph
         ' as "23".
         eHector = Int(totalArea / 10000)
         Dim remainder = totalArea - (eHector * 10000)
-        ' CInt rounds halves to even and can reach 100. A remainder of 9960 shows "100" beside an
-        ' unchanged hectare count.
+        ' CInt rounds halves to even and can reach 100, which is carried into the hectare count.
         eAcre = CInt(remainder / 100)
+        If eAcre >= 100 Then
+            eHector = eHector + 1
+            eAcre = eAcre - 100
+        End If
 
         Me.txtHector1.Text = eHector
         ' "00" pads single digits, so 5 shows as "05".
