@@ -120,13 +120,13 @@ Partial Public Class frm_graph
                         Triliateral = Triliateral - AreaShape2
                     End If
                 End If
-                If EaAnchor5.Left < thirdAnchor2.Left Then
+                If EaAnchor5.Left > thirdAnchor2.Left Then
                     AreaShape2 = EaAnchor5.Left * EaAnchor6.Top + EaAnchor6.Left * thirdAnchor2.Top + thirdAnchor2.Left * EaAnchor5.Top - _
                                (EaAnchor5.Top * EaAnchor6.Left + EaAnchor6.Top * thirdAnchor2.Left + thirdAnchor2.Top * EaAnchor5.Left)
                     AreaShape2 = Math.Abs(AreaShape2) / 2 / (CInt(edpiY * 0.0394) * CInt(edpiX * 0.0394)) * Val(TxtScale.Text) / 10 'get real area
                     Triliateral = Triliateral + AreaShape2
                 End If
-                If EaAnchor8.Left < fourthAnchor2.Left Then
+                If EaAnchor8.Left > fourthAnchor2.Left Then
                     AreaShape2 = EaAnchor8.Left * EaAnchor7.Top + EaAnchor7.Left * fourthAnchor2.Top + fourthAnchor2.Left * EaAnchor8.Top - _
                        (EaAnchor8.Top * EaAnchor7.Left + EaAnchor7.Top * fourthAnchor2.Left + fourthAnchor2.Top * EaAnchor8.Left)
                     AreaShape2 = Math.Abs(AreaShape2) / 2 / (CInt(edpiY * 0.0394) * CInt(edpiX * 0.0394)) * Val(TxtScale.Text) / 10 'get real area
@@ -223,14 +223,17 @@ Partial Public Class frm_graph
         End If
         ' Int floors the total, and j is what is left after the whole hectares. 23456 gives Hect
         ' 2, j 3456 and acre CInt(34.56) = 35. CInt rounds halves to even, so 34.5 gives 34, and a
-        ' remainder of 9950 or more gives 100.
+        ' remainder of 9950 or more carries into one more hectare.
         Hect = Int(Triliateral / 10000)  'retrieve integer value not floating
         j = Triliateral - (Hect * 10000)
         acre = CInt(j / 100)
+        If acre >= 100 Then
+            Hect = Hect + 1
+            acre = acre - 100
+        End If
 
         txtHector2.Text = CStr(Hect)
-        ' The format pads to two digits, so 5 shows as "05", while 100 still shows all three
-        ' digits.
+        ' The format pads to two digits, so 5 shows as "05".
         txtAcre2.Text = acre.ToString("00")
     End Sub
     ''' <summary>
