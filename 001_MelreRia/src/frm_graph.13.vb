@@ -121,7 +121,7 @@ Partial Public Class frm_graph
 
                 End If
 
-                If (EaAnchor9.Left < thirdAnchor3.Left) Then
+                If (EaAnchor9.Left > thirdAnchor3.Left) Then
                     SurfaceEnSm = EaAnchor9.Left * EaAnchor10.Top + EaAnchor10.Left * thirdAnchor3.Top + thirdAnchor3.Left * EaAnchor9.Top - EaAnchor9.Top * EaAnchor10.Left - EaAnchor10.Top * thirdAnchor3.Left - thirdAnchor3.Top * EaAnchor9.Left
                     SurfaceEnSm = Abs(SurfaceEnSm)
                     SurfaceEnM = SurfaceEnSm / 2 / (CInt(edpiY * 0.0394) * CInt(edpiX * 0.0394)) * Val(TxtScale.Text) / 10
@@ -129,7 +129,7 @@ Partial Public Class frm_graph
 
                 End If
 
-                If (EaAnchor12.Left < fourthAnchor3.Left) Then
+                If (EaAnchor12.Left > fourthAnchor3.Left) Then
                     SurfaceEnSm = EaAnchor12.Left * EaAnchor11.Top + EaAnchor11.Left * fourthAnchor3.Top + fourthAnchor3.Left * EaAnchor12.Top - EaAnchor12.Top * EaAnchor11.Left - EaAnchor11.Top * fourthAnchor3.Left - fourthAnchor3.Top * EaAnchor12.Left
                     SurfaceEnSm = Abs(SurfaceEnSm)
                     SurfaceEnM = SurfaceEnSm / 2 / (CInt(edpiY * 0.0394) * CInt(edpiX * 0.0394)) * Val(TxtScale.Text) / 10
@@ -242,8 +242,12 @@ Partial Public Class frm_graph
         Hec = Int(a / 10000)
         englSq = a - Hec * 10000
         ' Assigning to an Integer rounds half to even: 2345 / 100 = 23.45 gives 23. A remainder of
-        ' 9960 gives 100, which is not carried into Hec.
+        ' 9960 gives 100, which is carried into Hec as one more hectare.
         Acre = englSq / 100
+        If Acre >= 100 Then
+            Hec = Hec + 1
+            Acre = Acre - 100
+        End If
         txtHector3.Text = Hec
         ' The "00" format pads single digits, so 5 is shown as "05".
         txtAcre3.Text = Acre.ToString("00")
