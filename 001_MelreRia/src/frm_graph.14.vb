@@ -96,14 +96,14 @@ Partial Public Class frm_graph
                     Top1 = CSng(Top1 - AreaX2)
                 End If
 
-                If EaAnchor13.Left < thirdAnchor4.Left Then
+                If EaAnchor13.Left > thirdAnchor4.Left Then
                     Dim AreaX1 = CDbl(EaAnchor13.Left * EaAnchor14.Top + EaAnchor14.Left * thirdAnchor4.Top + thirdAnchor4.Left * EaAnchor13.Top - EaAnchor13.Top * EaAnchor14.Left - EaAnchor14.Top * thirdAnchor4.Left - thirdAnchor4.Top * EaAnchor13.Left)
                     AreaX1 = Math.Abs(AreaX1) / 2
                     AreaX1 = AreaX1 / (CInt(edpiY * 0.0394) * CInt(edpiX * 0.0394)) * Val(TxtScale.Text) / 10
                     Top1 = CSng(Top1 + AreaX1)
                 End If
 
-                If EaAnchor16.Left < fourthAnchor4.Left Then
+                If EaAnchor16.Left > fourthAnchor4.Left Then
                     Dim AreaX4 = CDbl(EaAnchor16.Left * EaAnchor15.Top + EaAnchor15.Left * fourthAnchor4.Top + fourthAnchor4.Left * EaAnchor16.Top - EaAnchor16.Top * EaAnchor15.Left - EaAnchor15.Top * fourthAnchor4.Left - fourthAnchor4.Top * EaAnchor16.Left)
                     AreaX4 = Math.Abs(AreaX4) / 2
                     AreaX4 = AreaX4 / (CInt(edpiY * 0.0394) * CInt(edpiX * 0.0394)) * Val(TxtScale.Text) / 10
@@ -200,6 +200,10 @@ Partial Public Class frm_graph
         ' Math.Round sends halves to the even neighbour, so a remainder of 1250 gives 12 and 1350
         ' gives 14.
         TempAcres = CInt(Math.Round((PT / 100)))
+        If TempAcres >= 100 Then
+            tempHectare = tempHectare + 1
+            TempAcres = TempAcres - 100
+        End If
         txtHector4.Text = CStr(tempHectare)
         ' "00" pads single-digit part counts, so 7 shows as "07".
         txtAcre4.Text = TempAcres.ToString("00")
