@@ -141,7 +141,7 @@ Partial Public Class frm_graph
                 End If
 
 
-                If EaAnchor17.Left < thirdAnchor5.Left Then
+                If EaAnchor17.Left > thirdAnchor5.Left Then
 
 
                     Dim A2 As Double
@@ -156,7 +156,7 @@ Partial Public Class frm_graph
                 End If
 
 
-                If EaAnchor20.Left < fourthAnchor5.Left Then
+                If EaAnchor20.Left > fourthAnchor5.Left Then
 
                     Dim A3 As Double
 
@@ -309,6 +309,10 @@ Partial Public Class frm_graph
         F = Area - IInt * 10000
 
         Acr = CInt(F / 100)
+        If Acr >= 100 Then
+            IInt = IInt + 1
+            Acr = Acr - 100
+        End If
         txtHector5.Text = IInt
         txtAcre5.Text = Acr.ToString("00")
 
