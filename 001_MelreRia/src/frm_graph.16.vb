@@ -106,13 +106,13 @@ Partial Public Class frm_graph
                     End If
                 End If
 
-                If EaAnchor21.Left < thirdAnchor6.Left Then
+                If EaAnchor21.Left > thirdAnchor6.Left Then
                     Dim areaE21 As Double
                     areaE21 = EaAnchor21.Left * EaAnchor22.Top + EaAnchor22.Left * thirdAnchor6.Top + thirdAnchor6.Left * EaAnchor21.Top - EaAnchor21.Top * EaAnchor22.Left - EaAnchor22.Top * thirdAnchor6.Left - thirdAnchor6.Top * EaAnchor21.Left
                     areaE21 = (Math.Abs(areaE21) / 2) / (CInt(edpiY * 0.0394) * CInt(edpiX * 0.0394)) * Val(TxtScale.Text) / 10
                     a += areaE21
                 End If
-                If EaAnchor24.Left < fourthAnchor6.Left Then
+                If EaAnchor24.Left > fourthAnchor6.Left Then
                     Dim areaE24 As Double
                     areaE24 = EaAnchor24.Left * EaAnchor23.Top + EaAnchor23.Left * fourthAnchor6.Top + fourthAnchor6.Left * EaAnchor24.Top - EaAnchor24.Top * EaAnchor23.Left - EaAnchor23.Top * fourthAnchor6.Left - fourthAnchor6.Top * EaAnchor24.Left
                     areaE24 = (Math.Abs(areaE24) / 2) / (CInt(edpiY * 0.0394) * CInt(edpiX * 0.0394)) * Val(TxtScale.Text) / 10
@@ -221,6 +221,7 @@ Partial Public Class frm_graph
             ' Assigning to an Integer rounds the remainder. In the example, 2345.6 / 100 = 23.456
             ' becomes 23 ares.
             acact = (jh) / 100
+            If acact = 100 Then haact += 1 : acact = 0
             txtHector6.Text = haact
             ' The "00" format pads single digits, so 5 ares shows as "05".
             txtAcre6.Text = acact.ToString("00")
@@ -254,6 +255,7 @@ Partial Public Class frm_graph
         ' This is a relative path, so the file is written to the current working directory and
         ' replaces any earlier drawing.png.
         bmp.Save("drawing.png", Imaging.ImageFormat.Png)
+        bmp.Dispose()
     End Sub
     Sub saveblankdrawing()
         On Error Resume Next
@@ -273,6 +275,7 @@ Partial Public Class frm_graph
         Next
 
         bmp.Save("drawingblank.png", Imaging.ImageFormat.Png)
+        bmp.Dispose()
         ' The flag is reset after the save even if a step failed, because errors only skip
         ' statements, and the invalidate repaints the paper on screen.
         hidegraphpaper = False
