@@ -513,6 +513,7 @@ AL:
             Next
             ' This runs once, after every plot row has been read and placed.
             grap11 = Pic1.CreateGraphics()
+            grap11.Dispose()
             ' cmnd is set before Refresh, which repaints Pic1 at once, so that repaint sees the
             ' new value.
             cmnd = "Plot1_4"
@@ -585,33 +586,104 @@ AL:
                 fourthAnchor6.Visible = False
             End If
 
-            ' Split anchors are only hidden and stay in Pic1's Controls. Only numbers 1 to 6 of
-            ' each side are set here. That covers all four of plot 1's and the first two of plot
-            ' 2's.
+            ' Split anchors are only hidden and stay in Pic1's Controls. Numbers 1 to 24 of each
+            ' side are set here. That covers all four of every plot's split anchors.
             WeAnchor1.Visible = False
             WeAnchor2.Visible = False
             WeAnchor3.Visible = False
             WeAnchor4.Visible = False
             WeAnchor5.Visible = False
             WeAnchor6.Visible = False
+            WeAnchor7.Visible = False
+            WeAnchor8.Visible = False
+            WeAnchor9.Visible = False
+            WeAnchor10.Visible = False
+            WeAnchor11.Visible = False
+            WeAnchor12.Visible = False
+            WeAnchor13.Visible = False
+            WeAnchor14.Visible = False
+            WeAnchor15.Visible = False
+            WeAnchor16.Visible = False
+            WeAnchor17.Visible = False
+            WeAnchor18.Visible = False
+            WeAnchor19.Visible = False
+            WeAnchor20.Visible = False
+            WeAnchor21.Visible = False
+            WeAnchor22.Visible = False
+            WeAnchor23.Visible = False
+            WeAnchor24.Visible = False
             EaAnchor1.Visible = False
             EaAnchor2.Visible = False
             EaAnchor3.Visible = False
             EaAnchor4.Visible = False
             EaAnchor5.Visible = False
             EaAnchor6.Visible = False
+            EaAnchor7.Visible = False
+            EaAnchor8.Visible = False
+            EaAnchor9.Visible = False
+            EaAnchor10.Visible = False
+            EaAnchor11.Visible = False
+            EaAnchor12.Visible = False
+            EaAnchor13.Visible = False
+            EaAnchor14.Visible = False
+            EaAnchor15.Visible = False
+            EaAnchor16.Visible = False
+            EaAnchor17.Visible = False
+            EaAnchor18.Visible = False
+            EaAnchor19.Visible = False
+            EaAnchor20.Visible = False
+            EaAnchor21.Visible = False
+            EaAnchor22.Visible = False
+            EaAnchor23.Visible = False
+            EaAnchor24.Visible = False
             NoAnchor1.Visible = False
             NoAnchor2.Visible = False
             NoAnchor3.Visible = False
             NoAnchor4.Visible = False
             NoAnchor5.Visible = False
             NoAnchor6.Visible = False
+            NoAnchor7.Visible = False
+            NoAnchor8.Visible = False
+            NoAnchor9.Visible = False
+            NoAnchor10.Visible = False
+            NoAnchor11.Visible = False
+            NoAnchor12.Visible = False
+            NoAnchor13.Visible = False
+            NoAnchor14.Visible = False
+            NoAnchor15.Visible = False
+            NoAnchor16.Visible = False
+            NoAnchor17.Visible = False
+            NoAnchor18.Visible = False
+            NoAnchor19.Visible = False
+            NoAnchor20.Visible = False
+            NoAnchor21.Visible = False
+            NoAnchor22.Visible = False
+            NoAnchor23.Visible = False
+            NoAnchor24.Visible = False
             SoAnchor1.Visible = False
             SoAnchor2.Visible = False
             SoAnchor3.Visible = False
             SoAnchor4.Visible = False
             SoAnchor5.Visible = False
             SoAnchor6.Visible = False
+            SoAnchor7.Visible = False
+            SoAnchor8.Visible = False
+            SoAnchor9.Visible = False
+            SoAnchor10.Visible = False
+            SoAnchor11.Visible = False
+            SoAnchor12.Visible = False
+            SoAnchor13.Visible = False
+            SoAnchor14.Visible = False
+            SoAnchor15.Visible = False
+            SoAnchor16.Visible = False
+            SoAnchor17.Visible = False
+            SoAnchor18.Visible = False
+            SoAnchor19.Visible = False
+            SoAnchor20.Visible = False
+            SoAnchor21.Visible = False
+            SoAnchor22.Visible = False
+            SoAnchor23.Visible = False
+            SoAnchor24.Visible = False
         End If
 
         ' Switches to the finished view: the fix and ready buttons are hidden, and the clear and
