@@ -170,8 +170,8 @@ Partial Public Class frm_graph
         If Pic_Control(contno).Name = "Pic_SubmainH" Or Pic_Control(contno).Name = "Pic_MainH" Or Pic_Control(contno).Name = "Pic_SubmainV" Or Pic_Control(contno).Name = "Pic_MainV" Or Pic_Control(contno).Name = "Lateral_Up" Or Pic_Control(contno).Name = "Lateral_Left" Or Pic_Control(contno).Name = "Lateral_Right" Or Pic_Control(contno).Name = "Lateral_Down" Or Pic_Control(contno).Name = "Line_H" Or Pic_Control(contno).Name = "Line_V" Then
             ' Horizontal drawings are anchored at their left and right ends.
             If Pic_Control(contno).Name = "Pic_SubmainH" Or Pic_Control(contno).Name = "Pic_MainH" Or Pic_Control(contno).Name = "Lateral_Left" Or Pic_Control(contno).Name = "Lateral_Right" Or Pic_Control(contno).Name = "Line_H" Then
-                ' The left anchor sits at the top-left corner of the drawing.
-                leftAnchor.Location = New Point(Pic_Control(contno).Left, Pic_Control(contno).Top)
+                ' The left anchor sits just left of the drawing's top-left corner.
+                leftAnchor.Location = New Point(Pic_Control(contno).Left - PicAnchor.Width, Pic_Control(contno).Top)
                 leftAnchor.BringToFront()
                 ' The right anchor starts just past the right edge, with its bottom aligned to the
                 ' drawing's bottom. Example: Left 100, Width 200, Top 50, Height 10 and
@@ -195,6 +195,7 @@ Partial Public Class frm_graph
             ' A 2-pixel black outline marks which non-pipe control is selected.
             g.DrawRectangle(p, rctArea)
         End If
+        p.Dispose()
         ' Releases the Graphics obtained from CreateGraphics. This runs on every key press,
         ' whichever branch was taken.
         g.Dispose()
@@ -340,6 +341,7 @@ Partial Public Class frm_graph
         ' absolute.
         frmReport.Tag = "ReportsM\Rpt_graph.rdlc"
         frmReport.ShowDialog()
+        frmReport.Dispose()
     End Sub
 
     ''' <summary>
@@ -530,7 +532,7 @@ Partial Public Class frm_graph
     Private Sub txtAcre3_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtAcre3.KeyDown
         On Error Resume Next
         If e.KeyCode = Keys.Enter Then
-            txt_GatNo1.Focus()
+            txt_GatNo3.Focus()
         End If
     End Sub
     Private Sub txtHector4_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtHector4.KeyDown
