@@ -123,6 +123,8 @@ Partial Public Class frm_graph
                 i += 1
             Next y
 
+            pen1.Dispose()
+            pen2.Dispose()
         End If
         ' This runs whether or not the graph paper is hidden. When it is hidden, nothing clears
         ' the surface first.
