@@ -130,6 +130,7 @@ Partial Public Class frm_graph
             SplitSouth1.Visible = True
             SplitEast1.Visible = True
             SplitWest1.Visible = True
+            widths_gd.Dispose()
         End If
 
         If firstAnchor2 IsNot Nothing Then
@@ -164,6 +165,7 @@ Partial Public Class frm_graph
             SplitSouth2.Visible = True
             SplitEast2.Visible = True
             SplitWest2.Visible = True
+            widths_gd.Dispose()
 
         End If
 
@@ -195,6 +197,7 @@ Partial Public Class frm_graph
             SplitSouth3.Visible = True
             SplitEast3.Visible = True
             SplitWest3.Visible = True
+            widths_gd.Dispose()
         End If
 
         If firstAnchor4 IsNot Nothing Then
@@ -227,6 +230,7 @@ Partial Public Class frm_graph
             SplitSouth4.Visible = True
             SplitEast4.Visible = True
             SplitWest4.Visible = True
+            widths_gd.Dispose()
         End If
 
         If firstAnchor5 IsNot Nothing Then
@@ -254,6 +258,7 @@ Partial Public Class frm_graph
                 TBSouthLen5.Text = Math.Round(Math.Round(box5side4 / CInt(edpiY * 0.0394), 1) * Val(TxtScale.Text) / 10, 0)
             End If
             calccrops5()
+            widths_gd.Dispose()
 
         End If
 
@@ -289,6 +294,7 @@ Partial Public Class frm_graph
             SplitSouth6.Visible = True
             SplitEast6.Visible = True
             SplitWest6.Visible = True
+            widths_gd.Dispose()
         End If
 
         ' From here on, every redraw overwrites the length boxes with values measured from the
@@ -326,6 +332,9 @@ Partial Public Class frm_graph
             End If
             i += 1
         Next
+        myPen.Dispose()
+        myFont.Dispose()
+        myBrush.Dispose()
 
     End Sub
 
@@ -367,6 +376,9 @@ Partial Public Class frm_graph
             End If
             i += 1
         Next
+        myPen.Dispose()
+        myFont.Dispose()
+        myBrush.Dispose()
 
     End Sub
     Private Sub HScrollBar1_Scroll(sender As Object, e As ScrollEventArgs) Handles HScrollBar1.Scroll
