@@ -154,6 +154,8 @@ Partial Public Class frm_graph
             ' The width fits the typed text in 10 pt bold. The Single width is converted to
             ' Integer, and the height is fixed at 20.
             Dim Width As SizeF = graphic.MeasureString(txtType.Text, myfont)
+            graphic.Dispose()
+            myfont.Dispose()
             Pic_Control(emptycntrlslot).SizeMode = PictureBoxSizeMode.StretchImage
 
             Pic_Control(emptycntrlslot).Size = New Size(Width.Width, 20)
@@ -164,6 +166,8 @@ Partial Public Class frm_graph
             Dim graphic As Graphics = (Pic_Control(emptycntrlslot)).CreateGraphics()
             ' The measured string includes the latitude prefix, so the box fits the whole label.
             Dim Width As SizeF = graphic.MeasureString("अक्षांश: " + txt_akshansh.Text, myfont)
+            graphic.Dispose()
+            myfont.Dispose()
             Pic_Control(emptycntrlslot).SizeMode = PictureBoxSizeMode.StretchImage
 
             Pic_Control(emptycntrlslot).Size = New Size(Width.Width, 20)
@@ -174,6 +178,8 @@ Partial Public Class frm_graph
             Dim graphic As Graphics = (Pic_Control(emptycntrlslot)).CreateGraphics()
             ' The measured string includes the longitude prefix.
             Dim Width As SizeF = graphic.MeasureString("रेखांश: " + txt_rekhansh.Text, myfont)
+            graphic.Dispose()
+            myfont.Dispose()
             Pic_Control(emptycntrlslot).SizeMode = PictureBoxSizeMode.StretchImage
 
             Pic_Control(emptycntrlslot).Size = New Size(Width.Width, 20)
