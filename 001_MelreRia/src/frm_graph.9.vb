@@ -23,6 +23,10 @@ Partial Public Class frm_graph
             Pic1.Controls.Remove(secondAnchor1)
             Pic1.Controls.Remove(thirdAnchor1)
             Pic1.Controls.Remove(fourthAnchor1)
+            If firstAnchor1 IsNot Nothing Then firstAnchor1.Dispose()
+            If secondAnchor1 IsNot Nothing Then secondAnchor1.Dispose()
+            If thirdAnchor1 IsNot Nothing Then thirdAnchor1.Dispose()
+            If fourthAnchor1 IsNot Nothing Then fourthAnchor1.Dispose()
             ' The DPI times 0.0394 gives pixels per millimetre, and CInt rounds that before it is
             ' multiplied. At 96 dpi this gives 4, not 3.78. A side of 50 with a scale of 100
             ' becomes 50 * 4 * 10 / 100 = 20 px. Val returns 0 for blank or non-numeric text, so
@@ -112,9 +116,9 @@ Partial Public Class frm_graph
             bd = LEN1
             by = Math.Abs(LEN3 - LEN4)
             cx = bd * bd - by * by
-            ' If by is larger than the east length, this line is likewise skipped. cd then keeps
-            ' the value from the X step, which becomes the vertical offset.
-            cd = Math.Sqrt(cx)
+            ' If by is larger than the east length, cx is negative and is taken as 0, so the
+            ' vertical offset is 0 and the corner sits on the second and third corners' row.
+            cd = Math.Sqrt(Math.Max(cx, 0))
             cy = yy + cd
             fourthAnchor1.Location = New Point(bx, cy)
             fourthAnchor1.BackColor = Color.Transparent
@@ -139,6 +143,10 @@ Partial Public Class frm_graph
             Pic1.Controls.Remove(secondAnchor2)
             Pic1.Controls.Remove(thirdAnchor2)
             Pic1.Controls.Remove(fourthAnchor2)
+            If firstAnchor2 IsNot Nothing Then firstAnchor2.Dispose()
+            If secondAnchor2 IsNot Nothing Then secondAnchor2.Dispose()
+            If thirdAnchor2 IsNot Nothing Then thirdAnchor2.Dispose()
+            If fourthAnchor2 IsNot Nothing Then fourthAnchor2.Dispose()
 
             ' Plots 2 to 6 read their sides as East, North, West, South. The East length (LEN1) is
             ' computed but plays no part in where the markers go.
@@ -213,6 +221,10 @@ Partial Public Class frm_graph
             Pic1.Controls.Remove(secondAnchor3)
             Pic1.Controls.Remove(thirdAnchor3)
             Pic1.Controls.Remove(fourthAnchor3)
+            If firstAnchor3 IsNot Nothing Then firstAnchor3.Dispose()
+            If secondAnchor3 IsNot Nothing Then secondAnchor3.Dispose()
+            If thirdAnchor3 IsNot Nothing Then thirdAnchor3.Dispose()
+            If fourthAnchor3 IsNot Nothing Then fourthAnchor3.Dispose()
 
             Dim LEN1 As Single = Val(TBEastLen3.Text) * CInt(edpiY * 0.0394) * 10 / Val(TxtScale.Text)
             Dim LEN2 As Single = Val(TBNorthLen3.Text) * CInt(edpiX * 0.0394) * 10 / Val(TxtScale.Text)
@@ -280,6 +292,10 @@ Partial Public Class frm_graph
             Pic1.Controls.Remove(secondAnchor4)
             Pic1.Controls.Remove(thirdAnchor4)
             Pic1.Controls.Remove(fourthAnchor4)
+            If firstAnchor4 IsNot Nothing Then firstAnchor4.Dispose()
+            If secondAnchor4 IsNot Nothing Then secondAnchor4.Dispose()
+            If thirdAnchor4 IsNot Nothing Then thirdAnchor4.Dispose()
+            If fourthAnchor4 IsNot Nothing Then fourthAnchor4.Dispose()
 
             Dim LEN1 As Single = Val(TBEastLen4.Text) * CInt(edpiY * 0.0394) * 10 / Val(TxtScale.Text)
             Dim LEN2 As Single = Val(TBNorthLen4.Text) * CInt(edpiX * 0.0394) * 10 / Val(TxtScale.Text)
@@ -347,6 +363,10 @@ Partial Public Class frm_graph
             Pic1.Controls.Remove(secondAnchor5)
             Pic1.Controls.Remove(thirdAnchor5)
             Pic1.Controls.Remove(fourthAnchor5)
+            If firstAnchor5 IsNot Nothing Then firstAnchor5.Dispose()
+            If secondAnchor5 IsNot Nothing Then secondAnchor5.Dispose()
+            If thirdAnchor5 IsNot Nothing Then thirdAnchor5.Dispose()
+            If fourthAnchor5 IsNot Nothing Then fourthAnchor5.Dispose()
 
             Dim LEN1 As Single = Val(TBEastLen5.Text) * CInt(edpiY * 0.0394) * 10 / Val(TxtScale.Text)
             Dim LEN2 As Single = Val(TBNorthLen5.Text) * CInt(edpiX * 0.0394) * 10 / Val(TxtScale.Text)
@@ -414,6 +434,10 @@ Partial Public Class frm_graph
             Pic1.Controls.Remove(secondAnchor6)
             Pic1.Controls.Remove(thirdAnchor6)
             Pic1.Controls.Remove(fourthAnchor6)
+            If firstAnchor6 IsNot Nothing Then firstAnchor6.Dispose()
+            If secondAnchor6 IsNot Nothing Then secondAnchor6.Dispose()
+            If thirdAnchor6 IsNot Nothing Then thirdAnchor6.Dispose()
+            If fourthAnchor6 IsNot Nothing Then fourthAnchor6.Dispose()
 
             Dim LEN1 As Single = Val(TBEastLen6.Text) * CInt(edpiY * 0.0394) * 10 / Val(TxtScale.Text)
             Dim LEN2 As Single = Val(TBNorthLen6.Text) * CInt(edpiX * 0.0394) * 10 / Val(TxtScale.Text)
