@@ -156,7 +156,7 @@ Partial Class frm_graph
         If Not EaAnchor17 Is Nothing Then
             EaAnchor17.Visible = False
             EaAnchor18.Visible = False
-            EaAnchor18.Visible = False
+            EaAnchor19.Visible = False
             EaAnchor20.Visible = False
         End If
     End Sub
