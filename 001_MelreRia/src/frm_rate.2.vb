@@ -10,19 +10,22 @@ Partial Public Class frm_rate
     ''' of radius 5.
     ''' </summary>
     Private Sub SetPanelBorderRadius(panel As Panel, radius As Integer)
-        Dim path As New System.Drawing.Drawing2D.GraphicsPath()
+        Using path As New System.Drawing.Drawing2D.GraphicsPath()
 
-        ' Create rounded rectangle path
-        path.AddArc(New Rectangle(0, 0, radius, radius), 180, 90)           ' Top-left corner
-        ' The arcs go clockwise from the top-left, and the path joins each arc's end to the next
-        ' arc's start with a straight edge.
-        path.AddArc(New Rectangle(panel.Width - radius, 0, radius, radius), 270, 90) ' Top-right corner
-        path.AddArc(New Rectangle(panel.Width - radius, panel.Height - radius, radius, radius), 0, 90)  ' Bottom-right corner
-        path.AddArc(New Rectangle(0, panel.Height - radius, radius, radius), 90, 90) ' Bottom-left corner
-        path.CloseFigure()
+            ' Create rounded rectangle path
+            path.AddArc(New Rectangle(0, 0, radius, radius), 180, 90)           ' Top-left corner
+            ' The arcs go clockwise from the top-left, and the path joins each arc's end to the next
+            ' arc's start with a straight edge.
+            path.AddArc(New Rectangle(panel.Width - radius, 0, radius, radius), 270, 90) ' Top-right corner
+            path.AddArc(New Rectangle(panel.Width - radius, panel.Height - radius, radius, radius), 0, 90)  ' Bottom-right corner
+            path.AddArc(New Rectangle(0, panel.Height - radius, radius, radius), 90, 90) ' Bottom-left corner
+            path.CloseFigure()
 
-        ' Set the panel region
-        panel.Region = New Region(path)
+            ' Set the panel region
+            Dim oldRegion As Region = panel.Region
+            panel.Region = New Region(path)
+            If oldRegion IsNot Nothing Then oldRegion.Dispose()
+        End Using
     End Sub
     Private Sub frm_rate_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
