@@ -189,7 +189,7 @@ jump1:
                         dr("BIS") = "IS-4985"
                     ElseIf itemName.Contains("Plain Lateral") Then
                         dr("BIS") = "IS-12786"
-                    ElseIf itemName.Contains("Disc Filter") Or itemName.Contains("Disc Filter") Or itemName.Contains("Screen Filter") Or itemName.Contains("Screen filter") Then
+                    ElseIf itemName.Contains("Disc Filter") Or itemName.Contains("Disc filter") Or itemName.Contains("Screen Filter") Or itemName.Contains("Screen filter") Then
                         dr("BIS") = "IS-12785"
                     ElseIf itemName.Contains("Sand Filter") Or itemName.Contains("Sand filter") Then
                         dr("BIS") = "IS-14606"
@@ -293,6 +293,7 @@ jump1:
         If e.KeyCode = Keys.Escape Then
             Panel_Add_Company.Visible = False
             Panel_Add_Company.SendToBack()
+            Panel2.Enabled = True
         End If
     End Sub
 
