@@ -502,6 +502,7 @@ Partial Public Class frm_rate
     End Sub
 
     Private Sub DataGridView1_CellBeginEdit(sender As Object, e As DataGridViewCellCancelEventArgs) Handles DataGridView1.CellBeginEdit
+        RemoveHandler DataGridView1.CellValueChanged, AddressOf DataGridView1_cellvaluechanged
         AddHandler DataGridView1.CellValueChanged, AddressOf DataGridView1_cellvaluechanged
     End Sub
 
