@@ -533,8 +533,7 @@ Partial Public Class frm_rate
                         ' The SalesEng value is used as a folder name under appPath, and the
                         ' signature is read from Sign.jpg inside it.
                         Dim folderPath As String = IO.Path.Combine(appPath, TextBox3.Text)
-                        ' When that folder is missing, PictureBox4 keeps whatever image it already
-                        ' shows.
+                        ' When that folder is missing, PictureBox4 is cleared.
                         If IO.Directory.Exists(folderPath) Then
                             Dim imagePath As String = IO.Path.Combine(folderPath, targetFileName)
 
@@ -542,11 +541,15 @@ Partial Public Class frm_rate
 
                                 ' Image.FromFile keeps the file open while the image is in use, so
                                 ' Sign.jpg cannot be replaced or deleted while it is displayed.
+                                Dim oldImage As Image = PictureBox4.Image
                                 PictureBox4.Image = Image.FromFile(imagePath)
+                                If oldImage IsNot Nothing Then oldImage.Dispose()
 
                             Else
                                 PictureBox4.Image = Nothing
                             End If
+                        Else
+                            PictureBox4.Image = Nothing
                         End If
                     Else
                         TextBox3.Text = ""
