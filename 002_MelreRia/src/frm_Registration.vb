@@ -281,7 +281,7 @@ Public Class frm_Registration
                 PicLogo.DrawToBitmap(bmp, New Rectangle(0, 0, PicLogo.Width, PicLogo.Height))
                 bmp.Save(savePath, System.Drawing.Imaging.ImageFormat.Jpeg)
             End Using
-        Catch ex As System.Data.OleDb.OleDbException
+        Catch ex As Exception
             MessageBox.Show(ex.Message, "Logo Save")
         End Try
         'Save Data matter
@@ -303,6 +303,9 @@ Public Class frm_Registration
             savedealerflag = True
         Catch ex As System.Data.OleDb.OleDbException
             MessageBox.Show(ex.Message & ", Table:" & "Dealer_Mast" & ", Source:" & ex.Errors.ToString)
+            If useractivity = "A" AndAlso ddealer.RowState = DataRowState.Added Then
+                ds2.Tables("Dealer_Mast").Rows.Remove(ddealer)
+            End If
         End Try
         con.Close()
     End Sub
@@ -352,8 +355,9 @@ Public Class frm_Registration
         Dim imageFilePath As String = appPath & "\" & txtDealer.Text & "\logo.jpg"
         If File.Exists(imageFilePath) = True Then
             Using ms As New MemoryStream(File.ReadAllBytes(imageFilePath))
-                Dim myImage As Image = Image.FromStream(ms)
-                PicLogo.Image = myImage
+                Using myImage As Image = Image.FromStream(ms)
+                    PicLogo.Image = New Bitmap(myImage)
+                End Using
             End Using
         Else
             PicLogo.Image = Nothing
@@ -424,6 +428,8 @@ Public Class frm_Registration
         Next
         CheckPrinthead.Checked = False
         CheckComposition.Checked = False
+        CheckHsn.Checked = False
+        CheckSms.Checked = False
         Panel5.Enabled = True
     End Sub
 
@@ -431,7 +437,9 @@ Public Class frm_Registration
         Dim oFile As OpenFileDialog = New OpenFileDialog
         oFile.Filter = "Image Files (*.bmp;*.jpg;*.jpeg,*.png)|*.bmp;*.jpg;*.jpeg;*.png"
         If oFile.ShowDialog() = DialogResult.OK Then
-            PicLogo.Image = Bitmap.FromFile(oFile.FileName)
+            Using ms As New MemoryStream(File.ReadAllBytes(oFile.FileName)), myImage As Image = Image.FromStream(ms)
+                PicLogo.Image = New Bitmap(myImage)
+            End Using
         End If
     End Sub
 
