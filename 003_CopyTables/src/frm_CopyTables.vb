@@ -29,11 +29,11 @@ Public Class frm_CopyTables
         Dim connectionString As String = $"Provider=Microsoft.ACE.OLEDB.12.0;Data Source={TextBox1.Text};Jet OLEDB:Database Password=DB_PASSWORD_PLACEHOLDER;"
         Try
             Using connection As New OleDbConnection(connectionString)
+                ' The list is cleared before Open, so a failed open leaves it empty rather than
+                ' showing the previous file's tables.
+                ListBox1.Items.Clear()
                 connection.Open()
                 Dim tables As DataTable = connection.GetOleDbSchemaTable(OleDb.OleDbSchemaGuid.Tables, Nothing)
-                ' The list is cleared only after Open succeeds. If the open fails, the list keeps
-                ' the previous file's tables even though TextBox1 already shows the new path.
-                ListBox1.Items.Clear()
                 For Each row As DataRow In tables.Rows
                     Dim tableName As String = row("TABLE_NAME").ToString()
                     If Not tableName.StartsWith("MSys", StringComparison.OrdinalIgnoreCase) Then
@@ -66,9 +66,9 @@ Public Class frm_CopyTables
         Dim connectionString As String = $"Provider=Microsoft.ACE.OLEDB.12.0;Data Source={TextBox2.Text};Jet OLEDB:Database Password=DB_PASSWORD_PLACEHOLDER;"
         Try
             Using connection As New OleDbConnection(connectionString)
+                ListBox2.Items.Clear()
                 connection.Open()
                 Dim tables As DataTable = connection.GetOleDbSchemaTable(OleDb.OleDbSchemaGuid.Tables, Nothing)
-                ListBox2.Items.Clear()
                 For Each row As DataRow In tables.Rows
                     Dim tableName As String = row("TABLE_NAME").ToString()
                     If Not tableName.StartsWith("MSys", StringComparison.OrdinalIgnoreCase) Then
@@ -84,8 +84,9 @@ Public Class frm_CopyTables
 
     ''' <summary>
     ''' Runs the four copies in order. Irrig has to go first because the other three look up their
-    ''' Bill_No in the mapping it fills. Each step catches its own exceptions, so a failed step does
-    ''' not stop the later ones, and the final message below is added regardless.
+    ''' Bill_No in the mapping it fills. A failed Irrig step stops the later ones. The other steps
+    ''' catch their own exceptions, so a failure in one of them does not stop the rest, and the
+    ''' final message below is still added.
     ''' </summary>
     Private Sub CopyIrrigTable(sourceConnection As OleDbConnection, targetConnection As OleDbConnection)
         Try
@@ -147,14 +148,10 @@ Public Class frm_CopyTables
                     ' A source column the target lacks is skipped here. In the other copy methods
                     ' the same case throws instead.
                     If targetTable.Columns.Contains(column.ColumnName) Then
-                        ' Bill_No is never copied into the new row. Its target value is read back
-                        ' only after the row has been sent to the database.
-                        If column.ColumnName <> "Bill_No" Then
-                            If sourceRow.IsNull(column.ColumnName) Then
-                                newRow(column.ColumnName) = DBNull.Value
-                            Else
-                                newRow(column.ColumnName) = sourceRow(column.ColumnName)
-                            End If
+                        If sourceRow.IsNull(column.ColumnName) Then
+                            newRow(column.ColumnName) = DBNull.Value
+                        Else
+                            newRow(column.ColumnName) = sourceRow(column.ColumnName)
                         End If
                     End If
                 Next
@@ -179,6 +176,7 @@ Public Class frm_CopyTables
         Catch ex As Exception
             MessageBox.Show(ex.Message & ", " & ex.StackTrace, "Irrig")
             Console.Write(ex.Message & ", " & ex.StackTrace)
+            Throw
         End Try
     End Sub
 
@@ -347,8 +345,13 @@ Public Class frm_CopyTables
         Using sourceConnection As New OleDbConnection(sourceConnectionString)
             Using targetConnection As New OleDbConnection(targetConnectionString)
                 ' Open the connections
-                sourceConnection.Open()
-                targetConnection.Open()
+                Try
+                    sourceConnection.Open()
+                    targetConnection.Open()
+                Catch ex As Exception
+                    MessageBox.Show(ex.Message, "Copy All Tables")
+                    Exit Sub
+                End Try
                 ' Loop through each table in the source data
                 ListBox3.Items.Clear()
                 For Each tableName In ListBox1.Items
@@ -448,11 +451,12 @@ Public Class frm_CopyTables
                 ' Loop through the retrieved data and insert it into the temporary table
                 While reader.Read()
                     ' Insert the row into the temporary table
-                    Dim insertQuery As String = $"INSERT INTO temp_default_item_trans (Sr_No, itemMast_sr, comp_sr, company_name, item_name, display_name, set_type, m_set_type, Bill_seq, CMLNo, HSN, BIS) VALUES (@itemMast_sr, @comp_sr, @company_name, @item_name, @display_name, @set_type, @m_set_type, @Bill_seq, @CMLNo, @HSN, @BIS)"
+                    Dim insertQuery As String = $"INSERT INTO temp_default_item_trans (Sr_No, itemMast_sr, comp_sr, company_name, item_name, display_name, set_type, m_set_type, Bill_seq, CMLNo, HSN, BIS) VALUES (@Sr_No, @itemMast_sr, @comp_sr, @company_name, @item_name, @display_name, @set_type, @m_set_type, @Bill_seq, @CMLNo, @HSN, @BIS)"
                     ' OLE DB binds parameters by their position in the Parameters collection, not
                     ' by name. The order of the AddWithValue calls is what decides which value
                     ' fills each placeholder.
                     Using insertCommand As New OleDbCommand(insertQuery, targetConnection)
+                        insertCommand.Parameters.AddWithValue("@Sr_No", reader("Sr_No"))
                         insertCommand.Parameters.AddWithValue("@itemMast_sr", reader("itemMast_sr"))
                         insertCommand.Parameters.AddWithValue("@comp_sr", reader("comp_sr"))
                         insertCommand.Parameters.AddWithValue("@company_name", reader("company_name"))
