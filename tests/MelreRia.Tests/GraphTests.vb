@@ -71,6 +71,19 @@ Public Class GraphTests
     End Sub
 
     <Fact>
+    Public Sub AresThatRoundToAHundredMakeOneMoreHectare()
+        Using program As New TestProgram()
+            Dim graph As frm_graph = NewCase(program)
+            ' 120 m by 83 m is 9960 m², 99.6 ares, which round to a whole hectare.
+            graph.TBNorthLen1.Text = "120"
+            graph.TBSouthLen1.Text = "120"
+            graph.TBEastLen1.Text = "83"
+            graph.TBWestLen1.Text = "83"
+            Assert.Equal({"1", "00"}, {graph.txtHector1.Text, graph.txtAcre1.Text})
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub SidesThatCannotCloseLeaveTheAreaAsItWas()
         Using program As New TestProgram()
             Dim graph As frm_graph = NewCase(program)
