@@ -135,6 +135,19 @@ Public Class GraphTests
     End Sub
 
     <Fact>
+    Public Sub AnEastBendEndPulledOutAddsItsCornerTriangle()
+        Using program As New TestProgram()
+            Dim graph As frm_graph = NewCase(program)
+            PlacePlot1(graph, "50", "40", 100, 600)
+            graph.SplitEast1.Checked = True
+            ' The first bend point pulled 10 m east adds its triangle with the north-east corner
+            ' and the next bend point (90 m² at 4 pixels a metre) to the 0.20 ha.
+            Mouse(graph.EaAnchor1, "Move", 5 + 10 * PixelsPerMetre(), 5)
+            Assert.Equal({"0", "21"}, {graph.txtHector1.Text, graph.txtAcre1.Text})
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub SplittingAnotherPlotsSideLeavesPlot1sBendAlone()
         Using program As New TestProgram()
             Dim graph As frm_graph = NewCase(program)
