@@ -325,6 +325,7 @@ Partial Public Class frm_Bill
 
 
             .ShowDialog()
+            .Dispose()
         End With
     End Function
 
