@@ -245,6 +245,18 @@ Public Class RecordTests
     End Sub
 
     <Fact>
+    Public Sub ASupplierSavedWithoutAGstnIsChosenAgain()
+        Using program As New TestProgram()
+            program.AddDealer()
+            program.Sql("INSERT INTO Irrig (Bill_No, BillNo, Pur_Party, Dukan_name, ProjectType) VALUES (1, 'INV-1', 'Jain Pipes', 'Test Dealer', 'खरेदी डिलीव्हरी चलन')")
+            Dim mdi As MDIParent1 = program.OpenMode("btn_PurChallan")
+            NewRecord(program, mdi)
+            mdi.Cmb_PurParty.SelectedItem = "Jain Pipes"
+            Assert.Equal("", mdi.txt_PurGSTN.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub AnExtraReceiptIsSavedOpenedEditedAndDeleted()
         Using program As New TestProgram()
             program.AddDealer()
