@@ -257,6 +257,23 @@ Public Class RecordTests
     End Sub
 
     <Fact>
+    Public Sub ABillNumberWithAOneLetterPrefixOpensWithItsPrefix()
+        Using program As New TestProgram()
+            program.AddDealer()
+            program.GiveRegistration()
+            Dim mdi As MDIParent1 = program.OpenMode("btn_Retail")
+            NewRecord(program, mdi)
+            mdi.txtStringBillNo.Text = "R"
+            mdi.cmb_Farmer.Text = "Ganesh Shinde"
+            mdi.btn_Save.PerformClick()
+            Assert.Equal("R1", program.Sql("SELECT BillNo FROM Irrig"))
+
+            Reopen(mdi)
+            Assert.Equal({"R", "1"}, {mdi.txtStringBillNo.Text, mdi.txt_BillNo.Text})
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub AnExtraReceiptIsSavedOpenedEditedAndDeleted()
         Using program As New TestProgram()
             program.AddDealer()
