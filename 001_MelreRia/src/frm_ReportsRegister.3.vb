@@ -98,7 +98,7 @@ Partial Public Class frm_ReportsRegister
                     "or Bill.Item_Size LIKE '%Sprinkler Nozzles%' " &
                     " or Bill.Item_Name LIKE '%स्प्रिंकलर%', Bill.Qty , 0)) " &
                        "FROM Irrig LEFT JOIN Bill ON Irrig.Bill_No = Bill.Bill_No " &
-                    " WHERE Irrig.Dukan_name=? and Irrig.IDate >= #" & frm_PreReport.DateTimePicker1.Value.ToString("yyyy-MM-dd") & "# AND Irrig.IDate <= #" & frm_PreReport.DateTimePicker2.Value.AddDays(1).ToString("yyyy-MM-dd") & "# "
+                    " WHERE Irrig.Dukan_name=? and Irrig.IDate >= #" & frm_PreReport.DateTimePicker1.Value.ToString("yyyy-MM-dd") & "# AND Irrig.IDate < #" & frm_PreReport.DateTimePicker2.Value.AddDays(1).ToString("yyyy-MM-dd") & "# "
             Else
                 ' Same layout as above, except that Field11 takes Pur_Party instead of
                 ' Irrig.comp_name.
@@ -119,7 +119,7 @@ Partial Public Class frm_ReportsRegister
                     "or Bill.Item_Size LIKE '%Sprinkler Nozzles%' " &
                     " or Bill.Item_Name LIKE '%स्प्रिंकलर%', Bill.Qty , 0)) " &
                        "FROM Irrig LEFT JOIN Bill ON Irrig.Bill_No = Bill.Bill_No " &
-                    " WHERE Irrig.Dukan_name=? and Irrig.IDate >= #" & frm_PreReport.DateTimePicker1.Value.ToString("yyyy-MM-dd") & "# AND Irrig.IDate <= #" & frm_PreReport.DateTimePicker2.Value.AddDays(1).ToString("yyyy-MM-dd") & "# "
+                    " WHERE Irrig.Dukan_name=? and Irrig.IDate >= #" & frm_PreReport.DateTimePicker1.Value.ToString("yyyy-MM-dd") & "# AND Irrig.IDate < #" & frm_PreReport.DateTimePicker2.Value.AddDays(1).ToString("yyyy-MM-dd") & "# "
 
             End If
             queryParams.Add(mdiForm.cmbDealer.Text)
@@ -239,7 +239,7 @@ Partial Public Class frm_ReportsRegister
                  " or Bill.Item_Name LIKE '%स्प्रिंकलर%', Bill.Qty , 0)) " &
                    "FROM Irrig LEFT JOIN Bill ON Irrig.Bill_No = Bill.Bill_No " &
                  " WHERE Irrig.Dukan_name=? " &
-                              " AND Irrig.IDate <= #" & frm_PreReport.DateTimePicker2.Value.AddDays(1).ToString("yyyy-MM-dd") & "#"
+                              " AND Irrig.IDate < #" & frm_PreReport.DateTimePicker2.Value.AddDays(1).ToString("yyyy-MM-dd") & "#"
         If frm_PreReport.ChkbNonISI.Checked Then
             query &= " and Irrig.ProjectType = 'खरेदी डिलीव्हरी चलन' "
         Else
@@ -259,7 +259,7 @@ Partial Public Class frm_ReportsRegister
                 "or Bill.Item_Size LIKE '%Sprinkler Nozzles%' " &
                 " or Bill.Item_Name LIKE '%स्प्रिंकलर%', Bill.Qty , 0)) " &
                    "FROM Irrig LEFT JOIN Bill ON Irrig.Bill_No = Bill.Bill_No " &
-                " WHERE Irrig.Dukan_name=? and Irrig.IDate >= #" & frm_PreReport.DateTimePicker1.Value.ToString("yyyy-MM-dd") & "# AND Irrig.IDate <= #" & frm_PreReport.DateTimePicker2.Value.AddDays(1).ToString("yyyy-MM-dd") & "#"
+                " WHERE Irrig.Dukan_name=? and Irrig.IDate >= #" & frm_PreReport.DateTimePicker1.Value.ToString("yyyy-MM-dd") & "# AND Irrig.IDate < #" & frm_PreReport.DateTimePicker2.Value.AddDays(1).ToString("yyyy-MM-dd") & "#"
         If frm_PreReport.ChkbNonISI.Checked Then
             query2 &= " and (Irrig.ProjectType = 'सबसिडी प्रकरणे' or Irrig.ProjectType = 'किरकोळ विक्री')"
         Else
@@ -330,8 +330,8 @@ Partial Public Class frm_ReportsRegister
     ''' </summary>
     Private Sub GetSupervisorData()
 
-        Dim startDateString As String = Format(frm_PreReport.DateTimePicker1.Value, "MM/dd/yyyy")
-        Dim endDateString As String = Format(frm_PreReport.DateTimePicker2.Value.AddDays(1), "MM/dd/yyyy")
+        Dim startDateString As String = frm_PreReport.DateTimePicker1.Value.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture)
+        Dim endDateString As String = frm_PreReport.DateTimePicker2.Value.AddDays(1).ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture)
         Dim query As String = "DELETE FROM Report2"
         Dim command As New OleDbCommand(query, con)
         con.Open()
@@ -343,7 +343,7 @@ Partial Public Class frm_ReportsRegister
                 " Field16, Field8, Field9)" &
                  " SELECT Irrig.farmer_name, Irrig.Village, Irrig.taluka, Irrig.tot_areaunder_drip_irr, format(Irrig.IDate,'dd/MM/yyyy'), Irrig.BillNo, Irrig.Yojna, Irrig.Bill_Amt, " &
                 "Irrig.HName, Irrig.Fname" &
-                 " FROM Irrig  WHERE Irrig.Dukan_name=? and IDate between #" & startDateString & "# and #" & endDateString & "# and Irrig.ProjectType = 'सबसिडी प्रकरणे'"
+                 " FROM Irrig  WHERE Irrig.Dukan_name=? and IDate >= #" & startDateString & "# and IDate < #" & endDateString & "# and Irrig.ProjectType = 'सबसिडी प्रकरणे'"
 
         query &= " and HName=?"
         query &= " ORDER BY Val(Irrig.BillNo), Irrig.Bill_No,  Irrig.IDate "
@@ -360,8 +360,8 @@ Partial Public Class frm_ReportsRegister
     ''' Lists subsidy cases in the range whose file status equals ComboBox6.
     ''' </summary>
     Private Sub GetFileStatusData()
-        Dim startDateString As String = Format(frm_PreReport.DateTimePicker1.Value, "MM/dd/yyyy")
-        Dim endDateString As String = Format(frm_PreReport.DateTimePicker2.Value.AddDays(1), "MM/dd/yyyy")
+        Dim startDateString As String = frm_PreReport.DateTimePicker1.Value.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture)
+        Dim endDateString As String = frm_PreReport.DateTimePicker2.Value.AddDays(1).ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture)
 
         Dim query As String = "DELETE FROM Report2"
         Dim command As New OleDbCommand(query, con)
@@ -373,7 +373,7 @@ Partial Public Class frm_ReportsRegister
             " Field16, Field8, Field9)" &
                  " SELECT Irrig.farmer_name, Irrig.Village, Irrig.taluka, Irrig.tot_areaunder_drip_irr, format(Irrig.IDate,'dd/MM/yyyy'), Irrig.BillNo, Irrig.Yojna, Irrig.Bill_Amt, " &
              "Irrig.HName, Irrig.Fname" &
-                 " FROM Irrig  WHERE Irrig.Dukan_name=? and Irrig.IDate between #" & startDateString & "# and #" & endDateString & "# And Irrig.ProjectType = 'सबसिडी प्रकरणे'"
+                 " FROM Irrig  WHERE Irrig.Dukan_name=? and Irrig.IDate >= #" & startDateString & "# and Irrig.IDate < #" & endDateString & "# And Irrig.ProjectType = 'सबसिडी प्रकरणे'"
 
         ' File status is matched against Irrig.water_depth, and its parameter is added after the
         ' dealer one.
