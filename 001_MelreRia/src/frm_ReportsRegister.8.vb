@@ -9,10 +9,10 @@ Partial Public Class frm_ReportsRegister
     Inherits System.Windows.Forms.Form
     Private Sub StockReport41()
         ' Access reads #...# date literals in month/day/year order, hence this format.
-        Dim FromDate As String = Format(frm_PreReport.DateTimePicker1.Value, "MM/dd/yyyy")
-        ' The end date is moved one day later so that records time-stamped during the last chosen
-        ' day still fall inside BETWEEN.
-        Dim ToDate As String = Format(frm_PreReport.DateTimePicker2.Value.AddDays(1), "MM/dd/yyyy")
+        Dim FromDate As String = frm_PreReport.DateTimePicker1.Value.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture)
+        ' The end date is moved one day later, as an exclusive bound, so that records time-stamped
+        ' during the last chosen day still fall inside the range.
+        Dim ToDate As String = frm_PreReport.DateTimePicker2.Value.AddDays(1).ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture)
         ' Report2 gives Table_Report its columns. Any rows Report2 holds stay in the table and
         ' count toward the running balances.
         Dim query As String = "select * FROM Report2"
@@ -41,7 +41,7 @@ Partial Public Class frm_ReportsRegister
             " SUM(IIF(Bill.Item_Size LIKE '%End Cap%', Bill.Qty, 0)) ," &
             " SUM(IIF(Bill.Item_Size LIKE '%Filter%'  or Bill.Item_Name LIKE '%Filter%' or Bill.Item_Name LIKE '%फिल्टर%'  , Bill.Qty, 0))" &
             " FROM Irrig LEFT JOIN Bill ON Irrig.Bill_No = Bill.Bill_No  WHERE Irrig.SanchPrakar= 'मिनी-स्प्रिंकलर' AND " &
-            "Irrig.Dukan_name=? and Irrig.IDate between #" & FromDate & "# and #" & ToDate & "#"
+            "Irrig.Dukan_name=? and Irrig.IDate >= #" & FromDate & "# and Irrig.IDate < #" & ToDate & "#"
         If frm_PreReport.ChkbNonISI.Checked = True Then
             Str_1 = Str_1 & " and Irrig.ProjectType = '" & "खरेदी डिलीव्हरी चलन" & "' "
         Else
@@ -105,7 +105,7 @@ Partial Public Class frm_ReportsRegister
             " SUM(IIF(Bill.Item_Size LIKE '%End Cap%', Bill.Qty, 0)) ," &
             " SUM(IIF(Bill.Item_Size LIKE '%Filter%'  or Bill.Item_Name LIKE '%Filter%' or Bill.Item_Name LIKE '%फिल्टर%'  , Bill.Qty, 0))" &
             " FROM Irrig LEFT JOIN Bill ON Irrig.Bill_No = Bill.Bill_No  WHERE  Irrig.SanchPrakar= 'मिनी-स्प्रिंकलर' AND " &
-            "Irrig.Dukan_name=? and Irrig.IDate between #" & FromDate & "# and #" & ToDate & "#"
+            "Irrig.Dukan_name=? and Irrig.IDate >= #" & FromDate & "# and Irrig.IDate < #" & ToDate & "#"
         If frm_PreReport.ChkbNonISI.Checked = True Then
             If frm_PreReport.ChkbIncRetailSale.Checked = True Then
                 Str_2 = Str_2 & " and (Irrig.ProjectType = '" & "सबसिडी प्रकरणे" & "' or Irrig.ProjectType = 'किरकोळ विक्री' )"
