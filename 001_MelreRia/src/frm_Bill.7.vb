@@ -339,8 +339,12 @@ Partial Public Class frm_Bill
         openFileDialog1.Filter = "Image Files (*.bmp;*.jpg;*.jpeg,*.png)|*.bmp;*.jpg;*.jpeg;*.png"
 
         If openFileDialog1.ShowDialog() = DialogResult.OK Then
-            ' Image.FromFile keeps the file locked until the image is disposed.
-            PicPhoto.Image = Image.FromFile(openFileDialog1.FileName)
+            ' Image.FromFile keeps the file locked until the image is disposed, so a copy is shown.
+            Dim oldImage As Image = PicPhoto.Image
+            Using img As Image = Image.FromFile(openFileDialog1.FileName)
+                PicPhoto.Image = New Bitmap(img)
+            End Using
+            If oldImage IsNot Nothing Then oldImage.Dispose()
         End If
     End Sub
 
