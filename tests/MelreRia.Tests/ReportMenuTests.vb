@@ -276,6 +276,19 @@ Public Class ReportMenuTests
     End Sub
 
     <Fact>
+    Public Sub TheMonthOfMarchCoversMarchAlone()
+        Using program As New TestProgram()
+            program.AddDealer()
+            SaveDripPurchaseAndSale(program)
+            SaveRecord(program, 3, "सबसिडी प्रकरणे", #3/20/2025 10:00#, "BillNo = '9', farmer_name = 'Sita Pawar', Bill_Amt = 1180", {"Inline Lateral", "16 mm", 100, 1000})
+            Dim mdi As MDIParent1 = OpenReports(program)
+            Dim pre As frm_PreReport = Choose(mdi, mdi.SubsidyRegToolStripMenuItem, "मार्च")
+            Assert.Equal({#3/1/2025#, #3/31/2025#}, {pre.DateTimePicker1.Value, pre.DateTimePicker2.Value})
+            Assert.Equal({"9"}, Column(ShowReport(pre).Rows, "Field2"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub AMissingReportFileIsReportedByItsName()
         Using program As New TestProgram()
             program.AddDealer()
