@@ -289,6 +289,32 @@ Public Class ReportMenuTests
     End Sub
 
     <Fact>
+    Public Sub AMonthsReportsLeaveOutTheRecordsOfMidnightAfterItsLastDay()
+        Using program As New TestProgram()
+            program.AddDealer()
+            ' Records stored with a date alone, at midnight: they belong to 1 June, not to May.
+            SaveRecord(program, 1, "खरेदी डिलीव्हरी चलन", #6/1/2024#, "BillNo = 'P-7', SanchPrakar = 'ठिबक', Bill_Amt = 0", {"Inline Lateral", "16 mm", 1000, 12000})
+            SaveRecord(program, 2, "सबसिडी प्रकरणे", #6/1/2024#, "BillNo = '12', SanchPrakar = 'ठिबक', Bill_Amt = 0", {"Inline Lateral", "16 mm", 400, 6000})
+            SaveRecord(program, 3, "सबसिडी प्रकरणे", #6/1/2024#, "BillNo = '15', SanchPrakar = 'तुषार', Bill_Amt = 0", {"HDPE Pipe", "HDPE Pipe 75 mm", 30, 0})
+            SaveRecord(program, 4, "खरेदी डिलीव्हरी चलन", #6/1/2024#, "BillNo = 'M-1', SanchPrakar = 'मिनी-स्प्रिंकलर', Bill_Amt = 0", {"Mini Sprinkler Lateral", "Laterals 16 mm", 500, 0})
+            Dim mdi As MDIParent1 = OpenReports(program)
+            For Each item As ToolStripMenuItem In {mdi.PrastavReport1ToolStripMenuItem, mdi.SubsidyRegToolStripMenuItem, mdi.PurchaseChallanRegisterToolStripMenuItem,
+                                                   mdi.ParishishtaDToolStripMenuItem, mdi.SathaNondToolStripMenuItem, mdi.Columns48StockReportToolStripMenuItem,
+                                                   mdi.Columns42StockReportToolStripMenuItem, mdi.Columns41StockReportToolStripMenuItem, mdi.Columns39StockReportToolStripMenuItem,
+                                                   mdi.Columns28StockReportToolStripMenuItem, mdi.Parishishta17StockRegisterToolStripMenuItem}
+                ' The stock reports show only their opening row.
+                Dim expected As Integer = If(item.Text.Contains("Stock"), 1, 0)
+                Assert.Equal(item.Text & " " & expected, item.Text & " " & ShowReport(Choose(mdi, item, "मे")).Rows.Rows.Count)
+            Next
+            Dim stock = ShowReport(Choose(mdi, mdi.Parsishisht16CToolStripMenuItem, "मे")).Rows
+            Assert.Equal("0 0", stock.Rows(0)("Field19") & " " & stock.Rows(0)("Field21"))
+            Dim ghoshwara = ShowReport(Choose(mdi, mdi.GhoshwaraToolStripMenuItem, "मे")).Rows
+            Assert.Equal({" ", " ", " ", "0 0"}, ghoshwara.Rows.Cast(Of DataRow).Select(Function(r) r("Field19") & " " & r("Field20")))
+            Assert.Empty(program.Driver.Messages)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub AMissingReportFileIsReportedByItsName()
         Using program As New TestProgram()
             program.AddDealer()
