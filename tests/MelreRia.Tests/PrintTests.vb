@@ -106,6 +106,20 @@ Public Class PrintTests
     End Sub
 
     <Fact>
+    Public Sub PrintSettingListsTheReportsOfAMachineryRecordsButtons()
+        Using program As New TestProgram()
+            program.AddDealer()
+            program.GiveRegistration()
+            AddSubsidyCase(program, setType:="चाफ कटर")
+            Dim print As frm_Print = OpenPrint(program)
+            print.Button1.PerformClick()
+            Dim rows = print.DataGridView2.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow)
+            Assert.Equal({"बिल", "DC", "हमीपत्र यांत्रिकीकरण"}, rows.Select(Function(r) CStr(r.Cells("ReportTitle").Value)))
+            Assert.Equal(rows.Select(Function(r) CStr(r.Cells("ReportTitle").Value)), print.Panel_Print.Controls.OfType(Of Button)().Select(Function(b) b.Text))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub CompanyPagesShowTheRecord()
         Using program As New TestProgram()
             program.AddDealer()
