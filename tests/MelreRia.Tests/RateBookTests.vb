@@ -67,6 +67,17 @@ Public Class RateBookTests
     End Sub
 
     <Fact>
+    Public Sub ADiscFilterNamedInSmallLettersGetsItsBisCode()
+        Using program As New TestProgram(), form = OpenRates()
+            program.Sql("INSERT INTO default_item_master (item_name, set_type, m_set_type, Bill_seq) VALUES ('Disc filter', 'Drip', 'ठिबक', 5)")
+            program.Sql("INSERT INTO default_rates_master (comp_sr, item_name, item_size, rate, gst, company_name) VALUES (1, 'Disc filter', '2 inch', 900, 18, 'Sample Irrigation Company')")
+            AddCompany(form, True)
+
+            Assert.Equal("IS-12785", program.Sql("SELECT ifnull(BIS, '') FROM default_item_trans WHERE item_name = 'Disc filter'"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub AddingACompanyWithoutItsDefaultRatesAddsTheCompanyAlone()
         Using program As New TestProgram(), form = OpenRates()
             AddCompany(form, False)
