@@ -259,6 +259,22 @@ Public Class RateBookTests
     End Sub
 
     <Fact>
+    Public Sub ASizeTypedAfterAnEditCancelledWithEscIsSavedOnce()
+        Using program As New TestProgram(), form = OpenRates()
+            AddCompany(form, True)
+            ChooseItem(form, form.tab_drip, form.ListBox_drip, "PVC Pipe")
+            Dim grid = form.DataGridView1
+            grid.CurrentCell = grid.Rows(0).Cells(3)
+            grid.BeginEdit(True)
+            grid.CancelEdit() ' as Esc does: under Mono no CellEndEdit follows
+            TypeInCell(grid, grid.NewRowIndex, 2, "90 mm")
+
+            Assert.Empty(program.Driver.Messages)
+            Assert.Equal(1L, program.Sql("SELECT COUNT(*) FROM default_rates_trans WHERE item_size = '90 mm'"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub DeletingASizeRemovesItsRate()
         Using program As New TestProgram(), form = OpenRates()
             AddCompany(form, True)
