@@ -330,6 +330,19 @@ Public Class RateBookTests
     End Sub
 
     <Fact>
+    Public Sub ASalesEngineerWithoutASignatureFolderShowsNoSignature()
+        Using program As New TestProgram(), form = OpenRates()
+            AddCompany(form, False)
+            program.Sql("UPDATE default_company_trans SET SalesEng = 'Suresh Jadhav'")
+            form.PictureBox4.Image = New Bitmap(120, 40) ' another company's signature, shown before
+            form.Cmd_SalesEng.PerformClick()
+
+            Assert.Equal("Suresh Jadhav", form.TextBox3.Text)
+            Assert.Null(form.PictureBox4.Image)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ShortNameIsSavedAndShownAgain()
         Using program As New TestProgram(), form = OpenRates()
             AddCompany(form, False)
