@@ -200,6 +200,22 @@ Public Class RegistrationTests
     End Sub
 
     <Fact>
+    Public Sub ANewDealerAddedAfterViewingAnotherIsTheCurrentOneAndTakesNotItsHsnOption()
+        AddFullDealer("Shree Krishna Agro")
+        program.Sql("UPDATE Dealer_Mast SET HSNCode = -1")
+        Dim form As frm_Registration = OpenFromMenu()
+        form.btn_ShowDealerDetails.PerformClick()
+        Assert.True(form.CheckHsn.Checked)
+        form.btn_CloseDealer.PerformClick()
+        form.btn_AddNewDealer.PerformClick()
+        FillDealer(form, "Shree Ganesh Traders", "SDO Baramati", "Baramati", "Bhigwan Road", "27ABCDE1234F1Z6", "Pune", "Shyam Patil", "9876500000")
+        form.btn_SaveDealer.PerformClick()
+        Assert.Empty(program.Driver.Messages)
+        Assert.Equal("Shree Krishna Agro=0=-1,Shree Ganesh Traders=1=0", program.Sql("SELECT group_concat(Dealer_Name || '=' || cnt || '=' || HSNCode) FROM Dealer_Mast"))
+        Assert.Equal("Shree Ganesh Traders", form.DataGridView1.CurrentRow.Cells("Dealer_Name").Value)
+    End Sub
+
+    <Fact>
     Public Sub ADealerIsDeleted()
         AddFullDealer("Shree Krishna Agro")
         Dim form As frm_Registration = OpenFromMenu()
