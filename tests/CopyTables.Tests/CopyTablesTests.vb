@@ -92,6 +92,17 @@ Public Class CopyTablesTests
         Assert.Equal({"1 7 Label1"}, Rows(newFile, "SELECT Sr_No, Bill_No, controlname FROM GraphControls"))
     End Sub
 
+    <Fact>
+    Public Sub CopyAllTablesWithTheOldFileGoneSaysSoAndCopiesNothing()
+        Using driver As New FormDriver(), form As frm_CopyTables = OpenForm()
+            File.Delete(oldFile)
+            form.Btn_CopyAllTables.PerformClick()
+            driver.WaitUntil(Function() driver.Messages.Count > 0)
+            Assert.Equal({"Could not find file '" & oldFile & "'."}, driver.Messages)
+        End Using
+        Assert.Equal({"1 Stale"}, Rows(newFile, "SELECT Bill_No, farmer_name FROM Irrig"))
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Directory.Delete(folder, True)
     End Sub
