@@ -310,6 +310,23 @@ Public Class GraphTests
     End Sub
 
     <Fact>
+    Public Sub ALateralMovedByAnArrowKeyKeepsItsSizeWhenStretched()
+        Using program As New TestProgram()
+            Dim graph As frm_graph = NewCase(program)
+            graph.Btn_fixPlot.PerformClick()
+            graph.Btn_LatLeft.PerformClick()
+            Dim lateral As PictureBox = graph.Pic_Control(0)
+            Click(lateral, 5, 5)
+            FormDriver.Raise(graph, "OnKeyDown", New KeyEventArgs(Keys.Right))
+            Dim left As Integer = lateral.Left
+            Dim handle = CType(GetType(frm_graph).GetField("rightAnchor", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(graph), PictureBox)
+            Mouse(handle, "Move", handle.Width \ 2 + 40, handle.Height \ 2)
+            Assert.Equal(left, lateral.Left)
+            Assert.Equal(100, lateral.Width)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub TextAndCoordinatesArePlacedAsLabels()
         Using program As New TestProgram()
             Dim graph As frm_graph = NewCase(program)
