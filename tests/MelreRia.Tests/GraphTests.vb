@@ -327,6 +327,24 @@ Public Class GraphTests
     End Sub
 
     <Fact>
+    Public Sub DeletingAPipeLineTakesAwayTheHandlesShownOnTheDrawing()
+        Using program As New TestProgram()
+            Dim graph As frm_graph = NewCase(program)
+            graph.Btn_fixPlot.PerformClick()
+            graph.Btn_LatLeft.PerformClick()
+            graph.Btn_MainH.PerformClick()
+            Click(graph.Pic_Control(0), 5, 5)
+            Dim handle = CType(GetType(frm_graph).GetField("rightAnchor", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(graph), PictureBox)
+            Assert.Same(graph.Pic1, handle.Parent)
+            Dim main = CType(graph.Shapes(0), frm_graph.LineShape)
+            Click(graph.Pic1, main.StartPoint.X + 60, main.StartPoint.Y)
+            graph.Btn_Delete.PerformClick()
+            Assert.Empty(graph.Shapes)
+            Assert.Null(handle.Parent)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub TextAndCoordinatesArePlacedAsLabels()
         Using program As New TestProgram()
             Dim graph As frm_graph = NewCase(program)
