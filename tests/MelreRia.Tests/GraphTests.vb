@@ -400,4 +400,25 @@ Public Class GraphTests
             Assert.Equal("100 600 " & graph.WeAnchor1.Left, program.Sql("SELECT FiA_x1 || ' ' || FiA_y1 || ' ' || We1_x1 FROM PlotDetails"))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub AReopenedDrawingHidesTheBendPointsOfPlot2()
+        Using program As New TestProgram()
+            Dim graph As frm_graph = NewCase(program)
+            Dim mdi As MDIParent1 = Application.OpenForms.OfType(Of MDIParent1)().Single()
+            PlacePlot1(graph, "50", "40", 100, 600)
+            graph.TabControl2.SelectedTab = graph.TabPage4
+            graph.Btn_Show4Sides2.PerformClick()
+            Click(graph.Pic1, 400, 600)
+            graph.SplitWest2.Checked = True
+            graph.txt_GatNo2.Text = "102"
+            mdi.cmb_Farmer.Text = "Ram"
+            mdi.btn_Save.PerformClick()
+            mdi.btn_Closefile.PerformClick()
+            FormDriver.WhileShown(Of frm_open)(AddressOf mdi.btn_Open.PerformClick, Sub(window) window.btn_OpenFile.PerformClick())
+            graph = mdi.MdiChildren.OfType(Of frm_graph)().Single(Function(f) f.Visible)
+            Assert.NotNull(graph.WeAnchor8)
+            Assert.All({graph.WeAnchor5, graph.WeAnchor6, graph.WeAnchor7, graph.WeAnchor8}, Sub(b) Assert.False(b.Visible))
+        End Using
+    End Sub
 End Class
