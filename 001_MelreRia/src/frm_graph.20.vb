@@ -471,6 +471,7 @@ Partial Public Class frm_graph
         frmReport.Text = "Graph Paper"
         frmReport.Tag = "ReportsM\Rpt_graph.rdlc"
         frmReport.ShowDialog()
+        frmReport.Dispose()
     End Sub
     Private Sub TxtScale_TextChanged(sender As Object, e As EventArgs) Handles TxtScale.TextChanged
         On Error Resume Next
