@@ -367,26 +367,26 @@ Partial Public Class frm_Bill
 
                 ' Select(...)(0) throws when no rate row has this Sr_No. The catch below then
                 ' reports it, and the row's cells stay unchanged.
-                Dim foundEmployeeID As DataRow = defaultRatesTransTable.[Select](searchQuery)(0)
+                Dim rateRow As DataRow = defaultRatesTransTable.[Select](searchQuery)(0)
 
 
                 ' A cell with no Tag compares equal to "" in VB. Untagged cells get CMLNo from the
                 ' rate row, and a tagged cell keeps its value.
                 If row_uc.Cells(6).Tag = "" Then
-                    row_uc.Cells(6).Value = foundEmployeeID("CMLNo")
+                    row_uc.Cells(6).Value = rateRow("CMLNo")
                 End If
 
 
-                row_uc.Cells(7).Value = foundEmployeeID("Sr_No")
-                row_uc.Cells(11).Value = foundEmployeeID("rate")
+                row_uc.Cells(7).Value = rateRow("Sr_No")
+                row_uc.Cells(11).Value = rateRow("rate")
 
 
                 ' A purchase delivery challan bills at the purchase rate. Other bill types use
                 ' sale_rate.
                 If Trim(mdiForm.lblTitle.Text) = "खरेदी डिलीव्हरी चलन" Then
-                    row_uc.Cells(12).Value = foundEmployeeID("rate")
+                    row_uc.Cells(12).Value = rateRow("rate")
                 Else
-                    row_uc.Cells(12).Value = foundEmployeeID("sale_rate")
+                    row_uc.Cells(12).Value = rateRow("sale_rate")
 
                 End If
 
