@@ -340,11 +340,11 @@ Partial Public Class frm_rate
             ' even when no move took place.
             For Each item In mylistbox_items
 
-                Dim sqlInsert As String = "update default_item_trans set Bill_seq=? where Sr_No=?"
-                Dim insertCmd As New OleDbCommand(sqlInsert, con)
-                insertCmd.Parameters.AddWithValue("@Bill_seq", seqcount)
-                insertCmd.Parameters.AddWithValue("@Sr_No", item.value)
-                insertCmd.ExecuteNonQuery()
+                Dim sqlUpdate As String = "update default_item_trans set Bill_seq=? where Sr_No=?"
+                Dim updateCmd As New OleDbCommand(sqlUpdate, con)
+                updateCmd.Parameters.AddWithValue("@Bill_seq", seqcount)
+                updateCmd.Parameters.AddWithValue("@Sr_No", item.value)
+                updateCmd.ExecuteNonQuery()
 
                 seqcount = seqcount + 1
 
@@ -356,7 +356,7 @@ Partial Public Class frm_rate
             con.Close()
             ' All tables are reloaded after the update, whether it worked or not, so the grid and
             ' lists read the stored Bill_seq.
-            Dim result As Object = LoadAllCompanyRates()
+            LoadAllCompanyRates()
 
         End Try
 
@@ -389,25 +389,25 @@ Partial Public Class frm_rate
 
 
             ' Retrieve data from the "defaultItemTransTable" table
-            Dim selectQu As String = "SELECT * FROM default_item_trans order by Sr_No"
-            Dim selectComma As New OleDbCommand(selectQu, con)
-            Adptr_Irrigation.SelectCommand = selectComma
+            Dim itemsQuery As String = "SELECT * FROM default_item_trans order by Sr_No"
+            Dim itemsCmd As New OleDbCommand(itemsQuery, con)
+            Adptr_Irrigation.SelectCommand = itemsCmd
             Adptr_Irrigation.Fill(defaultItemTransTable)
 
             ' Retrieve data from the "defaultRatesTransTable" table
-            Dim selectQ As String = "SELECT * FROM default_rates_trans order by Sr_No"
-            Dim selectCom As New OleDbCommand(selectQ, con)
-            Adptr_Irrigation.SelectCommand = selectCom
+            Dim ratesQuery As String = "SELECT * FROM default_rates_trans order by Sr_No"
+            Dim ratesCmd As New OleDbCommand(ratesQuery, con)
+            Adptr_Irrigation.SelectCommand = ratesCmd
             Adptr_Irrigation.Fill(defaultRatesTransTable)
 
 
             ' Load the item master into the ComboBox
-            Dim selectQuer As String = "SELECT * FROM default_item_master order by Sr_No"
-            Dim selectComm As New OleDbCommand(selectQuer, con)
-            Adptr_Irrigation.SelectCommand = selectComm
+            Dim itemMasterQuery As String = "SELECT * FROM default_item_master order by Sr_No"
+            Dim itemMasterCmd As New OleDbCommand(itemMasterQuery, con)
+            Adptr_Irrigation.SelectCommand = itemMasterCmd
 
             Dim reader As OleDb.OleDbDataReader
-            reader = selectComm.ExecuteReader
+            reader = itemMasterCmd.ExecuteReader
 
             ComboBox1.Items.Clear()
             While reader.Read
@@ -456,23 +456,23 @@ Partial Public Class frm_rate
                 ' The company, its items and its rates are removed by three separate commands. If
                 ' one of them fails, the deletes before it stay done and only the error message is
                 ' shown.
-                Dim sqlInsert As String = "delete FROM default_company_trans where Sr_No=?"
+                Dim sqlDelCompany As String = "delete FROM default_company_trans where Sr_No=?"
 
-                Dim insertCmd As New OleDbCommand(sqlInsert, con)
-                insertCmd.Parameters.AddWithValue("@Sr_No", CInt(companysrno))
-                insertCmd.ExecuteNonQuery()
+                Dim delCompanyCmd As New OleDbCommand(sqlDelCompany, con)
+                delCompanyCmd.Parameters.AddWithValue("@Sr_No", CInt(companysrno))
+                delCompanyCmd.ExecuteNonQuery()
 
-                Dim sqlInse As String = "delete FROM default_item_trans where comp_sr=?"
+                Dim sqlDelItems As String = "delete FROM default_item_trans where comp_sr=?"
 
-                Dim inserCmd As New OleDbCommand(sqlInse, con)
-                inserCmd.Parameters.AddWithValue("@comp_sr", CInt(companysrno))
-                inserCmd.ExecuteNonQuery()
+                Dim delItemsCmd As New OleDbCommand(sqlDelItems, con)
+                delItemsCmd.Parameters.AddWithValue("@comp_sr", CInt(companysrno))
+                delItemsCmd.ExecuteNonQuery()
 
-                Dim sqlIns As String = "delete FROM default_rates_trans where comp_sr=?"
+                Dim sqlDelRates As String = "delete FROM default_rates_trans where comp_sr=?"
 
-                Dim insCmd As New OleDbCommand(sqlIns, con)
-                insCmd.Parameters.AddWithValue("@comp_sr", CInt(companysrno))
-                insCmd.ExecuteNonQuery()
+                Dim delRatesCmd As New OleDbCommand(sqlDelRates, con)
+                delRatesCmd.Parameters.AddWithValue("@comp_sr", CInt(companysrno))
+                delRatesCmd.ExecuteNonQuery()
 
             Catch ex As Exception
                 MessageBox.Show("Error: " & ex.Message)
