@@ -85,12 +85,12 @@ Partial Public Class frm_rate
 
                                 ' MAX returns DBNull on an empty table, so numbering then starts
                                 ' at 1. Otherwise it continues from the highest: MAX 40 makes the
-                                ' first new row 41, and n00 rises by one per inserted item.
-                                Dim n00 As Integer
+                                ' first new row 41, and itemSr rises by one per inserted item.
+                                Dim itemSr As Integer
                                 If IsDBNull(maxItemCommandResult) Then
-                                    n00 = 1
+                                    itemSr = 1
                                 Else
-                                    n00 = Convert.ToInt32(maxItemCommandResult) + 1
+                                    itemSr = Convert.ToInt32(maxItemCommandResult) + 1
                                 End If
 
                                 ' DISTINCT gives one row per item name even when the master lists
@@ -105,7 +105,7 @@ Partial Public Class frm_rate
                                 While dr_item.Read()
 
 
-                                    Dim Sr_no_item As Integer = n00
+                                    Dim Sr_no_item As Integer = itemSr
 
                                     ' OLE DB binds ? markers by position, not by name, so the four
                                     ' AddWithValue calls below must stay in the order
@@ -121,7 +121,7 @@ Partial Public Class frm_rate
                                     item_cmd.Parameters.AddWithValue("@m_set_type", dr_item.Item("m_set_type").ToString)
                                     item_cmd.ExecuteNonQuery()
 
-                                    n00 += 1
+                                    itemSr += 1
                                 End While
                                 srno.Close()
 

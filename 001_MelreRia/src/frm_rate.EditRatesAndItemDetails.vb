@@ -119,14 +119,12 @@ Partial Public Class frm_rate
                 Dim size As Object = Trim(DataGridView1.Item(2, e.RowIndex).EditedFormattedValue)
                 ' Val reads up to the first character that is not part of a number, so "12.5 kg"
                 ' gives 12.5 and "abc" gives 0 instead of an error.
-                Dim rate As Double = CDbl(Val(DataGridView1.Item(3, e.RowIndex).EditedFormattedValue))
+                Dim rate As Double = Val(DataGridView1.Item(3, e.RowIndex).EditedFormattedValue)
                 ' The grid layout is fixed by position: 2 size, 3 purchase rate, 4 sale rate, 5
                 ' GST, 6 CMLNo. Reordering the columns breaks both statements.
                 Dim cml As Object = DataGridView1.Item(6, e.RowIndex).EditedFormattedValue
-                Dim cal_rate = DataGridView1.Item(4, e.RowIndex).EditedFormattedValue
-                Dim sale_rate As Double = CDbl(Val(cal_rate))
-                Dim cal_gst = DataGridView1.Item(5, e.RowIndex).EditedFormattedValue
-                Dim gst As Double = CDbl(Val(cal_gst))
+                Dim sale_rate As Double = Val(DataGridView1.Item(4, e.RowIndex).EditedFormattedValue)
+                Dim gst As Double = Val(DataGridView1.Item(5, e.RowIndex).EditedFormattedValue)
 
                 ' con is shared by the form and must be closed on entry, because opening an open
                 ' OleDbConnection throws. Finally closes it again.
@@ -453,7 +451,7 @@ Partial Public Class frm_rate
         ShowMyRates()
     End Sub
 
-    Private Sub ListBox_HDPE_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListBox_HDPE.SelectedIndexChanged, ListBox_PVC.SelectedIndexChanged, ListBox_motor.SelectedIndexChanged, ListBox_powertiller.SelectedIndexChanged, ListBox_powerweeder.SelectedIndexChanged, ListBox_SprayPump.SelectedIndexChanged, ListBox_tokenyantra.SelectedIndexChanged, ListBox_kuttiyantra.SelectedIndexChanged, ListBox_Chafcutter.SelectedIndexChanged, ListBox_other.SelectedIndexChanged
+    Private Sub ItemListBoxes_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListBox_HDPE.SelectedIndexChanged, ListBox_PVC.SelectedIndexChanged, ListBox_motor.SelectedIndexChanged, ListBox_powertiller.SelectedIndexChanged, ListBox_powerweeder.SelectedIndexChanged, ListBox_SprayPump.SelectedIndexChanged, ListBox_tokenyantra.SelectedIndexChanged, ListBox_kuttiyantra.SelectedIndexChanged, ListBox_Chafcutter.SelectedIndexChanged, ListBox_other.SelectedIndexChanged
         ShowMyRates()
     End Sub
 
@@ -867,10 +865,10 @@ Partial Public Class frm_rate
                 da.Fill(readyItems)
             End Using
 
-            Dim n00 As Integer = firstNew
+            Dim itemSr As Integer = firstNew
             For Each dr_item As DataRow In readyItems.Rows
                 Dim item_cmd As New OleDbCommand("INSERT INTO default_item_trans (Sr_No, itemMast_sr, comp_sr, company_name, item_name, set_type, m_set_type, Bill_seq) VALUES (?, ?, ?, ?, ?, ?, ?, ?)", con)
-                item_cmd.Parameters.AddWithValue("@Sr_No", n00)
+                item_cmd.Parameters.AddWithValue("@Sr_No", itemSr)
                 item_cmd.Parameters.AddWithValue("@itemMast_sr", dr_item("itemMast_sr"))
                 item_cmd.Parameters.AddWithValue("@comp_sr", comp_sr)
                 item_cmd.Parameters.AddWithValue("@company_name", comp_name)
@@ -879,7 +877,7 @@ Partial Public Class frm_rate
                 item_cmd.Parameters.AddWithValue("@m_set_type", dr_item("m_set_type"))
                 item_cmd.Parameters.AddWithValue("@Bill_seq", dr_item("Bill_seq"))
                 item_cmd.ExecuteNonQuery()
-                n00 += 1
+                itemSr += 1
             Next
 
             ' Rates only for the items just added, whose Sr_No runs from firstNew.
