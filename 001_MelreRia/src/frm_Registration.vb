@@ -449,8 +449,8 @@ Public Class frm_Registration
         Dim dr As DataRow
         Dim lfloat As Single
         dr = r_dealer(0)
-        Dim logomytime As String
-        Dim signmytime As String
+        Dim logoPath As String
+        Dim signPath As String
 
         cleardealerText()
         With dr
@@ -568,10 +568,10 @@ Public Class frm_Registration
             End If
         End With
         Adptr_Dealer.Update(table_Dealer)
-        logomytime = appPath + "\" + txtDealer.Text + "\logo.jpg"
-        signmytime = appPath + "\" + txtDealer.Text + "\sign.jpg"
-        If IO.File.Exists(logomytime) Then
-            Using ms = New IO.MemoryStream(IO.File.ReadAllBytes(logomytime))
+        logoPath = appPath + "\" + txtDealer.Text + "\logo.jpg"
+        signPath = appPath + "\" + txtDealer.Text + "\sign.jpg"
+        If IO.File.Exists(logoPath) Then
+            Using ms = New IO.MemoryStream(IO.File.ReadAllBytes(logoPath))
                 Using srcimage As Image = Bitmap.FromStream(ms)
                     Dim myimage As Image = New Bitmap(srcimage)
                     PicLogo.Image = myimage
@@ -580,8 +580,8 @@ Public Class frm_Registration
         Else
             PicLogo.Image = Nothing
         End If
-        If IO.File.Exists(signmytime) Then
-            Using ms = New IO.MemoryStream(IO.File.ReadAllBytes(signmytime))
+        If IO.File.Exists(signPath) Then
+            Using ms = New IO.MemoryStream(IO.File.ReadAllBytes(signPath))
                 Using srcimage As Image = Bitmap.FromStream(ms)
                     Dim myimage As Image = New Bitmap(srcimage)
                     PicSign.Image = myimage
@@ -705,10 +705,8 @@ Public Class frm_Registration
 
 
     Public Sub cleardealerText()
-        Dim ControlTexts As Control = GetNextControl(Me, True)
         For Each txt As TextBox In GroupBox1.Controls.OfType(Of TextBox)()
-            ControlTexts = txt
-            ControlTexts.Text = ""
+            txt.Text = ""
         Next
         RadioButton1.Checked = False
         RadioButton2.Checked = False
