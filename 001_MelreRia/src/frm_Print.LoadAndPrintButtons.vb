@@ -58,7 +58,6 @@ Partial Public Class frm_Print
         ' One slot per report button.
         ReDim Preserve Btn_Pages(RecCount)
 
-        Dim btnpage As Integer
         Dim btnwidth As Integer
         Dim btnheight As Integer
         Dim btnspace As Integer
@@ -78,14 +77,14 @@ Partial Public Class frm_Print
             End If
         Next i
 
-        btnpage = 82
+        btnwidth = 82
         ' Integer division gives 82 \ 38 = 2 pixels of spacing. A panel 600 wide therefore holds
         ' 600 \ 84 = 7 buttons per row.
-        btnspace = btnpage \ 38
+        btnspace = btnwidth \ 38
         btnheight = 38
         ' If the panel is narrower than 84 pixels, btnperrow is 0, and the Mod below throws
         ' DivideByZeroException.
-        btnperrow = Panel_Print.Width \ (btnpage + btnspace)
+        btnperrow = Panel_Print.Width \ (btnwidth + btnspace)
         btncount = 0
         btnrowcount = 0
 
@@ -110,12 +109,12 @@ Partial Public Class frm_Print
             For ht = 0 To RecCount
                 Dim btn As New Button
                 btn.Text = ds.Tables("Reports_Mast").Rows(ht).Item("ReportTitle").ToString
-                btn.Width = btnpage
+                btn.Width = btnwidth
                 btn.Tag = Reportpath + "\" + ds.Tables("Reports_Mast").Rows(ht).Item("RDLC_Name").ToString
                 btn.Height = btnheight
                 ' The column comes from the running count and the row from btnrowcount. With 7 per
                 ' row, the eighth button (index 7) lands at Left 0, Top 40.
-                btn.Left = (btnpage + btnspace) * (btncount Mod btnperrow)
+                btn.Left = (btnwidth + btnspace) * (btncount Mod btnperrow)
                 btn.Top = (btnheight + btnspace) * btnrowcount
                 btn.Parent = Panel_Print
                 btn.BackColor = Color.Ivory
