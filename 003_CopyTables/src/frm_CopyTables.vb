@@ -88,7 +88,7 @@ Public Class frm_CopyTables
     ''' catch their own exceptions, so a failure in one of them does not stop the rest, and the
     ''' final message below is still added.
     ''' </summary>
-    Private Sub CopyIrrigTable(sourceConnection As OleDbConnection, targetConnection As OleDbConnection)
+    Private Sub CopyRecordTables(sourceConnection As OleDbConnection, targetConnection As OleDbConnection)
         Try
             ' Mapping dictionary to maintain relationships between Bill_No values
             Dim billNoMapping As New Dictionary(Of Long, Long)()
