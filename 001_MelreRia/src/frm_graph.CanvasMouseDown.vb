@@ -76,11 +76,11 @@ Partial Public Class frm_graph
                     Dim dx As Double = line.EndPoint.X - line.StartPoint.X
                     Dim dy As Double = line.EndPoint.Y - line.StartPoint.Y
                     ' This is a pixel distance: dx = 30, dy = 40 gives 50.
-                    Dim lengthInDegrees As Double = Math.Sqrt(dx * dx + dy * dy)
+                    Dim lengthInPixels As Double = Math.Sqrt(dx * dx + dy * dy)
 
                     ' Convert pixel length to meters
                     Dim scaleFactor As Double = 2.35 / edpiX
-                    Dim lengthInMeters As Double = (lengthInDegrees * scaleFactor)
+                    Dim lengthInMeters As Double = (lengthInPixels * scaleFactor)
 
                     ' Val reads only the leading number, with '.' as the decimal point, so "2.5 m"
                     ' gives 2.5 and empty text gives 0.

@@ -85,7 +85,7 @@ Partial Public Class frm_graph
         Dim totalArea As Single
         Dim s, a, b, c, d As Single
         Dim eAcre, eHector As Integer
-        Dim Catheter As Double
+        Dim pieceArea As Double
         a = Val(Me.TBEastLen1.Text)
         b = Val(Me.TBWestLen1.Text)
         c = Val(Me.TBNorthLen1.Text)
@@ -106,25 +106,25 @@ Partial Public Class frm_graph
                 ' Shoelace sum over the closed hexagon secondAnchor1, WeAnchor1 to WeAnchor4,
                 ' firstAnchor1. Half its absolute value is the area in square pixels, whatever the
                 ' winding order.
-                Catheter = secondAnchor1.Left() * WeAnchor1.Top() + WeAnchor1.Left() * WeAnchor2.Top() + WeAnchor2.Left() * WeAnchor3.Top() + WeAnchor3.Left() * WeAnchor4.Top() + WeAnchor4.Left() * firstAnchor1.Top() + firstAnchor1.Left() * secondAnchor1.Top() - (secondAnchor1.Top() * WeAnchor1.Left() + WeAnchor1.Top() * WeAnchor2.Left() + WeAnchor2.Top() * WeAnchor3.Left() + WeAnchor3.Top() * WeAnchor4.Left() + WeAnchor4.Top() * firstAnchor1.Left() + firstAnchor1.Top() * secondAnchor1.Left())
+                pieceArea = secondAnchor1.Left() * WeAnchor1.Top() + WeAnchor1.Left() * WeAnchor2.Top() + WeAnchor2.Left() * WeAnchor3.Top() + WeAnchor3.Left() * WeAnchor4.Top() + WeAnchor4.Left() * firstAnchor1.Top() + firstAnchor1.Left() * secondAnchor1.Top() - (secondAnchor1.Top() * WeAnchor1.Left() + WeAnchor1.Top() * WeAnchor2.Left() + WeAnchor2.Top() * WeAnchor3.Left() + WeAnchor3.Top() * WeAnchor4.Left() + WeAnchor4.Top() * firstAnchor1.Left() + firstAnchor1.Top() * secondAnchor1.Left())
                 ' Converts square pixels to field units. Both factors are rounded to whole numbers
                 ' before multiplying: 96 * 0.0394 = 3.78, which rounds to 4, so the divisor is 16.
                 ' 0.0394 is close to 1/25.4. A 1600 square-pixel polygon with scale 10 gives 100.
                 ' A divisor of 0 gives infinity or NaN rather than an error.
-                Catheter = Math.Abs(Catheter) / 2 / (CInt(edpiY * 0.0394) * CInt(edpiX * 0.0394)) * Val(TxtScale.Text) / 10
+                pieceArea = Math.Abs(pieceArea) / 2 / (CInt(edpiY * 0.0394) * CInt(edpiX * 0.0394)) * Val(TxtScale.Text) / 10
 
-                totalArea = totalArea + Catheter
+                totalArea = totalArea + pieceArea
             Else
-                Catheter = WeAnchor1.Left() * WeAnchor2.Top() + WeAnchor2.Left() * WeAnchor3.Top() + WeAnchor3.Left() * WeAnchor4.Top() + WeAnchor4.Left() * WeAnchor1.Top() - (WeAnchor1.Top() * WeAnchor2.Left() + WeAnchor2.Top() * WeAnchor3.Left() + WeAnchor3.Top() * WeAnchor4.Left() + WeAnchor4.Top() * WeAnchor1.Left())
-                Catheter = Math.Abs(Catheter) / 2 / (CInt(edpiY * 0.0394) * CInt(edpiX * 0.0394)) * Val(TxtScale.Text) / 10
+                pieceArea = WeAnchor1.Left() * WeAnchor2.Top() + WeAnchor2.Left() * WeAnchor3.Top() + WeAnchor3.Left() * WeAnchor4.Top() + WeAnchor4.Left() * WeAnchor1.Top() - (WeAnchor1.Top() * WeAnchor2.Left() + WeAnchor2.Top() * WeAnchor3.Left() + WeAnchor3.Top() * WeAnchor4.Left() + WeAnchor4.Top() * WeAnchor1.Left())
+                pieceArea = Math.Abs(pieceArea) / 2 / (CInt(edpiY * 0.0394) * CInt(edpiX * 0.0394)) * Val(TxtScale.Text) / 10
 
                 ' The quadrilateral of the four side points is added when its middle points lie
                 ' left of both corners and subtracted when they lie right of both. When they
                 ' straddle the corners, it is ignored.
                 If WeAnchor2.Left() < secondAnchor1.Left() And WeAnchor3.Left() < firstAnchor1.Left() Then
-                    totalArea = totalArea + Catheter
+                    totalArea = totalArea + pieceArea
                 ElseIf WeAnchor2.Left() > secondAnchor1.Left() And WeAnchor3.Left() > firstAnchor1.Left() Then
-                    totalArea = totalArea - Catheter
+                    totalArea = totalArea - pieceArea
                 End If
 
 
@@ -132,15 +132,15 @@ Partial Public Class frm_graph
                 ' when WeAnchor1 lies left of that corner. The block below does the same for
                 ' WeAnchor4, WeAnchor3 and firstAnchor1.
                 If WeAnchor1.Left() < secondAnchor1.Left() Then
-                    Catheter = WeAnchor1.Left() * WeAnchor2.Top() + WeAnchor2.Left() * secondAnchor1.Top() + secondAnchor1.Left() * WeAnchor1.Top() - (WeAnchor1.Top() * WeAnchor2.Left() + WeAnchor2.Top() * secondAnchor1.Left() + secondAnchor1.Top() * WeAnchor1.Left())
-                    Catheter = Math.Abs(Catheter) / 2 / (CInt(edpiY * 0.0394) * CInt(edpiX * 0.0394)) * Val(TxtScale.Text) / 10
-                    totalArea = totalArea + Catheter
+                    pieceArea = WeAnchor1.Left() * WeAnchor2.Top() + WeAnchor2.Left() * secondAnchor1.Top() + secondAnchor1.Left() * WeAnchor1.Top() - (WeAnchor1.Top() * WeAnchor2.Left() + WeAnchor2.Top() * secondAnchor1.Left() + secondAnchor1.Top() * WeAnchor1.Left())
+                    pieceArea = Math.Abs(pieceArea) / 2 / (CInt(edpiY * 0.0394) * CInt(edpiX * 0.0394)) * Val(TxtScale.Text) / 10
+                    totalArea = totalArea + pieceArea
                 End If
 
                 If WeAnchor4.Left() < firstAnchor1.Left() Then
-                    Catheter = WeAnchor4.Left() * WeAnchor3.Top() + WeAnchor3.Left() * firstAnchor1.Top() + firstAnchor1.Left() * WeAnchor4.Top() - (WeAnchor4.Top() * WeAnchor3.Left() + WeAnchor3.Top() * firstAnchor1.Left() + firstAnchor1.Top() * WeAnchor4.Left())
-                    Catheter = Math.Abs(Catheter) / 2 / (CInt(edpiY * 0.0394) * CInt(edpiX * 0.0394)) * Val(TxtScale.Text) / 10
-                    totalArea = totalArea + Catheter
+                    pieceArea = WeAnchor4.Left() * WeAnchor3.Top() + WeAnchor3.Left() * firstAnchor1.Top() + firstAnchor1.Left() * WeAnchor4.Top() - (WeAnchor4.Top() * WeAnchor3.Left() + WeAnchor3.Top() * firstAnchor1.Left() + firstAnchor1.Top() * WeAnchor4.Left())
+                    pieceArea = Math.Abs(pieceArea) / 2 / (CInt(edpiY * 0.0394) * CInt(edpiX * 0.0394)) * Val(TxtScale.Text) / 10
+                    totalArea = totalArea + pieceArea
                 End If
             End If
         End If
@@ -149,94 +149,94 @@ Partial Public Class frm_graph
         ' larger Top.
         If Not EaAnchor1 Is Nothing Then
             If EaAnchor1.Left() > thirdAnchor1.Left() And EaAnchor2.Left() > thirdAnchor1.Left() Or EaAnchor3.Left() > fourthAnchor1.Left() And EaAnchor4.Left() > fourthAnchor1.Left() Or EaAnchor1.Left() > thirdAnchor1.Left() And EaAnchor2.Left() > thirdAnchor1.Left() And EaAnchor3.Left() > thirdAnchor1.Left() Or EaAnchor2.Left() > fourthAnchor1.Left() And EaAnchor3.Left() > fourthAnchor1.Left() And EaAnchor4.Left() > fourthAnchor1.Left() Then
-                Catheter = thirdAnchor1.Left() * EaAnchor1.Top() + EaAnchor1.Left() * EaAnchor2.Top() + EaAnchor2.Left() * EaAnchor3.Top() + EaAnchor3.Left() * EaAnchor4.Top() + EaAnchor4.Left() * fourthAnchor1.Top() + fourthAnchor1.Left() * thirdAnchor1.Top() - (thirdAnchor1.Top() * EaAnchor1.Left() + EaAnchor1.Top() * EaAnchor2.Left() + EaAnchor2.Top() * EaAnchor3.Left() + EaAnchor3.Top() * EaAnchor4.Left() + EaAnchor4.Top() * fourthAnchor1.Left() + fourthAnchor1.Top() * thirdAnchor1.Left())
-                Catheter = Math.Abs(Catheter) / 2 / (CInt(edpiY * 0.0394) * CInt(edpiX * 0.0394)) * Val(TxtScale.Text) / 10
+                pieceArea = thirdAnchor1.Left() * EaAnchor1.Top() + EaAnchor1.Left() * EaAnchor2.Top() + EaAnchor2.Left() * EaAnchor3.Top() + EaAnchor3.Left() * EaAnchor4.Top() + EaAnchor4.Left() * fourthAnchor1.Top() + fourthAnchor1.Left() * thirdAnchor1.Top() - (thirdAnchor1.Top() * EaAnchor1.Left() + EaAnchor1.Top() * EaAnchor2.Left() + EaAnchor2.Top() * EaAnchor3.Left() + EaAnchor3.Top() * EaAnchor4.Left() + EaAnchor4.Top() * fourthAnchor1.Left() + fourthAnchor1.Top() * thirdAnchor1.Left())
+                pieceArea = Math.Abs(pieceArea) / 2 / (CInt(edpiY * 0.0394) * CInt(edpiX * 0.0394)) * Val(TxtScale.Text) / 10
 
-                totalArea = totalArea + Catheter
+                totalArea = totalArea + pieceArea
             Else
-                Catheter = EaAnchor1.Left() * EaAnchor2.Top() + EaAnchor2.Left() * EaAnchor3.Top() + EaAnchor3.Left() * EaAnchor4.Top() + EaAnchor4.Left() * EaAnchor1.Top() - (EaAnchor1.Top() * EaAnchor2.Left() + EaAnchor2.Top() * EaAnchor3.Left() + EaAnchor3.Top() * EaAnchor4.Left() + EaAnchor4.Top() * EaAnchor1.Left())
-                Catheter = Math.Abs(Catheter) / 2 / (CInt(edpiY * 0.0394) * CInt(edpiX * 0.0394)) * Val(TxtScale.Text) / 10
+                pieceArea = EaAnchor1.Left() * EaAnchor2.Top() + EaAnchor2.Left() * EaAnchor3.Top() + EaAnchor3.Left() * EaAnchor4.Top() + EaAnchor4.Left() * EaAnchor1.Top() - (EaAnchor1.Top() * EaAnchor2.Left() + EaAnchor2.Top() * EaAnchor3.Left() + EaAnchor3.Top() * EaAnchor4.Left() + EaAnchor4.Top() * EaAnchor1.Left())
+                pieceArea = Math.Abs(pieceArea) / 2 / (CInt(edpiY * 0.0394) * CInt(edpiX * 0.0394)) * Val(TxtScale.Text) / 10
 
 
                 If EaAnchor2.Left() > thirdAnchor1.Left() And EaAnchor3.Left() > fourthAnchor1.Left() Then
-                    totalArea = totalArea + Catheter
+                    totalArea = totalArea + pieceArea
                 ElseIf EaAnchor2.Left() < thirdAnchor1.Left() And EaAnchor3.Left() < fourthAnchor1.Left() Then
-                    totalArea = totalArea - Catheter
+                    totalArea = totalArea - pieceArea
                 End If
 
 
                 If EaAnchor1.Left() > thirdAnchor1.Left() Then
-                    Catheter = EaAnchor1.Left() * EaAnchor2.Top() + EaAnchor2.Left() * thirdAnchor1.Top() + thirdAnchor1.Left() * EaAnchor1.Top() - (EaAnchor1.Top() * EaAnchor2.Left() + EaAnchor2.Top() * thirdAnchor1.Left() + thirdAnchor1.Top() * EaAnchor1.Left())
-                    Catheter = Math.Abs(Catheter) / 2 / (CInt(edpiY * 0.0394) * CInt(edpiX * 0.0394)) * Val(TxtScale.Text) / 10
-                    totalArea = totalArea + Catheter
+                    pieceArea = EaAnchor1.Left() * EaAnchor2.Top() + EaAnchor2.Left() * thirdAnchor1.Top() + thirdAnchor1.Left() * EaAnchor1.Top() - (EaAnchor1.Top() * EaAnchor2.Left() + EaAnchor2.Top() * thirdAnchor1.Left() + thirdAnchor1.Top() * EaAnchor1.Left())
+                    pieceArea = Math.Abs(pieceArea) / 2 / (CInt(edpiY * 0.0394) * CInt(edpiX * 0.0394)) * Val(TxtScale.Text) / 10
+                    totalArea = totalArea + pieceArea
                 End If
 
                 If EaAnchor4.Left() > fourthAnchor1.Left() Then
-                    Catheter = EaAnchor4.Left() * EaAnchor3.Top() + EaAnchor3.Left() * fourthAnchor1.Top() + fourthAnchor1.Left() * EaAnchor4.Top() - (EaAnchor4.Top() * EaAnchor3.Left() + EaAnchor3.Top() * fourthAnchor1.Left() + fourthAnchor1.Top() * EaAnchor4.Left())
-                    Catheter = Math.Abs(Catheter) / 2 / (CInt(edpiY * 0.0394) * CInt(edpiX * 0.0394)) * Val(TxtScale.Text) / 10
-                    totalArea = totalArea + Catheter
+                    pieceArea = EaAnchor4.Left() * EaAnchor3.Top() + EaAnchor3.Left() * fourthAnchor1.Top() + fourthAnchor1.Left() * EaAnchor4.Top() - (EaAnchor4.Top() * EaAnchor3.Left() + EaAnchor3.Top() * fourthAnchor1.Left() + fourthAnchor1.Top() * EaAnchor4.Left())
+                    pieceArea = Math.Abs(pieceArea) / 2 / (CInt(edpiY * 0.0394) * CInt(edpiX * 0.0394)) * Val(TxtScale.Text) / 10
+                    totalArea = totalArea + pieceArea
                 End If
             End If
         End If
         If Not NoAnchor1 Is Nothing Then
             If NoAnchor1.Top() < secondAnchor1.Top() And NoAnchor2.Top() < secondAnchor1.Top() Or NoAnchor3.Top() < thirdAnchor1.Top() And NoAnchor4.Top() < thirdAnchor1.Top() Or NoAnchor1.Top() < secondAnchor1.Top() And NoAnchor2.Top() < secondAnchor1.Top() And NoAnchor3.Top() < secondAnchor1.Top() Or NoAnchor2.Top() < thirdAnchor1.Top() And NoAnchor3.Top() < thirdAnchor1.Top() And NoAnchor4.Top() < thirdAnchor1.Top() Then
-                Catheter = secondAnchor1.Left() * NoAnchor1.Top() + NoAnchor1.Left() * NoAnchor2.Top() + NoAnchor2.Left() * NoAnchor3.Top() + NoAnchor3.Left() * NoAnchor4.Top() + NoAnchor4.Left() * thirdAnchor1.Top() + thirdAnchor1.Left() * secondAnchor1.Top() - (secondAnchor1.Top() * NoAnchor1.Left() + NoAnchor1.Top() * NoAnchor2.Left() + NoAnchor2.Top() * NoAnchor3.Left() + NoAnchor3.Top() * NoAnchor4.Left() + NoAnchor4.Top() * thirdAnchor1.Left() + thirdAnchor1.Top() * secondAnchor1.Left())
-                Catheter = Math.Abs(Catheter) / 2 / (CInt(edpiY * 0.0394) * CInt(edpiX * 0.0394)) * Val(TxtScale.Text) / 10
+                pieceArea = secondAnchor1.Left() * NoAnchor1.Top() + NoAnchor1.Left() * NoAnchor2.Top() + NoAnchor2.Left() * NoAnchor3.Top() + NoAnchor3.Left() * NoAnchor4.Top() + NoAnchor4.Left() * thirdAnchor1.Top() + thirdAnchor1.Left() * secondAnchor1.Top() - (secondAnchor1.Top() * NoAnchor1.Left() + NoAnchor1.Top() * NoAnchor2.Left() + NoAnchor2.Top() * NoAnchor3.Left() + NoAnchor3.Top() * NoAnchor4.Left() + NoAnchor4.Top() * thirdAnchor1.Left() + thirdAnchor1.Top() * secondAnchor1.Left())
+                pieceArea = Math.Abs(pieceArea) / 2 / (CInt(edpiY * 0.0394) * CInt(edpiX * 0.0394)) * Val(TxtScale.Text) / 10
 
-                totalArea = totalArea + Catheter
+                totalArea = totalArea + pieceArea
             Else
-                Catheter = NoAnchor1.Left() * NoAnchor2.Top() + NoAnchor2.Left() * NoAnchor3.Top() + NoAnchor3.Left() * NoAnchor4.Top() + NoAnchor4.Left() * NoAnchor1.Top() - (NoAnchor1.Top() * NoAnchor2.Left() + NoAnchor2.Top() * NoAnchor3.Left() + NoAnchor3.Top() * NoAnchor4.Left() + NoAnchor4.Top() * NoAnchor1.Left())
-                Catheter = Math.Abs(Catheter) / 2 / (CInt(edpiY * 0.0394) * CInt(edpiX * 0.0394)) * Val(TxtScale.Text) / 10
+                pieceArea = NoAnchor1.Left() * NoAnchor2.Top() + NoAnchor2.Left() * NoAnchor3.Top() + NoAnchor3.Left() * NoAnchor4.Top() + NoAnchor4.Left() * NoAnchor1.Top() - (NoAnchor1.Top() * NoAnchor2.Left() + NoAnchor2.Top() * NoAnchor3.Left() + NoAnchor3.Top() * NoAnchor4.Left() + NoAnchor4.Top() * NoAnchor1.Left())
+                pieceArea = Math.Abs(pieceArea) / 2 / (CInt(edpiY * 0.0394) * CInt(edpiX * 0.0394)) * Val(TxtScale.Text) / 10
 
 
                 If NoAnchor2.Top() > secondAnchor1.Top() And NoAnchor3.Top() > thirdAnchor1.Top() Then
-                    totalArea = totalArea - Catheter
+                    totalArea = totalArea - pieceArea
                 ElseIf NoAnchor2.Top() < secondAnchor1.Top() And NoAnchor3.Top() < thirdAnchor1.Top() Then
-                    totalArea = totalArea + Catheter
+                    totalArea = totalArea + pieceArea
                 End If
 
 
                 If NoAnchor1.Top() < secondAnchor1.Top() Then
-                    Catheter = NoAnchor1.Left() * NoAnchor2.Top() + NoAnchor2.Left() * secondAnchor1.Top() + secondAnchor1.Left() * NoAnchor1.Top() - (NoAnchor1.Top() * NoAnchor2.Left() + NoAnchor2.Top() * secondAnchor1.Left() + secondAnchor1.Top() * NoAnchor1.Left())
-                    Catheter = Math.Abs(Catheter) / 2 / (CInt(edpiY * 0.0394) * CInt(edpiX * 0.0394)) * Val(TxtScale.Text) / 10
-                    totalArea = totalArea + Catheter
+                    pieceArea = NoAnchor1.Left() * NoAnchor2.Top() + NoAnchor2.Left() * secondAnchor1.Top() + secondAnchor1.Left() * NoAnchor1.Top() - (NoAnchor1.Top() * NoAnchor2.Left() + NoAnchor2.Top() * secondAnchor1.Left() + secondAnchor1.Top() * NoAnchor1.Left())
+                    pieceArea = Math.Abs(pieceArea) / 2 / (CInt(edpiY * 0.0394) * CInt(edpiX * 0.0394)) * Val(TxtScale.Text) / 10
+                    totalArea = totalArea + pieceArea
                 End If
 
                 If NoAnchor4.Top() < thirdAnchor1.Top() Then
-                    Catheter = NoAnchor4.Left() * NoAnchor3.Top() + NoAnchor3.Left() * thirdAnchor1.Top() + thirdAnchor1.Left() * NoAnchor4.Top() - (NoAnchor4.Top() * NoAnchor3.Left() + NoAnchor3.Top() * thirdAnchor1.Left() + thirdAnchor1.Top() * NoAnchor4.Left())
-                    Catheter = Math.Abs(Catheter) / 2 / (CInt(edpiY * 0.0394) * CInt(edpiX * 0.0394)) * Val(TxtScale.Text) / 10
-                    totalArea = totalArea + Catheter
+                    pieceArea = NoAnchor4.Left() * NoAnchor3.Top() + NoAnchor3.Left() * thirdAnchor1.Top() + thirdAnchor1.Left() * NoAnchor4.Top() - (NoAnchor4.Top() * NoAnchor3.Left() + NoAnchor3.Top() * thirdAnchor1.Left() + thirdAnchor1.Top() * NoAnchor4.Left())
+                    pieceArea = Math.Abs(pieceArea) / 2 / (CInt(edpiY * 0.0394) * CInt(edpiX * 0.0394)) * Val(TxtScale.Text) / 10
+                    totalArea = totalArea + pieceArea
                 End If
             End If
         End If
         If Not SoAnchor1 Is Nothing Then
             If SoAnchor1.Top() > firstAnchor1.Top() And SoAnchor2.Top() > firstAnchor1.Top() Or SoAnchor3.Top() > fourthAnchor1.Top() And SoAnchor4.Top() > fourthAnchor1.Top() Or SoAnchor1.Top() > firstAnchor1.Top() And SoAnchor2.Top() > firstAnchor1.Top() And SoAnchor3.Top() > firstAnchor1.Top() Or SoAnchor2.Top() > fourthAnchor1.Top() And SoAnchor3.Top() > fourthAnchor1.Top() And SoAnchor4.Top() > fourthAnchor1.Top() Then
-                Catheter = firstAnchor1.Left() * SoAnchor1.Top() + SoAnchor1.Left() * SoAnchor2.Top() + SoAnchor2.Left() * SoAnchor3.Top() + SoAnchor3.Left() * SoAnchor4.Top() + SoAnchor4.Left() * fourthAnchor1.Top() + fourthAnchor1.Left() * firstAnchor1.Top() - (firstAnchor1.Top() * SoAnchor1.Left() + SoAnchor1.Top() * SoAnchor2.Left() + SoAnchor2.Top() * SoAnchor3.Left() + SoAnchor3.Top() * SoAnchor4.Left() + SoAnchor4.Top() * fourthAnchor1.Left() + fourthAnchor1.Top() * firstAnchor1.Left())
-                Catheter = Math.Abs(Catheter) / 2 / (CInt(edpiY * 0.0394) * CInt(edpiX * 0.0394)) * Val(TxtScale.Text) / 10
+                pieceArea = firstAnchor1.Left() * SoAnchor1.Top() + SoAnchor1.Left() * SoAnchor2.Top() + SoAnchor2.Left() * SoAnchor3.Top() + SoAnchor3.Left() * SoAnchor4.Top() + SoAnchor4.Left() * fourthAnchor1.Top() + fourthAnchor1.Left() * firstAnchor1.Top() - (firstAnchor1.Top() * SoAnchor1.Left() + SoAnchor1.Top() * SoAnchor2.Left() + SoAnchor2.Top() * SoAnchor3.Left() + SoAnchor3.Top() * SoAnchor4.Left() + SoAnchor4.Top() * fourthAnchor1.Left() + fourthAnchor1.Top() * firstAnchor1.Left())
+                pieceArea = Math.Abs(pieceArea) / 2 / (CInt(edpiY * 0.0394) * CInt(edpiX * 0.0394)) * Val(TxtScale.Text) / 10
 
-                totalArea = totalArea + Catheter
+                totalArea = totalArea + pieceArea
             Else
-                Catheter = SoAnchor1.Left() * SoAnchor2.Top() + SoAnchor2.Left() * SoAnchor3.Top() + SoAnchor3.Left() * SoAnchor4.Top() + SoAnchor4.Left() * SoAnchor1.Top() - (SoAnchor1.Top() * SoAnchor2.Left() + SoAnchor2.Top() * SoAnchor3.Left() + SoAnchor3.Top() * SoAnchor4.Left() + SoAnchor4.Top() * SoAnchor1.Left())
-                Catheter = Math.Abs(Catheter) / 2 / (CInt(edpiY * 0.0394) * CInt(edpiX * 0.0394)) * Val(TxtScale.Text) / 10
+                pieceArea = SoAnchor1.Left() * SoAnchor2.Top() + SoAnchor2.Left() * SoAnchor3.Top() + SoAnchor3.Left() * SoAnchor4.Top() + SoAnchor4.Left() * SoAnchor1.Top() - (SoAnchor1.Top() * SoAnchor2.Left() + SoAnchor2.Top() * SoAnchor3.Left() + SoAnchor3.Top() * SoAnchor4.Left() + SoAnchor4.Top() * SoAnchor1.Left())
+                pieceArea = Math.Abs(pieceArea) / 2 / (CInt(edpiY * 0.0394) * CInt(edpiX * 0.0394)) * Val(TxtScale.Text) / 10
 
 
                 If SoAnchor2.Top() > firstAnchor1.Top() And SoAnchor3.Top() > fourthAnchor1.Top() Then
-                    totalArea = totalArea + Catheter
+                    totalArea = totalArea + pieceArea
                 ElseIf SoAnchor2.Top() < firstAnchor1.Top() And SoAnchor3.Top() < fourthAnchor1.Top() Then
-                    totalArea = totalArea - Catheter
+                    totalArea = totalArea - pieceArea
                 End If
 
 
                 If SoAnchor1.Top() > firstAnchor1.Top() Then
-                    Catheter = SoAnchor1.Left() * SoAnchor2.Top() + SoAnchor2.Left() * firstAnchor1.Top() + firstAnchor1.Left() * SoAnchor1.Top() - (SoAnchor1.Top() * SoAnchor2.Left() + SoAnchor2.Top() * firstAnchor1.Left() + firstAnchor1.Top() * SoAnchor1.Left())
-                    Catheter = Math.Abs(Catheter) / 2 / (CInt(edpiY * 0.0394) * CInt(edpiX * 0.0394)) * Val(TxtScale.Text) / 10
-                    totalArea = totalArea + Catheter
+                    pieceArea = SoAnchor1.Left() * SoAnchor2.Top() + SoAnchor2.Left() * firstAnchor1.Top() + firstAnchor1.Left() * SoAnchor1.Top() - (SoAnchor1.Top() * SoAnchor2.Left() + SoAnchor2.Top() * firstAnchor1.Left() + firstAnchor1.Top() * SoAnchor1.Left())
+                    pieceArea = Math.Abs(pieceArea) / 2 / (CInt(edpiY * 0.0394) * CInt(edpiX * 0.0394)) * Val(TxtScale.Text) / 10
+                    totalArea = totalArea + pieceArea
                 End If
 
                 If SoAnchor4.Top() > fourthAnchor1.Top() Then
-                    Catheter = SoAnchor4.Left() * SoAnchor3.Top() + SoAnchor3.Left() * fourthAnchor1.Top() + fourthAnchor1.Left() * SoAnchor4.Top() - (SoAnchor4.Top() * SoAnchor3.Left() + SoAnchor3.Top() * fourthAnchor1.Left() + fourthAnchor1.Top() * SoAnchor4.Left())
-                    Catheter = Math.Abs(Catheter) / 2 / (CInt(edpiY * 0.0394) * CInt(edpiX * 0.0394)) * Val(TxtScale.Text) / 10
-                    totalArea = totalArea + Catheter
+                    pieceArea = SoAnchor4.Left() * SoAnchor3.Top() + SoAnchor3.Left() * fourthAnchor1.Top() + fourthAnchor1.Left() * SoAnchor4.Top() - (SoAnchor4.Top() * SoAnchor3.Left() + SoAnchor3.Top() * fourthAnchor1.Left() + fourthAnchor1.Top() * SoAnchor4.Left())
+                    pieceArea = Math.Abs(pieceArea) / 2 / (CInt(edpiY * 0.0394) * CInt(edpiX * 0.0394)) * Val(TxtScale.Text) / 10
+                    totalArea = totalArea + pieceArea
                 End If
             End If
         End If

@@ -15,7 +15,7 @@ Partial Public Class frm_graph
         Dim side2 As Single
         Dim side3 As Single
         Dim side4 As Single
-        Dim Triliateral As Single
+        Dim totalArea As Single
         Dim Hect As Integer
         Dim acre As Integer
         Dim j As Single
@@ -34,7 +34,7 @@ Partial Public Class frm_graph
         ' lie on a circle; otherwise it overstates. Four sides of 100 give sqrt(100^4) = 10000. If
         ' one side exceeds the sum of the others, a factor goes negative, Sqrt returns NaN and the
         ' sub exits at the NaN check.
-        Triliateral = Math.Sqrt((area - a) * (area - b) * (area - c) * (area - hypen))
+        totalArea = Math.Sqrt((area - a) * (area - b) * (area - c) * (area - hypen))
         ' Reused for every piece; each piece overwrites it before it is added or subtracted.
         Dim AreaShape2 As Double
         'West
@@ -58,7 +58,7 @@ Partial Public Class frm_graph
                 ' 1600 / 16 = 100, and a scale of 50 gives 500. Both rounded factors must be
                 ' nonzero.
                 AreaShape2 = Math.Abs(AreaShape2) / 2 / (CInt(edpiY * 0.0394) * CInt(edpiX * 0.0394)) * Val(TxtScale.Text) / 10 'get real area
-                Triliateral = Triliateral + AreaShape2
+                totalArea = totalArea + AreaShape2
             Else
                 ' Area of the four shape points alone. Below it is added or subtracted depending
                 ' on which side of both corners points 6 and 7 lie, and it is left out when they
@@ -71,10 +71,10 @@ Partial Public Class frm_graph
                 ' On the west side a point left of its corner adds area; both points to the right
                 ' subtract it.
                 If WeAnchor6.Left < secondAnchor2.Left And WeAnchor7.Left < firstAnchor2.Left Then
-                    Triliateral = Triliateral + AreaShape2
+                    totalArea = totalArea + AreaShape2
                 Else
                     If WeAnchor6.Left > secondAnchor2.Left And WeAnchor7.Left > firstAnchor2.Left Then
-                        Triliateral = Triliateral - AreaShape2
+                        totalArea = totalArea - AreaShape2
                     End If
                 End If
 
@@ -85,14 +85,14 @@ Partial Public Class frm_graph
                     AreaShape2 = WeAnchor5.Left * WeAnchor6.Top + WeAnchor6.Left * secondAnchor2.Top + secondAnchor2.Left * WeAnchor5.Top - _
                     (WeAnchor5.Top * WeAnchor6.Left + WeAnchor6.Top * secondAnchor2.Left + secondAnchor2.Top * WeAnchor5.Left)
                     AreaShape2 = Math.Abs(AreaShape2) / 2 / (CInt(edpiY * 0.0394) * CInt(edpiX * 0.0394)) * Val(TxtScale.Text) / 10 'get real area
-                    Triliateral = Triliateral + AreaShape2
+                    totalArea = totalArea + AreaShape2
                 End If
                 ' The matching triangle at the first corner, using points 8 and 7.
                 If WeAnchor8.Left < firstAnchor2.Left Then
                     AreaShape2 = WeAnchor8.Left * WeAnchor7.Top + WeAnchor7.Left * firstAnchor2.Top + firstAnchor2.Left * WeAnchor8.Top - _
                     (WeAnchor8.Top * WeAnchor7.Left + WeAnchor7.Top * firstAnchor2.Left + firstAnchor2.Top * WeAnchor8.Left)
                     AreaShape2 = Math.Abs(AreaShape2) / 2 / (CInt(edpiY * 0.0394) * CInt(edpiX * 0.0394)) * Val(TxtScale.Text) / 10 'get real area
-                    Triliateral = Triliateral + AreaShape2
+                    totalArea = totalArea + AreaShape2
                 End If
             End If
         End If
@@ -107,30 +107,30 @@ Partial Public Class frm_graph
                 AreaShape2 = (thirdAnchor2.Left * EaAnchor5.Top + EaAnchor5.Left * EaAnchor6.Top + EaAnchor6.Left * EaAnchor7.Top + EaAnchor7.Left * EaAnchor8.Top + EaAnchor8.Left * fourthAnchor2.Top + fourthAnchor2.Left * thirdAnchor2.Top) - _
                     (thirdAnchor2.Top * EaAnchor5.Left + EaAnchor5.Top * EaAnchor6.Left + EaAnchor6.Top * EaAnchor7.Left + EaAnchor7.Top * EaAnchor8.Left + EaAnchor8.Top * fourthAnchor2.Left + fourthAnchor2.Top * thirdAnchor2.Left)
                 AreaShape2 = Math.Abs(AreaShape2) / 2 / (CInt(edpiY * 0.0394) * CInt(edpiX * 0.0394)) * Val(TxtScale.Text) / 10 'get real area
-                Triliateral = Triliateral + AreaShape2
+                totalArea = totalArea + AreaShape2
             Else
                 AreaShape2 = EaAnchor5.Left * EaAnchor6.Top + EaAnchor6.Left * EaAnchor7.Top + EaAnchor7.Left * EaAnchor8.Top + EaAnchor8.Left * EaAnchor5.Top - _
                 (EaAnchor5.Top * EaAnchor6.Left + EaAnchor6.Top * EaAnchor7.Left + EaAnchor7.Top * EaAnchor8.Left + EaAnchor8.Top * EaAnchor5.Left)
                 AreaShape2 = Math.Abs(AreaShape2) / 2 / (CInt(edpiY * 0.0394) * CInt(edpiX * 0.0394)) * Val(TxtScale.Text) / 10 'get real area
 
                 If EaAnchor6.Left > thirdAnchor2.Left And EaAnchor7.Left > fourthAnchor2.Left Then
-                    Triliateral = Triliateral + AreaShape2
+                    totalArea = totalArea + AreaShape2
                 Else
                     If EaAnchor6.Left < thirdAnchor2.Left And EaAnchor7.Left < fourthAnchor2.Left Then
-                        Triliateral = Triliateral - AreaShape2
+                        totalArea = totalArea - AreaShape2
                     End If
                 End If
                 If EaAnchor5.Left > thirdAnchor2.Left Then
                     AreaShape2 = EaAnchor5.Left * EaAnchor6.Top + EaAnchor6.Left * thirdAnchor2.Top + thirdAnchor2.Left * EaAnchor5.Top - _
                                (EaAnchor5.Top * EaAnchor6.Left + EaAnchor6.Top * thirdAnchor2.Left + thirdAnchor2.Top * EaAnchor5.Left)
                     AreaShape2 = Math.Abs(AreaShape2) / 2 / (CInt(edpiY * 0.0394) * CInt(edpiX * 0.0394)) * Val(TxtScale.Text) / 10 'get real area
-                    Triliateral = Triliateral + AreaShape2
+                    totalArea = totalArea + AreaShape2
                 End If
                 If EaAnchor8.Left > fourthAnchor2.Left Then
                     AreaShape2 = EaAnchor8.Left * EaAnchor7.Top + EaAnchor7.Left * fourthAnchor2.Top + fourthAnchor2.Left * EaAnchor8.Top - _
                        (EaAnchor8.Top * EaAnchor7.Left + EaAnchor7.Top * fourthAnchor2.Left + fourthAnchor2.Top * EaAnchor8.Left)
                     AreaShape2 = Math.Abs(AreaShape2) / 2 / (CInt(edpiY * 0.0394) * CInt(edpiX * 0.0394)) * Val(TxtScale.Text) / 10 'get real area
-                    Triliateral = Triliateral + AreaShape2
+                    totalArea = totalArea + AreaShape2
                 End If
             End If
         End If
@@ -145,7 +145,7 @@ Partial Public Class frm_graph
                 AreaShape2 = (secondAnchor2.Left * NoAnchor5.Top + NoAnchor5.Left * NoAnchor6.Top + NoAnchor6.Left * NoAnchor7.Top + NoAnchor7.Left * NoAnchor8.Top + NoAnchor8.Left * thirdAnchor2.Top + thirdAnchor2.Left * secondAnchor2.Top) - _
                     (secondAnchor2.Top * NoAnchor5.Left + NoAnchor5.Top * NoAnchor6.Left + NoAnchor6.Top * NoAnchor7.Left + NoAnchor7.Top * NoAnchor8.Left + NoAnchor8.Top * thirdAnchor2.Left + thirdAnchor2.Top * secondAnchor2.Left)
                 AreaShape2 = Math.Abs(AreaShape2) / 2 / (CInt(edpiY * 0.0394) * CInt(edpiX * 0.0394)) * Val(TxtScale.Text) / 10 'get real area
-                Triliateral = Triliateral + AreaShape2
+                totalArea = totalArea + AreaShape2
 
             Else
 
@@ -155,10 +155,10 @@ Partial Public Class frm_graph
 
                 ' Both points below the corners subtract the shape area; both above add it.
                 If NoAnchor6.Top > secondAnchor2.Top And NoAnchor7.Top > thirdAnchor2.Top Then
-                    Triliateral = Triliateral - AreaShape2
+                    totalArea = totalArea - AreaShape2
                 Else
                     If NoAnchor6.Top < secondAnchor2.Top And NoAnchor7.Top < thirdAnchor2.Top Then
-                        Triliateral = Triliateral + AreaShape2
+                        totalArea = totalArea + AreaShape2
                     End If
                 End If
 
@@ -166,14 +166,14 @@ Partial Public Class frm_graph
                     AreaShape2 = (NoAnchor5.Left * NoAnchor6.Top + NoAnchor6.Left * secondAnchor2.Top + secondAnchor2.Left * NoAnchor5.Top) - _
                     (NoAnchor5.Top * NoAnchor6.Left + NoAnchor6.Top * secondAnchor2.Left + secondAnchor2.Top * NoAnchor5.Left)
                     AreaShape2 = Math.Abs(AreaShape2) / 2 / (CInt(edpiY * 0.0394) * CInt(edpiX * 0.0394)) * Val(TxtScale.Text) / 10 'get real area
-                    Triliateral = Triliateral + AreaShape2
+                    totalArea = totalArea + AreaShape2
 
                 End If
                 If NoAnchor8.Top < thirdAnchor2.Top Then
                     AreaShape2 = (NoAnchor8.Left * NoAnchor7.Top + NoAnchor7.Left * thirdAnchor2.Top + thirdAnchor2.Left * NoAnchor8.Top) - _
                     (NoAnchor8.Top * NoAnchor7.Left + NoAnchor7.Top * thirdAnchor2.Left + thirdAnchor2.Top * NoAnchor8.Left)
                     AreaShape2 = Math.Abs(AreaShape2) / 2 / (CInt(edpiY * 0.0394) * CInt(edpiX * 0.0394)) * Val(TxtScale.Text) / 10 'get real area
-                    Triliateral = Triliateral + AreaShape2
+                    totalArea = totalArea + AreaShape2
                 End If
 
             End If
@@ -189,43 +189,43 @@ Partial Public Class frm_graph
                 AreaShape2 = (firstAnchor2.Left * SoAnchor5.Top + SoAnchor5.Left * SoAnchor6.Top + SoAnchor6.Left * SoAnchor7.Top + SoAnchor7.Left * SoAnchor8.Top + SoAnchor8.Left * fourthAnchor2.Top + fourthAnchor2.Left * firstAnchor2.Top) - _
                  (firstAnchor2.Top * SoAnchor5.Left + SoAnchor5.Top * SoAnchor6.Left + SoAnchor6.Top * SoAnchor7.Left + SoAnchor7.Top * SoAnchor8.Left + SoAnchor8.Top * fourthAnchor2.Left + fourthAnchor2.Top * firstAnchor2.Left)
                 AreaShape2 = Math.Abs(AreaShape2) / 2 / (CInt(edpiY * 0.0394) * CInt(edpiX * 0.0394)) * Val(TxtScale.Text) / 10 'get real area
-                Triliateral = Triliateral + AreaShape2
+                totalArea = totalArea + AreaShape2
             Else
                 AreaShape2 = SoAnchor5.Left * SoAnchor6.Top + SoAnchor6.Left * SoAnchor7.Top + SoAnchor7.Left * SoAnchor8.Top + SoAnchor8.Left * SoAnchor5.Top - _
                             (SoAnchor5.Top * SoAnchor6.Left + SoAnchor6.Top * SoAnchor7.Left + SoAnchor7.Top * SoAnchor8.Left + SoAnchor8.Top * SoAnchor5.Left)
                 AreaShape2 = Math.Abs(AreaShape2) / 2 / (CInt(edpiY * 0.0394) * CInt(edpiX * 0.0394)) * Val(TxtScale.Text) / 10 'get real area
 
                 If SoAnchor6.Top > firstAnchor2.Top And SoAnchor7.Top > fourthAnchor2.Top Then
-                    Triliateral = Triliateral + AreaShape2
+                    totalArea = totalArea + AreaShape2
                 Else
                     If SoAnchor6.Top < firstAnchor2.Top And SoAnchor7.Top < fourthAnchor2.Top Then
-                        Triliateral = Triliateral - AreaShape2
+                        totalArea = totalArea - AreaShape2
                     End If
                 End If
                 If SoAnchor5.Top > firstAnchor2.Top Then
                     AreaShape2 = (SoAnchor5.Left * SoAnchor6.Top + SoAnchor6.Left * firstAnchor2.Top + firstAnchor2.Left * SoAnchor5.Top) - _
                             (SoAnchor5.Top * SoAnchor6.Left + SoAnchor6.Top * firstAnchor2.Left + firstAnchor2.Top * SoAnchor5.Left)
                     AreaShape2 = Math.Abs(AreaShape2) / 2 / (CInt(edpiY * 0.0394) * CInt(edpiX * 0.0394)) * Val(TxtScale.Text) / 10 'get real area
-                    Triliateral = Triliateral + AreaShape2
+                    totalArea = totalArea + AreaShape2
                 End If
                 If SoAnchor8.Top > fourthAnchor2.Top Then
                     AreaShape2 = (SoAnchor8.Left * SoAnchor7.Top + SoAnchor7.Left * fourthAnchor2.Top + fourthAnchor2.Left * SoAnchor8.Top) - _
                             (SoAnchor8.Top * SoAnchor7.Left + SoAnchor7.Top * fourthAnchor2.Left + fourthAnchor2.Top * SoAnchor8.Left)
                     AreaShape2 = Math.Abs(AreaShape2) / 2 / (CInt(edpiY * 0.0394) * CInt(edpiX * 0.0394)) * Val(TxtScale.Text) / 10 'get real area
-                    Triliateral = Triliateral + AreaShape2
+                    totalArea = totalArea + AreaShape2
                 End If
 
             End If
         End If
         ' A NaN total leaves the previous hectare and acre text in place.
-        If Double.IsNaN(Triliateral) Then
+        If Double.IsNaN(totalArea) Then
             Exit Sub
         End If
         ' Int floors the total, and j is what is left after the whole hectares. 23456 gives Hect
         ' 2, j 3456 and acre CInt(34.56) = 35. CInt rounds halves to even, so 34.5 gives 34, and a
         ' remainder of 9950 or more carries into one more hectare.
-        Hect = Int(Triliateral / 10000)  'retrieve integer value not floating
-        j = Triliateral - (Hect * 10000)
+        Hect = Int(totalArea / 10000)  'retrieve integer value not floating
+        j = totalArea - (Hect * 10000)
         acre = CInt(j / 100)
         If acre >= 100 Then
             Hect = Hect + 1

@@ -13,7 +13,7 @@ Partial Public Class frm_graph
         Dim Side3Len As Single
         Dim Side4Len As Single
         Dim SemiPerimeter As Single
-        Dim Top1 As Single
+        Dim totalArea As Single
 
         ' Val reads the leading number and gives 0 for text without one. All four sides at 0 give
         ' an area of 0, shown as "0" and "00".
@@ -26,7 +26,7 @@ Partial Public Class frm_graph
 
         ' This is Brahmagupta's formula. The order of the four sides does not change the result.
         ' It is exact for a rectangle or any quadrilateral whose corners lie on one circle.
-        Top1 = CSng(Math.Sqrt((SemiPerimeter - Side1Len) * (SemiPerimeter - Side2Len) * (SemiPerimeter - Side3Len) * (SemiPerimeter - Side4Len)))
+        totalArea = CSng(Math.Sqrt((SemiPerimeter - Side1Len) * (SemiPerimeter - Side2Len) * (SemiPerimeter - Side3Len) * (SemiPerimeter - Side4Len)))
 
         ' Only the 13 point is tested, and the 14, 15 and 16 points of the same side are read as
         ' if they exist whenever it does. Under On Error Resume Next a statement that throws is
@@ -44,7 +44,7 @@ Partial Public Class frm_graph
                 ' per-inch count of 96 gives 3.78, which CInt rounds to 4. Example: 1600 px² / (4
                 ' × 4) = 100 mm², then × scale 50 / 10 = 500.
                 AreaX3 = AreaX3 / (CInt(edpiY * 0.0394) * CInt(edpiX * 0.0394)) * Val(TxtScale.Text) / 10
-                Top1 = CSng(Top1 + AreaX3)
+                totalArea = CSng(totalArea + AreaX3)
             Else
                 ' This is the quadrilateral 13-14-15-16 alone. It is added when the middle points
                 ' 14 and 15 both lie outside the edge and subtracted when both lie inside. It is
@@ -54,9 +54,9 @@ Partial Public Class frm_graph
                 AreaX2 = AreaX2 / (CInt(edpiY * 0.0394) * CInt(edpiX * 0.0394)) * Val(TxtScale.Text) / 10
 
                 If WeAnchor14.Left < secondAnchor4.Left And WeAnchor15.Left < firstAnchor4.Left Then
-                    Top1 = CSng(Top1 + AreaX2)
+                    totalArea = CSng(totalArea + AreaX2)
                 ElseIf WeAnchor14.Left > secondAnchor4.Left And WeAnchor15.Left > firstAnchor4.Left Then
-                    Top1 = CSng(Top1 - AreaX2)
+                    totalArea = CSng(totalArea - AreaX2)
                 End If
 
                 ' The end triangle of 13, 14 and secondAnchor4 counts only when 13 lies west of
@@ -65,7 +65,7 @@ Partial Public Class frm_graph
                     Dim AreaX1 = CDbl(WeAnchor13.Left * WeAnchor14.Top + WeAnchor14.Left * secondAnchor4.Top + secondAnchor4.Left * WeAnchor13.Top - WeAnchor13.Top * WeAnchor14.Left - WeAnchor14.Top * secondAnchor4.Left - secondAnchor4.Top * WeAnchor13.Left)
                     AreaX1 = Math.Abs(AreaX1) / 2
                     AreaX1 = AreaX1 / (CInt(edpiY * 0.0394) * CInt(edpiX * 0.0394)) * Val(TxtScale.Text) / 10
-                    Top1 = CSng(Top1 + AreaX1)
+                    totalArea = CSng(totalArea + AreaX1)
                 End If
 
                 If WeAnchor16.Left < firstAnchor4.Left Then
@@ -73,7 +73,7 @@ Partial Public Class frm_graph
                     AreaX4 = Math.Abs(AreaX4) / 2
                     AreaX4 = AreaX4 / (CInt(edpiY * 0.0394) * CInt(edpiX * 0.0394)) * Val(TxtScale.Text) / 10
 
-                    Top1 = CSng(Top1 + AreaX4)
+                    totalArea = CSng(totalArea + AreaX4)
                 End If
 
             End If
@@ -84,23 +84,23 @@ Partial Public Class frm_graph
                 Dim AreaX3 = CDbl(thirdAnchor4.Left * EaAnchor13.Top + EaAnchor13.Left * EaAnchor14.Top + EaAnchor14.Left * EaAnchor15.Top + EaAnchor15.Left * EaAnchor16.Top + EaAnchor16.Left * fourthAnchor4.Top + fourthAnchor4.Left * thirdAnchor4.Top - thirdAnchor4.Top * EaAnchor13.Left - EaAnchor13.Top * EaAnchor14.Left - EaAnchor14.Top * EaAnchor15.Left - EaAnchor15.Top * EaAnchor16.Left - EaAnchor16.Top * fourthAnchor4.Left - fourthAnchor4.Top * thirdAnchor4.Left)
                 AreaX3 = Math.Abs(AreaX3) / 2
                 AreaX3 = AreaX3 / (CInt(edpiY * 0.0394) * CInt(edpiX * 0.0394)) * Val(TxtScale.Text) / 10
-                Top1 = CSng(Top1 + AreaX3)
+                totalArea = CSng(totalArea + AreaX3)
             Else
                 Dim AreaX2 = CDbl(EaAnchor13.Left * EaAnchor14.Top + EaAnchor14.Left * EaAnchor15.Top + EaAnchor15.Left * EaAnchor16.Top + EaAnchor16.Left * EaAnchor13.Top - EaAnchor13.Top * EaAnchor14.Left - EaAnchor14.Top * EaAnchor15.Left - EaAnchor15.Top * EaAnchor16.Left - EaAnchor16.Top * EaAnchor13.Left)
                 AreaX2 = Math.Abs(AreaX2) / 2
                 AreaX2 = AreaX2 / (CInt(edpiY * 0.0394) * CInt(edpiX * 0.0394)) * Val(TxtScale.Text) / 10
 
                 If EaAnchor14.Left > thirdAnchor4.Left And EaAnchor15.Left > fourthAnchor4.Left Then
-                    Top1 = CSng(Top1 + AreaX2)
+                    totalArea = CSng(totalArea + AreaX2)
                 ElseIf EaAnchor14.Left < thirdAnchor4.Left And EaAnchor15.Left < fourthAnchor4.Left Then
-                    Top1 = CSng(Top1 - AreaX2)
+                    totalArea = CSng(totalArea - AreaX2)
                 End If
 
                 If EaAnchor13.Left > thirdAnchor4.Left Then
                     Dim AreaX1 = CDbl(EaAnchor13.Left * EaAnchor14.Top + EaAnchor14.Left * thirdAnchor4.Top + thirdAnchor4.Left * EaAnchor13.Top - EaAnchor13.Top * EaAnchor14.Left - EaAnchor14.Top * thirdAnchor4.Left - thirdAnchor4.Top * EaAnchor13.Left)
                     AreaX1 = Math.Abs(AreaX1) / 2
                     AreaX1 = AreaX1 / (CInt(edpiY * 0.0394) * CInt(edpiX * 0.0394)) * Val(TxtScale.Text) / 10
-                    Top1 = CSng(Top1 + AreaX1)
+                    totalArea = CSng(totalArea + AreaX1)
                 End If
 
                 If EaAnchor16.Left > fourthAnchor4.Left Then
@@ -108,7 +108,7 @@ Partial Public Class frm_graph
                     AreaX4 = Math.Abs(AreaX4) / 2
                     AreaX4 = AreaX4 / (CInt(edpiY * 0.0394) * CInt(edpiX * 0.0394)) * Val(TxtScale.Text) / 10
 
-                    Top1 = CSng(Top1 + AreaX4)
+                    totalArea = CSng(totalArea + AreaX4)
                 End If
 
             End If
@@ -121,7 +121,7 @@ Partial Public Class frm_graph
                 Dim AreaX3 = CDbl(secondAnchor4.Left * NoAnchor13.Top + NoAnchor13.Left * NoAnchor14.Top + NoAnchor14.Left * NoAnchor15.Top + NoAnchor15.Left * NoAnchor16.Top + NoAnchor16.Left * thirdAnchor4.Top + thirdAnchor4.Left * secondAnchor4.Top - secondAnchor4.Top * NoAnchor13.Left - NoAnchor13.Top * NoAnchor14.Left - NoAnchor14.Top * NoAnchor15.Left - NoAnchor15.Top * NoAnchor16.Left - NoAnchor16.Top * thirdAnchor4.Left - thirdAnchor4.Top * secondAnchor4.Left)
                 AreaX3 = Math.Abs(AreaX3) / 2
                 AreaX3 = AreaX3 / (CInt(edpiY * 0.0394) * CInt(edpiX * 0.0394)) * Val(TxtScale.Text) / 10
-                Top1 = CSng(Top1 + AreaX3)
+                totalArea = CSng(totalArea + AreaX3)
             Else
                 Dim AreaX2 = CDbl(NoAnchor13.Left * NoAnchor14.Top + NoAnchor14.Left * NoAnchor15.Top + NoAnchor15.Left * NoAnchor16.Top + NoAnchor16.Left * NoAnchor13.Top - NoAnchor13.Top * NoAnchor14.Left - NoAnchor14.Top * NoAnchor15.Left - NoAnchor15.Top * NoAnchor16.Left - NoAnchor16.Top * NoAnchor13.Left)
                 AreaX2 = Math.Abs(AreaX2) / 2
@@ -129,23 +129,23 @@ Partial Public Class frm_graph
                 ' Both middle points below the edge mean the bulge cuts into the plot, so it is
                 ' subtracted.
                 If NoAnchor14.Top > secondAnchor4.Top And NoAnchor15.Top > thirdAnchor4.Top Then
-                    Top1 = CSng(Top1 - AreaX2)
+                    totalArea = CSng(totalArea - AreaX2)
                 ElseIf NoAnchor14.Top < secondAnchor4.Top And NoAnchor15.Top < thirdAnchor4.Top Then
-                    Top1 = CSng(Top1 + AreaX2)
+                    totalArea = CSng(totalArea + AreaX2)
                 End If
 
                 If NoAnchor13.Top < secondAnchor4.Top Then
                     Dim AreaX1 = CDbl(NoAnchor13.Left * NoAnchor14.Top + NoAnchor14.Left * secondAnchor4.Top + secondAnchor4.Left * NoAnchor13.Top - NoAnchor13.Top * NoAnchor14.Left - NoAnchor14.Top * secondAnchor4.Left - secondAnchor4.Top * NoAnchor13.Left)
                     AreaX1 = Math.Abs(AreaX1) / 2
                     AreaX1 = AreaX1 / (CInt(edpiY * 0.0394) * CInt(edpiX * 0.0394)) * Val(TxtScale.Text) / 10
-                    Top1 = CSng(Top1 + AreaX1)
+                    totalArea = CSng(totalArea + AreaX1)
                 End If
 
                 If NoAnchor16.Top < thirdAnchor4.Top Then
                     Dim AreaX4 = CDbl(NoAnchor16.Left * NoAnchor15.Top + NoAnchor15.Left * thirdAnchor4.Top + thirdAnchor4.Left * NoAnchor16.Top - NoAnchor16.Top * NoAnchor15.Left - NoAnchor15.Top * thirdAnchor4.Left - thirdAnchor4.Top * NoAnchor16.Left)
                     AreaX4 = Math.Abs(AreaX4) / 2
                     AreaX4 = AreaX4 / (CInt(edpiY * 0.0394) * CInt(edpiX * 0.0394)) * Val(TxtScale.Text) / 10
-                    Top1 = CSng(Top1 + AreaX4)
+                    totalArea = CSng(totalArea + AreaX4)
                 End If
             End If
         End If
@@ -156,29 +156,29 @@ Partial Public Class frm_graph
                 Dim AreaX3 = CDbl(firstAnchor4.Left * SoAnchor13.Top + SoAnchor13.Left * SoAnchor14.Top + SoAnchor14.Left * SoAnchor15.Top + SoAnchor15.Left * SoAnchor16.Top + SoAnchor16.Left * fourthAnchor4.Top + fourthAnchor4.Left * firstAnchor4.Top - firstAnchor4.Top * SoAnchor13.Left - SoAnchor13.Top * SoAnchor14.Left - SoAnchor14.Top * SoAnchor15.Left - SoAnchor15.Top * SoAnchor16.Left - SoAnchor16.Top * fourthAnchor4.Left - fourthAnchor4.Top * firstAnchor4.Left)
                 AreaX3 = Math.Abs(AreaX3) / 2
                 AreaX3 = AreaX3 / (CInt(edpiY * 0.0394) * CInt(edpiX * 0.0394)) * Val(TxtScale.Text) / 10
-                Top1 = CSng(Top1 + AreaX3)
+                totalArea = CSng(totalArea + AreaX3)
             Else
                 Dim AreaX2 = CDbl(SoAnchor13.Left * SoAnchor14.Top + SoAnchor14.Left * SoAnchor15.Top + SoAnchor15.Left * SoAnchor16.Top + SoAnchor16.Left * SoAnchor13.Top - SoAnchor13.Top * SoAnchor14.Left - SoAnchor14.Top * SoAnchor15.Left - SoAnchor15.Top * SoAnchor16.Left - SoAnchor16.Top * SoAnchor13.Left)
                 AreaX2 = Math.Abs(AreaX2) / 2
                 AreaX2 = AreaX2 / (CInt(edpiY * 0.0394) * CInt(edpiX * 0.0394)) * Val(TxtScale.Text) / 10
                 If SoAnchor14.Top > firstAnchor4.Top And SoAnchor15.Top > fourthAnchor4.Top Then
-                    Top1 = CSng(Top1 + AreaX2)
+                    totalArea = CSng(totalArea + AreaX2)
                 ElseIf SoAnchor14.Top < firstAnchor4.Top And SoAnchor15.Top < fourthAnchor4.Top Then
-                    Top1 = CSng(Top1 - AreaX2)
+                    totalArea = CSng(totalArea - AreaX2)
                 End If
 
                 If SoAnchor13.Top > firstAnchor4.Top Then
                     Dim AreaX1 = CDbl(SoAnchor13.Left * SoAnchor14.Top + SoAnchor14.Left * firstAnchor4.Top + firstAnchor4.Left * SoAnchor13.Top - SoAnchor13.Top * SoAnchor14.Left - SoAnchor14.Top * firstAnchor4.Left - firstAnchor4.Top * SoAnchor13.Left)
                     AreaX1 = Math.Abs(AreaX1) / 2
                     AreaX1 = AreaX1 / (CInt(edpiY * 0.0394) * CInt(edpiX * 0.0394)) * Val(TxtScale.Text) / 10
-                    Top1 = CSng(Top1 + AreaX1)
+                    totalArea = CSng(totalArea + AreaX1)
                 End If
 
                 If SoAnchor16.Top > fourthAnchor4.Top Then
                     Dim AreaX4 = CDbl(SoAnchor16.Left * SoAnchor15.Top + SoAnchor15.Left * fourthAnchor4.Top + fourthAnchor4.Left * SoAnchor16.Top - SoAnchor16.Top * SoAnchor15.Left - SoAnchor15.Top * fourthAnchor4.Left - fourthAnchor4.Top * SoAnchor16.Left)
                     AreaX4 = Math.Abs(AreaX4) / 2
                     AreaX4 = AreaX4 / (CInt(edpiY * 0.0394) * CInt(edpiX * 0.0394)) * Val(TxtScale.Text) / 10
-                    Top1 = CSng(Top1 + AreaX4)
+                    totalArea = CSng(totalArea + AreaX4)
                 End If
             End If
         End If
@@ -187,7 +187,7 @@ Partial Public Class frm_graph
         ' Resume Next never sees it. With sides 10, 1, 1 and 1 the semi-perimeter is 6.5 and one
         ' factor is -3.5, which gives NaN. NaN survives every bulge addition, so this check leaves
         ' the previous whole and part values on screen.
-        If Double.IsNaN(Top1) = True Then Return
+        If Double.IsNaN(totalArea) = True Then Return
 
         Dim tempHectare As Integer, PT As Single
         Dim TempAcres As Integer
@@ -195,8 +195,8 @@ Partial Public Class frm_graph
         ' Int floors before CInt, so the whole count never rounds up. Each whole unit is 10000
         ' square units and each part unit is 100. Example: 23456 gives 2 whole units and a
         ' remainder of 3456, and 34.56 rounds to 35, shown as "2" and "35".
-        tempHectare = CInt(Int(Top1 / 10000))
-        PT = Top1 - (tempHectare * 10000)
+        tempHectare = CInt(Int(totalArea / 10000))
+        PT = totalArea - (tempHectare * 10000)
         ' Math.Round sends halves to the even neighbour, so a remainder of 1250 gives 12 and 1350
         ' gives 14.
         TempAcres = CInt(Math.Round((PT / 100)))
