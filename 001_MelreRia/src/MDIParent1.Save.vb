@@ -327,9 +327,9 @@ Partial Public Class MDIParent1
                                 ' Area is stored as text: the h box, a dot, then the r box.
                                 ' Example: 2 and 40 give "2.40". An empty r box leaves a trailing
                                 ' dot.
-                                .Item("tot_farm_area") = CStr(frm_Print.txt_8A_h.Text) & "." & frm_Print.txt_8A_r.Text
-                                .Item("tot_areaunder_drip_irr") = CStr(frm_Print.txt_DripArea_h.Text) & "." & frm_Print.txt_DripArea_r.Text
-                                .Item("tot_gat_area") = CStr(frm_Print.txt_712_h.Text) & "." & frm_Print.txt_712_r.Text
+                                .Item("tot_farm_area") = frm_Print.txt_8A_h.Text & "." & frm_Print.txt_8A_r.Text
+                                .Item("tot_areaunder_drip_irr") = frm_Print.txt_DripArea_h.Text & "." & frm_Print.txt_DripArea_r.Text
+                                .Item("tot_gat_area") = frm_Print.txt_712_h.Text & "." & frm_Print.txt_712_r.Text
                                 .Item("fbank") = frm_Print.cmb_fbank.Text
                                 .Item("ac_no") = frm_Print.txt_ac_no.Text
                                 .Item("bankBranch") = frm_Print.cmb_bankBranch.Text
@@ -537,8 +537,8 @@ Partial Public Class MDIParent1
                         command.Connection = con
                         command.CommandText = "INSERT INTO GraphControls (Bill_No, controlname, array_no, textStr, x1, y1, w1, h1) VALUES (@Bill_No, @controlname, @array_no, @textStr, @x1, @y1, @w1, @h1)"
                         con.Open()
-                        ' Only slots 0 to 1000 are scanned, and empty slots are skipped.
-                        For i = 0 To 1000
+                        ' Every slot is scanned, and empty slots are skipped.
+                        For i = 0 To frm_graph.Pic_Control.Length - 1
                             If frm_graph.Pic_Control(i) IsNot Nothing Then
                                 command.Parameters.Clear()
                                 command.Parameters.AddWithValue("@Bill_No", CInt(txt_SN.Text))

@@ -36,13 +36,13 @@ Partial Public Class frm_ReportsRegister
         my_From_year = CStr(my_From_date.Year)
 
         ' dt1 and dt2 have no zero padding, so month 3 and day 5 end in "/3/5".
-        dt1 = CStr(my_From_year & "/" & my_From_month & "/" & my_From_day)
+        dt1 = my_From_year & "/" & my_From_month & "/" & my_From_day
         my_To_date = Me.frm_PreReport.DateTimePicker2.Value
         Dim my_To_day, my_To_month, my_To_year As String
         my_To_day = CStr(my_To_date.Day)
         my_To_month = CStr(my_To_date.Month)
         my_To_year = CStr(my_To_date.Year)
-        dt2 = CStr(my_To_year & "/" & my_To_month & "/" & my_To_day)
+        dt2 = my_To_year & "/" & my_To_month & "/" & my_To_day
 
         prmYear = Me.frm_PreReport.Cmb_Year.Text
         ' When the time type is "सन :", prmMonth stays empty and only the year is passed.

@@ -157,7 +157,7 @@ Partial Public Class frm_graph
                     e.Graphics.DrawLine(MyPen3, myPictureBox.Width, 5, 0, myPictureBox.Height - 5)
                     ' The two short strokes form the arrowhead at the line's left end.
                     e.Graphics.DrawLine(MyPen3, 0, myPictureBox.Height - 5, 5, myPictureBox.Height - 10)
-                    e.Graphics.DrawLine(MyPen3, 0, myPictureBox.Height - 5, 5, myPictureBox.Height - 0)
+                    e.Graphics.DrawLine(MyPen3, 0, myPictureBox.Height - 5, 5, myPictureBox.Height)
                 Else
                     e.Graphics.DrawLine(MyPen3, 0, 5, myPictureBox.Width, myPictureBox.Height - 5)
                     e.Graphics.DrawLine(MyPen3, 0, 5, 5, 0)
@@ -179,7 +179,7 @@ Partial Public Class frm_graph
                     e.Graphics.DrawLine(MyPen3, 0, 5, 5, 10)
                 Else
                     e.Graphics.DrawLine(MyPen3, 0, myPictureBox.Height - 5, myPictureBox.Width, 5)
-                    e.Graphics.DrawLine(MyPen3, 0, myPictureBox.Height - 5, 5, myPictureBox.Height - 0)
+                    e.Graphics.DrawLine(MyPen3, 0, myPictureBox.Height - 5, 5, myPictureBox.Height)
                     e.Graphics.DrawLine(MyPen3, 0, myPictureBox.Height - 5, 5, myPictureBox.Height - 10)
                 End If
             End If
@@ -207,13 +207,13 @@ Partial Public Class frm_graph
                     e.Graphics.DrawLine(MyPen4, myPictureBox.Width, 5, myPictureBox.Width - 5, 10)
                 Else
                     e.Graphics.DrawLine(MyPen3, 0, 5, myPictureBox.Width, myPictureBox.Height - 5)
-                    e.Graphics.DrawLine(MyPen4, myPictureBox.Width, myPictureBox.Height - 5, myPictureBox.Width - 5, myPictureBox.Height - 0)
+                    e.Graphics.DrawLine(MyPen4, myPictureBox.Width, myPictureBox.Height - 5, myPictureBox.Width - 5, myPictureBox.Height)
                     e.Graphics.DrawLine(MyPen4, myPictureBox.Width, myPictureBox.Height - 5, myPictureBox.Width - 5, myPictureBox.Height - 10)
                 End If
             Else
                 If rightAnchor.Top >= leftAnchor.Top Then
                     e.Graphics.DrawLine(MyPen3, 0, 5, myPictureBox.Width, myPictureBox.Height - 5)
-                    e.Graphics.DrawLine(MyPen4, myPictureBox.Width, myPictureBox.Height - 5, myPictureBox.Width - 5, myPictureBox.Height - 0)
+                    e.Graphics.DrawLine(MyPen4, myPictureBox.Width, myPictureBox.Height - 5, myPictureBox.Width - 5, myPictureBox.Height)
                     e.Graphics.DrawLine(MyPen4, myPictureBox.Width, myPictureBox.Height - 5, myPictureBox.Width - 5, myPictureBox.Height - 10)
                 Else
                     e.Graphics.DrawLine(MyPen3, 0, myPictureBox.Height - 5, myPictureBox.Width, 5)

@@ -385,11 +385,11 @@ Partial Public Class frm_graph
 
         ' Each scroll unit moves the drawing 10 px left. The PicScaleY.Width offset keeps the
         ' drawing's left edge clear of the vertical ruler at position 0.
-        Pic1.Left = PicScaleY.Width - CInt(e.NewValue * 10)
+        Pic1.Left = PicScaleY.Width - e.NewValue * 10
 
         ' The horizontal ruler is moved by the same amount as Pic1 so its ticks stay over the same
         ' pixels.
-        PicScaleX.Left = PicScaleY.Width - CInt(e.NewValue * 10)
+        PicScaleX.Left = PicScaleY.Width - e.NewValue * 10
 
     End Sub
     Private Sub VScrollBar1_Scroll(sender As Object, e As ScrollEventArgs) Handles VScrollBar1.Scroll
