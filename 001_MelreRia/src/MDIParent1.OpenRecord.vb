@@ -480,8 +480,8 @@ Partial Public Class MDIParent1
             If System.IO.File.Exists(strPicFilePath) Then
                 ' The bytes are read into memory instead of using Image.FromFile, so the picture
                 ' box does not keep the file open.
-                Using ms As New MemoryStream(System.IO.File.ReadAllBytes(strPicFilePath))
-                    Dim PicPhoto As System.Drawing.Image = New System.Drawing.Bitmap(System.Drawing.Image.FromStream(ms))
+                Using ms As New MemoryStream(System.IO.File.ReadAllBytes(strPicFilePath)), source As System.Drawing.Image = System.Drawing.Image.FromStream(ms)
+                    Dim PicPhoto As System.Drawing.Image = New System.Drawing.Bitmap(source)
                     frm_Bill.PicPhoto.Image = PicPhoto
                 End Using
             Else
@@ -492,8 +492,8 @@ Partial Public Class MDIParent1
             Dim strPicFilePath As String
             strPicFilePath = appPath & "\" & Trim(txt_SN.Text) & "\" & "photo.jpg"
             If System.IO.File.Exists(strPicFilePath) Then
-                Using ms As New MemoryStream(System.IO.File.ReadAllBytes(strPicFilePath))
-                    Dim PicPhoto As System.Drawing.Image = New System.Drawing.Bitmap(System.Drawing.Image.FromStream(ms))
+                Using ms As New MemoryStream(System.IO.File.ReadAllBytes(strPicFilePath)), source As System.Drawing.Image = System.Drawing.Image.FromStream(ms)
+                    Dim PicPhoto As System.Drawing.Image = New System.Drawing.Bitmap(source)
                     frm_Print.PicPhoto.Image = PicPhoto
                 End Using
             Else
@@ -504,8 +504,8 @@ Partial Public Class MDIParent1
             Dim strPic2FilePath As String
             strPic2FilePath = appPath & "\" & Trim(txt_SN.Text) & "\" & "tapasaniphoto.jpg"
             If System.IO.File.Exists(strPic2FilePath) Then
-                Using ms As New MemoryStream(System.IO.File.ReadAllBytes(strPic2FilePath))
-                    Dim Pic2Photo As System.Drawing.Image = New System.Drawing.Bitmap(System.Drawing.Image.FromStream(ms))
+                Using ms As New MemoryStream(System.IO.File.ReadAllBytes(strPic2FilePath)), source As System.Drawing.Image = System.Drawing.Image.FromStream(ms)
+                    Dim Pic2Photo As System.Drawing.Image = New System.Drawing.Bitmap(source)
                     ' The same Image instance is shown in both boxes.
                     frm_Print.PictureBox2.Image = Pic2Photo
                     frm_Print.PictureBox3.Image = Pic2Photo
@@ -517,8 +517,8 @@ Partial Public Class MDIParent1
             Dim strPic3FilePath As String
             strPic3FilePath = appPath & "\" & Trim(txt_SN.Text) & "\" & "tapasaniphoto2.jpg"
             If System.IO.File.Exists(strPic3FilePath) Then
-                Using ms As New MemoryStream(System.IO.File.ReadAllBytes(strPic3FilePath))
-                    Dim Pic3Photo As System.Drawing.Image = New System.Drawing.Bitmap(System.Drawing.Image.FromStream(ms))
+                Using ms As New MemoryStream(System.IO.File.ReadAllBytes(strPic3FilePath)), source As System.Drawing.Image = System.Drawing.Image.FromStream(ms)
+                    Dim Pic3Photo As System.Drawing.Image = New System.Drawing.Bitmap(source)
                     frm_Print.PictureBox4.Image = Pic3Photo
                     frm_Print.PictureBox5.Image = Pic3Photo
                 End Using
@@ -529,8 +529,8 @@ Partial Public Class MDIParent1
             Dim strPic4FilePath As String
             strPic4FilePath = appPath & "\" & Trim(txt_SN.Text) & "\" & "tapasaniphoto3.jpg"
             If System.IO.File.Exists(strPic4FilePath) Then
-                Using ms As New MemoryStream(System.IO.File.ReadAllBytes(strPic4FilePath))
-                    Dim Pic4Photo As System.Drawing.Image = New System.Drawing.Bitmap(System.Drawing.Image.FromStream(ms))
+                Using ms As New MemoryStream(System.IO.File.ReadAllBytes(strPic4FilePath)), source As System.Drawing.Image = System.Drawing.Image.FromStream(ms)
+                    Dim Pic4Photo As System.Drawing.Image = New System.Drawing.Bitmap(source)
                     frm_Print.PictureBox6.Image = Pic4Photo
                     frm_Print.PictureBox7.Image = Pic4Photo
 
