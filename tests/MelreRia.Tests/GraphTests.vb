@@ -36,6 +36,11 @@ Public Class GraphTests
         Return CInt(edpiY * 0.0394)
     End Function
 
+    ''' <summary>The handle at the right end of the selected pipe (a private field of the form).</summary>
+    Private Shared Function RightHandle(graph As frm_graph) As PictureBox
+        Return CType(GetType(frm_graph).GetField("rightAnchor", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(graph), PictureBox)
+    End Function
+
     ''' <summary>Plot 1 of the given sides, shown and placed by a click on the drawing.</summary>
     Private Shared Sub PlacePlot1(graph As frm_graph, north As String, west As String, x As Integer, y As Integer)
         graph.TBNorthLen1.Text = north
@@ -298,7 +303,7 @@ Public Class GraphTests
             Dim lateral As PictureBox = graph.Pic_Control(0)
             Assert.Equal(New Size(60, 10), lateral.Size)
             Click(lateral, 5, 5)
-            Dim handle = CType(GetType(frm_graph).GetField("rightAnchor", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(graph), PictureBox)
+            Dim handle As PictureBox = RightHandle(graph)
             Assert.Same(graph.Pic1, handle.Parent)
             Assert.Equal(lateral.Right, handle.Left)
             Dim handleLeft As Integer = handle.Left
@@ -319,7 +324,7 @@ Public Class GraphTests
             Click(lateral, 5, 5)
             FormDriver.Raise(graph, "OnKeyDown", New KeyEventArgs(Keys.Right))
             Dim left As Integer = lateral.Left
-            Dim handle = CType(GetType(frm_graph).GetField("rightAnchor", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(graph), PictureBox)
+            Dim handle As PictureBox = RightHandle(graph)
             Mouse(handle, "Move", handle.Width \ 2 + 40, handle.Height \ 2)
             Assert.Equal(left, lateral.Left)
             Assert.Equal(100, lateral.Width)
@@ -334,7 +339,7 @@ Public Class GraphTests
             graph.Btn_LatLeft.PerformClick()
             graph.Btn_MainH.PerformClick()
             Click(graph.Pic_Control(0), 5, 5)
-            Dim handle = CType(GetType(frm_graph).GetField("rightAnchor", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(graph), PictureBox)
+            Dim handle As PictureBox = RightHandle(graph)
             Assert.Same(graph.Pic1, handle.Parent)
             Dim main = CType(graph.Shapes(0), frm_graph.LineShape)
             Click(graph.Pic1, main.StartPoint.X + 60, main.StartPoint.Y)
