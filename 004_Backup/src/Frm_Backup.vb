@@ -136,8 +136,8 @@ Public Class Frm_Backup
 
         Dim sourceFile As String = Lbl_CurntLoc.Text
         Dim ftpServerFolder As String = "ftp://" & My.Settings.ServerIP & "/public_html/irrigation/customerDataBackup/" & TextBox2.Text
-        Dim username As String = "uploader@files.example"
-        Dim password As String = "<FTP_PASSWORD>"
+        Dim username As String = My.Settings.FtpUserName
+        Dim password As String = My.Settings.FtpPassword
 
         Dim folderCreated As Boolean = False
 
@@ -182,8 +182,8 @@ Public Class Frm_Backup
 
         Dim ftpDestination As String = "ftp://" & My.Settings.ServerIP & "/public_html/irrigation/customerDataBackup/" & TextBox2.Text & "/" & newSourceFileName
 
-        Dim ftpUsername As String = "uploader@files.example"
-        Dim ftpPassword As String = "<FTP_PASSWORD>"
+        Dim ftpUsername As String = My.Settings.FtpUserName
+        Dim ftpPassword As String = My.Settings.FtpPassword
 
         ' Copy the file to the FTP server
         Panel5.Width = 0

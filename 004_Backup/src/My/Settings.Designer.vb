@@ -27,6 +27,25 @@ Namespace My
                 Return CType(Me("ServerIP"),String)
             End Get
         End Property
+
+        'The account that the cloud backup logs in to the FTP server with.
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("uploader@files.example")>  _
+        Public ReadOnly Property FtpUserName() As String
+            Get
+                Return CType(Me("FtpUserName"),String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("<FTP_PASSWORD>")>  _
+        Public ReadOnly Property FtpPassword() As String
+            Get
+                Return CType(Me("FtpPassword"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
