@@ -84,6 +84,11 @@ Public Class Frm_Backup
         Dim newFileName As String = $"{fileNameWithoutExtension}_{DateTime.Now.ToString("ddMMyyyy_HHmmss")}{fileExtension}"
         destinationFilePath = System.IO.Path.Combine(destinationFolder, newFileName)
         File.Copy(sourceFile, destinationFilePath, True)
+        If Err.Number <> 0 Then
+            MessageBox.Show("An error occurred: " & Err.Description, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Btn_StartBackup1.Enabled = True
+            Return
+        End If
         startmytimer1()
     End Sub
     Private Sub startmytimer1()

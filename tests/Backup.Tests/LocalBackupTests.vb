@@ -31,6 +31,31 @@ Public Class LocalBackupTests
         End Try
     End Sub
 
+    ' The copy fails: the backup shows the error and the button can be pressed again with another folder.
+    <Fact>
+    Public Sub IntoAFolderThatDoesNotExistStartBackupShowsTheErrorAndCanBeStartedAgain()
+        Dim folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        File.WriteAllBytes(dataFile, {1, 2, 3})
+        Try
+            Using form As New Frm_Backup(), driver As New FormDriver()
+                form.Show()
+                form.TextBox1.Text = folder
+                form.Btn_StartBackup1.PerformClick()
+                Assert.StartsWith("An error occurred: Could not find a part of the path", driver.Messages.Single())
+                Assert.True(form.Btn_StartBackup1.Enabled)
+                Assert.False(Directory.Exists(folder))
+                Directory.CreateDirectory(folder)
+                form.Btn_StartBackup1.PerformClick()
+                driver.WaitUntil(Function() driver.Messages.Count > 1)
+                Assert.Equal("Backup has been taken successfully.", driver.Messages(1))
+                Assert.Single(Directory.GetFiles(folder))
+            End Using
+        Finally
+            File.Delete(dataFile)
+            If Directory.Exists(folder) Then Directory.Delete(folder, True)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub WithoutADataFileStartBackupSaysSoAndCopiesNothing()
         File.Delete(dataFile)
