@@ -135,6 +135,7 @@ Public Class Frm_Backup
         If (checkInternetConnection()) = False Then
             MessageBox.Show("No Internet Connection or Server is down")
             Me.Close()
+            Return
         End If
 
         Btn_StartBackup2.Enabled = False
