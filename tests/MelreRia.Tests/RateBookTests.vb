@@ -227,6 +227,27 @@ Public Class RateBookTests
     End Sub
 
     <Fact>
+    Public Sub MovingAnItemUpOnTheOtherTabRenumbersItsBillOrder()
+        Using program As New TestProgram(), form = OpenRates()
+            AddCompany(form, False)
+            For Each name In {"Water Meter", "Pressure Gauge"}
+                form.TabControl1.SelectedTab = form.tab_other
+                form.Button6.PerformClick()
+                form.ComboBox1.Text = name
+                form.txt_displayName.Text = name
+                form.Button7.PerformClick()
+            Next
+            Assert.Equal({"Water Meter", "Pressure Gauge"}, Names(form.ListBox_other))
+            ChooseItem(form, form.tab_other, form.ListBox_other, "Pressure Gauge")
+            form.Button8.PerformClick()
+
+            Assert.Empty(program.Driver.Messages)
+            Assert.Equal({"Pressure Gauge", "Water Meter"}, Names(form.ListBox_other))
+            Assert.Equal("Pressure Gauge,Water Meter", program.Sql("SELECT group_concat(item_name) FROM (SELECT item_name FROM default_item_trans WHERE set_type = 'Other' ORDER BY Bill_seq)"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub EditingARateInTheGridUpdatesIt()
         Using program As New TestProgram(), form = OpenRates()
             AddCompany(form, True)
