@@ -219,6 +219,10 @@ Partial Public Class frm_rate
     ''' order back as Bill_seq.
     ''' </summary>
     Function ShiftItems(ByVal ShiftBy As Integer)
+        If ListBox2.SelectedItem Is Nothing Then
+            MsgBox("Please Select Company !!!")
+            Exit Function
+        End If
 
         ' Retrieve the selected tab
         Dim selectedTab As TabPage = TabControl1.SelectedTab

@@ -248,6 +248,20 @@ Public Class RateBookTests
     End Sub
 
     <Fact>
+    Public Sub MovingAnItemLeftShownAfterItsCompanyIsDeletedAsksForACompany()
+        Using program As New TestProgram(), form = OpenRates()
+            AddCompany(form, True)
+            program.Driver.Answer = DialogResult.Yes
+            form.Button3.PerformClick()
+            ChooseItem(form, form.tab_sprinkler, form.ListBox_sprinkler, "Sprinkler Nozzle")
+            form.Button8.PerformClick()
+
+            Assert.Equal({"Are you sure you want to delete 'Sample Irrigation Company'", "Please Select Company !!!"}, program.Driver.Messages)
+            Assert.Equal(0L, program.Sql("SELECT COUNT(*) FROM default_item_trans"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub EditingARateInTheGridUpdatesIt()
         Using program As New TestProgram(), form = OpenRates()
             AddCompany(form, True)
