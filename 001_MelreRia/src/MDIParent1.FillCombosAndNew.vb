@@ -395,6 +395,7 @@ Partial Public Class MDIParent1
         ' thread with the database queries below.
         Dim th As New Threading.Thread(AddressOf ShowLoaderForm)
         th.Start()
+        loaderReady.WaitOne()
 
         If Trim(lblTitle.Text) = "सबसिडी प्रकरणे" Then
 

@@ -12,6 +12,7 @@ Partial Public Class MDIParent1
         ' thread until Load returns.
         Dim loaderThread As New System.Threading.Thread(AddressOf ShowLoaderForm)
         loaderThread.Start()
+        loaderReady.WaitOne()
         Try
 
         con.Open()

@@ -9,11 +9,12 @@ Partial Public Class MDIParent1
 
     ''' <summary>
     ''' Runs on its own thread, so ShowDialog gives the loader a message loop that keeps drawing
-    ''' while the UI thread builds the chosen screen. The click handlers set CloseForm once that
-    ''' screen is shown.
+    ''' while the UI thread builds the chosen screen. The click handlers wait on loaderReady, set
+    ''' once the new loader is in loaderForm, and set CloseForm once that screen is shown.
     ''' </summary>
     Private Sub ShowLoaderForm()
         loaderForm = New LoaderForm()
+        loaderReady.Set()
         ' Mono's X11 driver shares one X connection and one modality among all threads: a dialog
         ' here disables the UI thread's forms (their Close does nothing) and can take the X event
         ' that the UI thread waits for, which then waits for ever. There the loader is not shown.
@@ -40,6 +41,7 @@ Partial Public Class MDIParent1
         ' form is built.
         Dim loadingthread As New System.Threading.Thread(New System.Threading.ThreadStart(AddressOf ShowLoaderForm))
         loadingthread.Start()
+        loaderReady.WaitOne()
         showfrmgraph()
         loaderForm.CloseForm = True
 
@@ -86,6 +88,7 @@ Partial Public Class MDIParent1
 
         Dim loadingthread As New System.Threading.Thread(New System.Threading.ThreadStart(AddressOf ShowLoaderForm))
         loadingthread.Start()
+        loaderReady.WaitOne()
 
         btn_Graph.BackColor = System.Windows.Forms.Control.DefaultBackColor
         Me.btn_Bill.BackColor = Color.Gray
@@ -120,6 +123,7 @@ Partial Public Class MDIParent1
 
         Dim loadingthread As New System.Threading.Thread(New System.Threading.ThreadStart(AddressOf ShowLoaderForm))
         loadingthread.Start()
+        loaderReady.WaitOne()
         btn_Graph.BackColor = System.Windows.Forms.Control.DefaultBackColor
         Me.btn_Bill.BackColor = System.Windows.Forms.Control.DefaultBackColor
         Me.btn_Rcpt.BackColor = System.Windows.Forms.Control.DefaultBackColor

@@ -18,6 +18,7 @@ Partial Public Class MDIParent1
         On Error Resume Next
         Dim newWindowThread = New System.Threading.Thread(AddressOf Me.ShowLoaderForm)
         newWindowThread.Start()
+        loaderReady.WaitOne()
         cmbDealer.Enabled = False
         cmb_Yojna.Enabled = False
         lbl_quotwise.Visible = False

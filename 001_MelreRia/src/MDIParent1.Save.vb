@@ -43,6 +43,7 @@ Partial Public Class MDIParent1
         ' opens a loader.
         Dim LoaderThread As New Thread(New ThreadStart(AddressOf ShowLoaderForm))
         LoaderThread.Start()
+        loaderReady.WaitOne()
 
         If Trim(lblTitle.Text) = "एक्स्ट्रा जमा पावती" Then
             createtableExtra_Rcpt()

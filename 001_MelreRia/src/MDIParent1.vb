@@ -65,6 +65,12 @@ Partial Public Class MDIParent1
     Private frm_Receipt As frm_Receipt
     Private frm_Voucher As frm_Voucher
     Private loaderForm As LoaderForm
+    ''' <summary>
+    ''' Set by ShowLoaderForm once it has put its new loader in loaderForm. Each caller waits on it
+    ''' right after starting the loader thread, so its later CloseForm reaches that loader, not an
+    ''' older one or Nothing.
+    ''' </summary>
+    Private loaderReady As New System.Threading.AutoResetEvent(False)
 
     ''' <summary>
     ''' Point is a structure, so these read as (0,0) before any drag begins, not as Nothing. A "no

@@ -375,6 +375,7 @@ Partial Public Class MDIParent1
 
         ' Start the thread
         thread.Start()
+        loaderReady.WaitOne()
         ' The active section button is shown gray, white and flat. All other section buttons go
         ' back to the default look, so only one appears selected.
         btn_Graph.BackColor = DefaultBackColor

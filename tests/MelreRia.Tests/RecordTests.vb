@@ -394,6 +394,25 @@ Public Class RecordTests
     End Sub
 
     <Fact>
+    Public Sub EachScreenButtonTellsItsOwnLoadingWindowToClose()
+        Using program As New TestProgram()
+            program.AddDealer()
+            program.GiveRegistration()
+            Dim mdi As MDIParent1 = program.OpenMode("btn_Subsidy")
+            NewRecord(program, mdi)
+            ' The loading window is made on a thread of its own (and not shown under Mono); MDIParent1 keeps it in a private field.
+            Dim loader As Reflection.FieldInfo = GetType(MDIParent1).GetField("loaderForm", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            For Each button As Button In {mdi.btn_Graph, mdi.btn_Bill, mdi.btn_Print, mdi.btn_Rcpt}
+                Dim before As Object = loader.GetValue(mdi)
+                button.PerformClick()
+                program.Driver.WaitUntil(Function() loader.GetValue(mdi) IsNot before)
+                Assert.True(CType(loader.GetValue(mdi), LoaderForm).CloseForm, button.Name)
+            Next
+            Assert.Empty(program.Driver.Messages)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub TheOpenWindowListsTheDealersYearAndCompanyAndSearchesFarmers()
         Using program As New TestProgram()
             program.AddDealer()
