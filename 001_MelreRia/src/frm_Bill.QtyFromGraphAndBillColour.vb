@@ -17,6 +17,11 @@ Partial Public Class frm_Bill
                 cmb_Company.Focus()
                 Exit Sub
             End If
+            If frmg Is Nothing Then
+                MessageBox.Show("First open Graph", Me.Text)
+                CheckBox2.Checked = False
+                Exit Sub
+            End If
 
             Dim cntt, i As Integer
             Dim BPassCnt, VentCnt, FertCnt, CockCnt, FlushCnt, ScrCnt, SandCnt, DiscCnt, SprinklerCnt, PumpCCnt As Integer

@@ -330,6 +330,20 @@ Public Class BillTests
     End Sub
 
     <Fact>
+    Public Sub WithTheDrawingClosedTheBoxAsksForIt()
+        Using program As New TestProgram()
+            program.AddDealer()
+            AddCompany(program)
+            Dim bill As frm_Bill = NewBill(program, "btn_Subsidy")
+            Pick(bill.cmb_Company, 0)
+            bill.MdiParent.MdiChildren.OfType(Of frm_graph)().Single().Close()
+            bill.CheckBox2.Checked = True
+            Assert.False(bill.CheckBox2.Checked)
+            Assert.Equal({"First open Graph"}, program.Driver.Messages)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub AQuotationKeepsHeirsWitnessesAndTheBeneficiarysPhoto()
         Using program As New TestProgram()
             program.AddDealer()
