@@ -159,6 +159,8 @@ Partial Public Class frm_Bill
         cmb_itms.Items.Clear()
         cmb_MainItem.Items.Clear()
         cmb_MainItem.Text = ""
+        ' Emptied first, so a Select skipped for a missing company leaves nothing to add.
+        foundAllItemsRows = New DataRow() {}
 
         Dim comp_sr As String
         Dim comp_name As String

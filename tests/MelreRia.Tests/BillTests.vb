@@ -61,6 +61,22 @@ Public Class BillTests
     End Sub
 
     <Fact>
+    Public Sub ClearingTheCompanyLeavesTheGridEmpty()
+        Using program As New TestProgram()
+            program.AddDealer()
+            AddCompany(program)
+            Dim bill As frm_Bill = NewBill(program, "btn_Subsidy")
+            Pick(bill.cmb_Company, 0)
+            Assert.Equal(4, bill.DataGridView1.Rows.Count)
+            ' What Windows does when a set type or New clears the company's text; Mono keeps the index.
+            bill.cmb_Company.SelectedIndex = -1
+            ' No company is chosen any more: the grid stays empty and no error shows.
+            Assert.Equal(0, bill.DataGridView1.Rows.Count)
+            Assert.Empty(program.Driver.Messages)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ChoosingAnotherSizeTakesItsRatesAndCmlNumber()
         Using program As New TestProgram()
             program.AddDealer()
