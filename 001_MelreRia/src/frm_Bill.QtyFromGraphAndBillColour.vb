@@ -131,8 +131,6 @@ Partial Public Class frm_Bill
                 End If
 
             Else
-                ' In this branch only plots 1 to 4 are added. Plots 5 and 6 add lateral length
-                ' only when laterals are vertical.
                 If frmg.cmb_Online1.Text = "ऑनलाईन" Or frmg.cmb_Online1.Text = "मिनी-स्प्रिंकलर" Or frmg.cmb_Online1.Text = "मायक्रो-स्प्रिंकलर" Then
                     PlainLatLen = Val(frmg.TBNorthLen1.Text) * Val(frmg.txtTotLines1.Text)
                 Else
@@ -158,6 +156,20 @@ Partial Public Class frm_Bill
                         PlainLatLen = PlainLatLen + Val(frmg.TBNorthLen4.Text) * Val(frmg.txtTotLines4.Text)
                     Else
                         EmitPipeLen = EmitPipeLen + Val(frmg.TBNorthLen4.Text) * Val(frmg.txtTotLines4.Text)
+                    End If
+                End If
+                If frmg.txt_GatNo5.Text <> "" Then
+                    If frmg.cmb_Online1.Text = "ऑनलाईन" Or frmg.cmb_Online1.Text = "मिनी-स्प्रिंकलर" Or frmg.cmb_Online1.Text = "मायक्रो-स्प्रिंकलर" Then
+                        PlainLatLen = PlainLatLen + Val(frmg.TBNorthLen5.Text) * Val(frmg.txtTotLines5.Text)
+                    Else
+                        EmitPipeLen = EmitPipeLen + Val(frmg.TBNorthLen5.Text) * Val(frmg.txtTotLines5.Text)
+                    End If
+                End If
+                If frmg.txt_GatNo6.Text <> "" Then
+                    If frmg.cmb_Online1.Text = "ऑनलाईन" Or frmg.cmb_Online1.Text = "मिनी-स्प्रिंकलर" Or frmg.cmb_Online1.Text = "मायक्रो-स्प्रिंकलर" Then
+                        PlainLatLen = PlainLatLen + Val(frmg.TBNorthLen6.Text) * Val(frmg.txtTotLines6.Text)
+                    Else
+                        EmitPipeLen = EmitPipeLen + Val(frmg.TBNorthLen6.Text) * Val(frmg.txtTotLines6.Text)
                     End If
                 End If
 

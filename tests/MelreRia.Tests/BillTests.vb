@@ -346,6 +346,31 @@ Public Class BillTests
     End Sub
 
     <Fact>
+    Public Sub HorizontalLateralsOfEveryFilledPlotAreCounted()
+        Using program As New TestProgram()
+            program.AddDealer()
+            AddCompany(program)
+            Dim bill As frm_Bill = NewBill(program, "btn_Subsidy")
+            Dim graph As frm_graph = bill.MdiParent.MdiChildren.OfType(Of frm_graph)().Single()
+            program.Driver.WaitUntil(Function() edpiX <> 0)    ' the drawing's first paint records the DPI
+            Pick(bill.cmb_Company, 0)
+            graph.cmb_Online1.Text = "ऑनलाईन"
+            graph.btn_Dishabadal.PerformClick()
+            Assert.True(graph.Rad_LatDirectionHori1.Checked)
+            graph.txt_GatNo5.Text = "105"
+            graph.TBNorthLen5.Text = "40"
+            graph.txtTotLines5.Text = "20"
+            graph.txt_GatNo6.Text = "106"
+            graph.TBNorthLen6.Text = "30"
+            graph.txtTotLines6.Text = "10"
+            bill.CheckBox2.Checked = True
+            ' Plot 1's laterals along its north side, and 40 x 20 + 30 x 10 for plots 5 and 6.
+            Assert.Equal(CStr(Val(graph.TBNorthLen1.Text) * Val(graph.txtTotLines1.Text) + 1100), Cell(bill, 1, "qty"))
+            Assert.Empty(program.Driver.Messages)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub WithTheDrawingClosedTheBoxAsksForIt()
         Using program As New TestProgram()
             program.AddDealer()
