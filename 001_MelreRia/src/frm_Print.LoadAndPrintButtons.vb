@@ -11,8 +11,7 @@ Partial Public Class frm_Print
 
     Sub createprintbuttons()
 
-        ' frm_graph must already be open. Otherwise frmForm is Nothing and the land total below
-        ' throws.
+        ' The land total below is read from the latest frm_graph; with none open it is left as it is.
         Dim frmForm As frm_graph = Application.OpenForms.OfType(Of frm_graph)().LastOrDefault()
 
         Dim da As New OleDbDataAdapter
@@ -128,6 +127,7 @@ Partial Public Class frm_Print
             Next
         End If
 
+        If frmForm Is Nothing Then Exit Sub
         Dim zamin_R As Integer
 
         ' The total is kept in hundredths of a hectare: hectares times 100 plus the second field.

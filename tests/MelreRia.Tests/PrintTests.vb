@@ -84,6 +84,21 @@ Public Class PrintTests
     End Sub
 
     <Fact>
+    Public Sub WithTheDrawingClosedPrintStillMakesTheReportButtons()
+        Using program As New TestProgram()
+            program.AddDealer()
+            program.GiveRegistration()
+            Dim mdi As MDIParent1 = program.OpenMode("btn_Subsidy")
+            mdi.btn_New.PerformClick()
+            mdi.MdiChildren.OfType(Of frm_graph)().Single().Close()
+            mdi.btn_Print.PerformClick()
+            Dim print As frm_Print = mdi.MdiChildren.OfType(Of frm_Print)().Single()
+            Assert.Equal(7, print.Panel_Print.Controls.Count)
+            Assert.Empty(program.Driver.Messages)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub PrintSettingTurnsAReportOffInReportsMastAndItsButtonGoes()
         Using program As New TestProgram()
             program.AddDealer()
