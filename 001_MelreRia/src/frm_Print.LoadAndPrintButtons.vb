@@ -135,7 +135,7 @@ Partial Public Class frm_Print
         ' and any fraction is rounded when it is assigned to the Integer.
         zamin_R = (Val(frmForm.txtHector1.Text) * 100)
         zamin_R = zamin_R + Val(frmForm.txtAcre1.Text)
-        ' Plots 2 to 4 are counted only when their gat number is filled in. Plot 1 is always
+        ' Plots 2 to 6 are counted only when their gat number is filled in. Plot 1 is always
         ' counted.
         If frmForm.txt_GatNo2.Text <> "" Then
             zamin_R = zamin_R + (Val(frmForm.txtHector2.Text) * 100)
@@ -150,6 +150,16 @@ Partial Public Class frm_Print
         If frmForm.txt_GatNo4.Text <> "" Then
             zamin_R = zamin_R + (Val(frmForm.txtHector4.Text) * 100)
             zamin_R = zamin_R + (Val(frmForm.txtAcre4.Text))
+        End If
+
+        If frmForm.txt_GatNo5.Text <> "" Then
+            zamin_R = zamin_R + (Val(frmForm.txtHector5.Text) * 100)
+            zamin_R = zamin_R + (Val(frmForm.txtAcre5.Text))
+        End If
+
+        If frmForm.txt_GatNo6.Text <> "" Then
+            zamin_R = zamin_R + (Val(frmForm.txtHector6.Text) * 100)
+            zamin_R = zamin_R + (Val(frmForm.txtAcre6.Text))
         End If
         ' 210 splits into "2" and "10". The "00" format pads single digits, so 205 gives "2" and
         ' "05".

@@ -84,6 +84,24 @@ Public Class PrintTests
     End Sub
 
     <Fact>
+    Public Sub TheDripAreaAddsEveryPlotThatHasAGatNumber()
+        Using program As New TestProgram()
+            program.AddDealer()
+            program.GiveRegistration()
+            Dim mdi As MDIParent1 = program.OpenMode("btn_Subsidy")
+            mdi.btn_New.PerformClick()
+            Dim graph As frm_graph = mdi.MdiChildren.OfType(Of frm_graph)().Single()
+            ' Plot 1 is 55 m by 55 m (0.30 ha); plot 6 holds 1.50 ha.
+            graph.txt_GatNo6.Text = "106"
+            graph.txtHector6.Text = "1"
+            graph.txtAcre6.Text = "50"
+            mdi.btn_Print.PerformClick()
+            Dim print As frm_Print = mdi.MdiChildren.OfType(Of frm_Print)().Single()
+            Assert.Equal({"1", "80"}, {print.txt_DripArea_h.Text, print.txt_DripArea_r.Text})
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub WithTheDrawingClosedPrintStillMakesTheReportButtons()
         Using program As New TestProgram()
             program.AddDealer()
